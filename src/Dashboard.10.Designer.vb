@@ -1,0 +1,51 @@
+Partial Class Dashboard
+    Inherits Telerik.WinControls.UI.RadForm
+
+    Friend WithEvents bazdehsarmayegozaribolandmodat_btn_bar As System.Windows.Forms.PictureBox
+    Friend WithEvents bazdehsarmayegozaribolandmodat_btn_color As System.Windows.Forms.PictureBox
+    Friend WithEvents bazdehsarmayegozaribolandmodat_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents bazdehsarmayegozaribolandmodat_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents bazdehsarmayegozaribolandmodat_lb_explain As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents bazdehsarmayegozaribolandmodat_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents bazdehsarmayegozaribolandmodat_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents bazdehsarmayegozaribolandmodat_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents bazdehsarmayegozaribolandmodat_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents bazdehsarmayegozaribolandmodat_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents soodeharsahm_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents soodeharsahm_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents soodeharsahm_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents soodeharsahm_btn_line As System.Windows.Forms.PictureBox
+    Friend WithEvents soodeharsahm_btn_bar As System.Windows.Forms.PictureBox
+    Friend WithEvents soodeharsahm_btn_color As System.Windows.Forms.PictureBox
+    Friend WithEvents soodeharsahm_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents soodeharsahm_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents soodeharsahm_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents soodeharsahm_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents soodeharsahm_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents soodeharsahm_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents soodeharsahm_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents jaryannaghdiharsahm_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents jaryannaghdiharsahm_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents jaryannaghdiharsahm_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents jaryannaghdiharsahm_btn_line As System.Windows.Forms.PictureBox
+    Friend WithEvents jaryannaghdiharsahm_btn_bar As System.Windows.Forms.PictureBox
+    Friend WithEvents jaryannaghdiharsahm_btn_color As System.Windows.Forms.PictureBox
+    Friend WithEvents jaryannaghdiharsahm_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents jaryannaghdiharsahm_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents jaryannaghdiharsahm_lb_explain As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents jaryannaghdiharsahm_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents jaryannaghdiharsahm_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents jaryannaghdiharsahm_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents jaryannaghdiharsahm_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents jaryannaghdiharsahm_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents bazdehnaghdidaraie_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents bazdehnaghdidaraie_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents bazdehnaghdidaraie_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents bazdehnaghdidaraie_btn_line As System.Windows.Forms.PictureBox
+    Friend WithEvents bazdehnaghdidaraie_btn_bar As System.Windows.Forms.PictureBox
+    Friend WithEvents bazdehnaghdidaraie_btn_color As System.Windows.Forms.PictureBox
+    Friend WithEvents bazdehnaghdidaraie_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents bazdehnaghdidaraie_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents bazdehnaghdidaraie_lb_explain As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents bazdehnaghdidaraie_btn_chart_exp As Telerik.WinControls.UI.RadButton
+End Class

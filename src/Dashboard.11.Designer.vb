@@ -1,0 +1,49 @@
+Partial Class Dashboard
+    Inherits Telerik.WinControls.UI.RadForm
+
+    Friend WithEvents bazdehnaghdidaraie_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents bazdehnaghdidaraie_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents bazdehnaghdidaraie_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents bazdehnaghdidaraie_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents tavanpardakhtsoodenaghdi_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents tavanpardakhtsoodenaghdi_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents tavanpardakhtsoodenaghdi_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents tavanpardakhtsoodenaghdi_btn_line As System.Windows.Forms.PictureBox
+    Friend WithEvents tavanpardakhtsoodenaghdi_btn_bar As System.Windows.Forms.PictureBox
+    Friend WithEvents tavanpardakhtsoodenaghdi_btn_color As System.Windows.Forms.PictureBox
+    Friend WithEvents tavanpardakhtsoodenaghdi_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents tavanpardakhtsoodenaghdi_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents tavanpardakhtsoodenaghdi_lb_explain As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents tavanpardakhtsoodenaghdi_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents tavanpardakhtsoodenaghdi_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents tavanpardakhtsoodenaghdi_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents tavanpardakhtsoodenaghdi_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents tavanpardakhtsoodenaghdi_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents bazdehdaraiealtmen_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents bazdehdaraiealtmen_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents bazdehdaraiealtmen_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents bazdehdaraiealtmen_btn_line As System.Windows.Forms.PictureBox
+    Friend WithEvents bazdehdaraiealtmen_btn_bar As System.Windows.Forms.PictureBox
+    Friend WithEvents bazdehdaraiealtmen_btn_color As System.Windows.Forms.PictureBox
+    Friend WithEvents bazdehdaraiealtmen_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents bazdehdaraiealtmen_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents bazdehdaraiealtmen_lb_explain As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents bazdehdaraiealtmen_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents bazdehdaraiealtmen_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents bazdehdaraiealtmen_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents bazdehdaraiealtmen_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents bazdehdaraiealtmen_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents nesbatsarmayebebedehialtmen_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatsarmayebebedehialtmen_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatsarmayebebedehialtmen_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatsarmayebebedehialtmen_btn_line As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatsarmayebebedehialtmen_btn_bar As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatsarmayebebedehialtmen_btn_color As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatsarmayebebedehialtmen_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents nesbatsarmayebebedehialtmen_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatsarmayebebedehialtmen_lb_explain As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatsarmayebebedehialtmen_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents nesbatsarmayebebedehialtmen_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatsarmayebebedehialtmen_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents nesbatsarmayebebedehialtmen_comp As Telerik.WinControls.UI.RadDropDownList
+End Class

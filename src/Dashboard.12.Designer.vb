@@ -1,0 +1,50 @@
+Partial Class Dashboard
+    Inherits Telerik.WinControls.UI.RadForm
+
+    Friend WithEvents nesbatsarmayebebedehialtmen_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents sarmayedargardeshbedaraiealtmen_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents sarmayedargardeshbedaraiealtmen_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents sarmayedargardeshbedaraiealtmen_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents sarmayedargardeshbedaraiealtmen_btn_line As System.Windows.Forms.PictureBox
+    Friend WithEvents sarmayedargardeshbedaraiealtmen_btn_bar As System.Windows.Forms.PictureBox
+    Friend WithEvents sarmayedargardeshbedaraiealtmen_btn_color As System.Windows.Forms.PictureBox
+    Friend WithEvents sarmayedargardeshbedaraiealtmen_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents sarmayedargardeshbedaraiealtmen_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents sarmayedargardeshbedaraiealtmen_lb_explain As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents sarmayedargardeshbedaraiealtmen_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents sarmayedargardeshbedaraiealtmen_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents sarmayedargardeshbedaraiealtmen_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents sarmayedargardeshbedaraiealtmen_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents sarmayedargardeshbedaraiealtmen_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents soodeanbashtebedaraiealtmen_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents soodeanbashtebedaraiealtmen_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents soodeanbashtebedaraiealtmen_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents soodeanbashtebedaraiealtmen_btn_line As System.Windows.Forms.PictureBox
+    Friend WithEvents soodeanbashtebedaraiealtmen_btn_bar As System.Windows.Forms.PictureBox
+    Friend WithEvents soodeanbashtebedaraiealtmen_btn_color As System.Windows.Forms.PictureBox
+    Friend WithEvents soodeanbashtebedaraiealtmen_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents soodeanbashtebedaraiealtmen_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents soodeanbashtebedaraiealtmen_lb_explain As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents soodeanbashtebedaraiealtmen_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents soodeanbashtebedaraiealtmen_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents soodeanbashtebedaraiealtmen_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents soodeanbashtebedaraiealtmen_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents soodeanbashtebedaraiealtmen_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents sumaltmen_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents sumaltmen_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents sumaltmen_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents sumaltmen_btn_line As System.Windows.Forms.PictureBox
+    Friend WithEvents sumaltmen_btn_bar As System.Windows.Forms.PictureBox
+    Friend WithEvents sumaltmen_btn_color As System.Windows.Forms.PictureBox
+    Friend WithEvents sumaltmen_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents sumaltmen_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents sumaltmen_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents sumaltmen_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents sumaltmen_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents sumaltmen_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents sumaltmen_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents gheymattamamshodebeforosh_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents gheymattamamshodebeforosh_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents gheymattamamshodebeforosh_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents gheymattamamshodebeforosh_btn_line As System.Windows.Forms.PictureBox
+End Class

@@ -1,0 +1,51 @@
+Partial Class Dashboard
+    Inherits Telerik.WinControls.UI.RadForm
+
+    Friend WithEvents gheymattamamshodebeforosh_btn_bar As System.Windows.Forms.PictureBox
+    Friend WithEvents gheymattamamshodebeforosh_btn_color As System.Windows.Forms.PictureBox
+    Friend WithEvents gheymattamamshodebeforosh_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents gheymattamamshodebeforosh_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents gheymattamamshodebeforosh_lb_explain As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents gheymattamamshodebeforosh_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents gheymattamamshodebeforosh_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents gheymattamamshodebeforosh_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents gheymattamamshodebeforosh_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents gheymattamamshodebeforosh_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents sarmayedargardeshmo_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents sarmayedargardeshmo_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents sarmayedargardeshmo_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents sarmayedargardeshmo_btn_line As System.Windows.Forms.PictureBox
+    Friend WithEvents sarmayedargardeshmo_btn_bar As System.Windows.Forms.PictureBox
+    Friend WithEvents sarmayedargardeshmo_btn_color As System.Windows.Forms.PictureBox
+    Friend WithEvents sarmayedargardeshmo_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents sarmayedargardeshmo_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents sarmayedargardeshmo_lb_explain As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents sarmayedargardeshmo_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents sarmayedargardeshmo_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents sarmayedargardeshmo_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents sarmayedargardeshmo_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents sarmayedargardeshmo_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents bazdehsarmayegozarimo_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents bazdehsarmayegozarimo_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents bazdehsarmayegozarimo_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents bazdehsarmayegozarimo_btn_line As System.Windows.Forms.PictureBox
+    Friend WithEvents bazdehsarmayegozarimo_btn_bar As System.Windows.Forms.PictureBox
+    Friend WithEvents bazdehsarmayegozarimo_btn_color As System.Windows.Forms.PictureBox
+    Friend WithEvents bazdehsarmayegozarimo_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents bazdehsarmayegozarimo_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents bazdehsarmayegozarimo_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents bazdehsarmayegozarimo_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents bazdehsarmayegozarimo_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents bazdehsarmayegozarimo_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents bazdehsarmayegozarimo_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents dafaatvarizbestankaran_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents dafaatvarizbestankaran_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents dafaatvarizbestankaran_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents dafaatvarizbestankaran_btn_line As System.Windows.Forms.PictureBox
+    Friend WithEvents dafaatvarizbestankaran_btn_bar As System.Windows.Forms.PictureBox
+    Friend WithEvents dafaatvarizbestankaran_btn_color As System.Windows.Forms.PictureBox
+    Friend WithEvents dafaatvarizbestankaran_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents dafaatvarizbestankaran_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents dafaatvarizbestankaran_lb_explain As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents dafaatvarizbestankaran_btn_chart_exp As Telerik.WinControls.UI.RadButton
+End Class

@@ -1,0 +1,56 @@
+Partial Class Dashboard
+    Inherits Telerik.WinControls.UI.RadForm
+
+    Friend WithEvents export_progress As Telerik.WinControls.UI.RadProgressBar
+    Friend WithEvents export_soodozian_btn As Telerik.WinControls.UI.RadButton
+    Friend WithEvents export_motefareghe_btn As Telerik.WinControls.UI.RadButton
+    Friend WithEvents export_taraznamehammeghyas_btn As Telerik.WinControls.UI.RadButton
+    Friend WithEvents export_soodozianhammeghyas_btn As Telerik.WinControls.UI.RadButton
+    Friend WithEvents export_nesbatha_btn As Telerik.WinControls.UI.RadButton
+    Friend WithEvents editdelinfobtn As Telerik.WinControls.UI.RadButton
+    Friend WithEvents nesbatjari_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatjari_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatjari_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents nesbatjari_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents nesbatjari_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents nesbatjari_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents nesbatjari_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents nesbatjari_btn_color As System.Windows.Forms.PictureBox
+    Friend WithEvents color_picker As Telerik.WinControls.RadColorDialog
+    Friend WithEvents nesbatjari_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatjari_btn_line As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatjari_btn_bar As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatjari_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatani_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatani_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatani_btn_line As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatani_btn_bar As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatani_btn_color As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatani_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents nesbatani_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents nesbatani_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatani_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatani_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents nesbatani_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents nesbatani_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents nesbatjari_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatani_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatnaghdinegi_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatnaghdinegi_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatnaghdinegi_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatnaghdinegi_btn_line As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatnaghdinegi_btn_bar As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatnaghdinegi_btn_color As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatnaghdinegi_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents nesbatnaghdinegi_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatnaghdinegi_lb_explain As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatnaghdinegi_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents nesbatnaghdinegi_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatnaghdinegi_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents nesbatnaghdinegi_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents nesbatnaghdinegi_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents nesbatforje_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatforje_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatforje_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatforje_btn_line As System.Windows.Forms.PictureBox
+End Class

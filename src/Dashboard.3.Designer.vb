@@ -1,0 +1,55 @@
+Partial Class Dashboard
+    Inherits Telerik.WinControls.UI.RadForm
+
+    Friend WithEvents nesbatforje_btn_bar As PictureBox
+    Friend WithEvents nesbatforje_btn_color As PictureBox
+    Friend WithEvents nesbatforje_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents nesbatforje_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatforje_lb_explain As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatforje_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents nesbatforje_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatforje_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents nesbatforje_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents nesbatforje_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents nesbatdaraeijari_btn_align As PictureBox
+    Friend WithEvents nesbatdaraeijari_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatdaraeijari_btn_pie As PictureBox
+    Friend WithEvents nesbatdaraeijari_btn_line As PictureBox
+    Friend WithEvents nesbatdaraeijari_btn_bar As PictureBox
+    Friend WithEvents nesbatdaraeijari_btn_color As PictureBox
+    Friend WithEvents nesbatdaraeijari_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents nesbatdaraeijari_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatdaraeijari_lb_explain As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatdaraeijari_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents nesbatdaraeijari_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatdaraeijari_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents nesbatdaraeijari_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents nesbatdaraeijari_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents nesbatkefayatnaghd_btn_align As PictureBox
+    Friend WithEvents nesbatkefayatnaghd_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatkefayatnaghd_btn_pie As PictureBox
+    Friend WithEvents nesbatkefayatnaghd_btn_line As PictureBox
+    Friend WithEvents nesbatkefayatnaghd_btn_bar As PictureBox
+    Friend WithEvents nesbatkefayatnaghd_btn_color As PictureBox
+    Friend WithEvents nesbatkefayatnaghd_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents nesbatkefayatnaghd_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatkefayatnaghd_lb_explain As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatkefayatnaghd_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents nesbatkefayatnaghd_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatkefayatnaghd_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents nesbatkefayatnaghd_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents nesbatkefayatnaghd_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents gardeshnaghdi_btn_align As PictureBox
+    Friend WithEvents gardeshnaghdi_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents gardeshnaghdi_btn_pie As PictureBox
+    Friend WithEvents gardeshnaghdi_btn_line As PictureBox
+    Friend WithEvents gardeshnaghdi_btn_bar As PictureBox
+    Friend WithEvents gardeshnaghdi_btn_color As PictureBox
+    Friend WithEvents gardeshnaghdi_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents gardeshnaghdi_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents gardeshnaghdi_lb_explain As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents gardeshnaghdi_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents gardeshnaghdi_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents gardeshnaghdi_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents gardeshnaghdi_comp As Telerik.WinControls.UI.RadDropDownList
+End Class

@@ -1,0 +1,51 @@
+Partial Class Dashboard
+    Inherits Telerik.WinControls.UI.RadForm
+
+    Friend WithEvents gardeshnaghdi_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents doregardeshkala_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents doregardeshkala_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents doregardeshkala_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents doregardeshkala_btn_line As System.Windows.Forms.PictureBox
+    Friend WithEvents doregardeshkala_btn_bar As System.Windows.Forms.PictureBox
+    Friend WithEvents doregardeshkala_btn_color As System.Windows.Forms.PictureBox
+    Friend WithEvents doregardeshkala_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents doregardeshkala_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents doregardeshkala_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents doregardeshkala_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents doregardeshkala_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents doregardeshkala_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents doregardeshkala_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents doregardeshmavadvkalanimsakhte_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents doregardeshmavadvkalanimsakhte_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents doregardeshmavadvkalanimsakhte_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents doregardeshmavadvkalanimsakhte_btn_line As System.Windows.Forms.PictureBox
+    Friend WithEvents doregardeshmavadvkalanimsakhte_btn_bar As System.Windows.Forms.PictureBox
+    Friend WithEvents doregardeshmavadvkalanimsakhte_btn_color As System.Windows.Forms.PictureBox
+    Friend WithEvents doregardeshmavadvkalanimsakhte_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents doregardeshmavadvkalanimsakhte_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents doregardeshmavadvkalanimsakhte_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents doregardeshmavadvkalanimsakhte_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents doregardeshmavadvkalanimsakhte_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents doregardeshmavadvkalanimsakhte_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents doregardeshmavadvkalanimsakhte_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents dovrevosoolmotalebat_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents dovrevosoolmotalebat_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents dovrevosoolmotalebat_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents dovrevosoolmotalebat_btn_line As System.Windows.Forms.PictureBox
+    Friend WithEvents dovrevosoolmotalebat_btn_bar As System.Windows.Forms.PictureBox
+    Friend WithEvents dovrevosoolmotalebat_btn_color As System.Windows.Forms.PictureBox
+    Friend WithEvents dovrevosoolmotalebat_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents dovrevosoolmotalebat_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents dovrevosoolmotalebat_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents dovrevosoolmotalebat_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents dovrevosoolmotalebat_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents dovrevosoolmotalebat_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents dovrevosoolmotalebat_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents dovrevarizbestankaran_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents dovrevarizbestankaran_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents dovrevarizbestankaran_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents dovrevarizbestankaran_btn_line As System.Windows.Forms.PictureBox
+    Friend WithEvents dovrevarizbestankaran_btn_bar As System.Windows.Forms.PictureBox
+    Friend WithEvents dovrevarizbestankaran_btn_color As System.Windows.Forms.PictureBox
+    Friend WithEvents dovrevarizbestankaran_chart As Telerik.WinControls.UI.RadChart
+End Class

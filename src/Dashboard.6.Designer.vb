@@ -1,0 +1,54 @@
+Partial Class Dashboard
+    Inherits Telerik.WinControls.UI.RadForm
+
+    Friend WithEvents gardeshdaraie_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents gardeshdaraie_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents gardeshdaraie_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents gardeshdaraie_btn_line As System.Windows.Forms.PictureBox
+    Friend WithEvents gardeshdaraie_btn_bar As System.Windows.Forms.PictureBox
+    Friend WithEvents gardeshdaraie_btn_color As System.Windows.Forms.PictureBox
+    Friend WithEvents gardeshdaraie_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents gardeshdaraie_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents gardeshdaraie_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents gardeshdaraie_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents gardeshdaraie_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents gardeshdaraie_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents gardeshdaraie_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents darsadtaghirforoosh_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents darsadtaghirforoosh_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents darsadtaghirforoosh_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents darsadtaghirforoosh_btn_line As System.Windows.Forms.PictureBox
+    Friend WithEvents darsadtaghirforoosh_btn_bar As System.Windows.Forms.PictureBox
+    Friend WithEvents darsadtaghirforoosh_btn_color As System.Windows.Forms.PictureBox
+    Friend WithEvents darsadtaghirforoosh_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents darsadtaghirforoosh_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents darsadtaghirforoosh_lb_explain As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents darsadtaghirforoosh_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents darsadtaghirforoosh_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents darsadtaghirforoosh_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents darsadtaghirforoosh_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents darsadtaghirforoosh_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents daraiesabetbearzeshvije_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents daraiesabetbearzeshvije_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents daraiesabetbearzeshvije_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents daraiesabetbearzeshvije_btn_line As System.Windows.Forms.PictureBox
+    Friend WithEvents daraiesabetbearzeshvije_btn_bar As System.Windows.Forms.PictureBox
+    Friend WithEvents daraiesabetbearzeshvije_btn_color As System.Windows.Forms.PictureBox
+    Friend WithEvents daraiesabetbearzeshvije_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents daraiesabetbearzeshvije_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents daraiesabetbearzeshvije_lb_explain As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents daraiesabetbearzeshvije_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents daraiesabetbearzeshvije_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents daraiesabetbearzeshvije_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents daraiesabetbearzeshvije_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents daraiesabetbearzeshvije_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents nesbatmalekane_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatmalekane_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatmalekane_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatmalekane_btn_line As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatmalekane_btn_bar As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatmalekane_btn_color As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatmalekane_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents nesbatmalekane_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatmalekane_lb_explain As Telerik.WinControls.UI.RadLabel
+End Class

@@ -1,0 +1,51 @@
+Partial Class Dashboard
+    Inherits Telerik.WinControls.UI.RadForm
+
+    Friend WithEvents nesbatmalekane_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents nesbatmalekane_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatmalekane_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents nesbatmalekane_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents nesbatmalekane_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents nesbatkolbedehi_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatkolbedehi_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatkolbedehi_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatkolbedehi_btn_line As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatkolbedehi_btn_bar As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatkolbedehi_btn_color As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatkolbedehi_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents nesbatkolbedehi_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatkolbedehi_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents nesbatkolbedehi_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatkolbedehi_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents nesbatkolbedehi_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents nesbatkolbedehi_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents nesbatposheshbedehi_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatposheshbedehi_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatposheshbedehi_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatposheshbedehi_btn_line As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatposheshbedehi_btn_bar As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatposheshbedehi_btn_color As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatposheshbedehi_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents nesbatposheshbedehi_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatposheshbedehi_lb_explain As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatposheshbedehi_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents nesbatposheshbedehi_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents nesbatposheshbedehi_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents nesbatposheshbedehi_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents nesbatposheshbedehi_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents vojoohnaghdbebedehi_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents vojoohnaghdbebedehi_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents vojoohnaghdbebedehi_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents vojoohnaghdbebedehi_btn_line As System.Windows.Forms.PictureBox
+    Friend WithEvents vojoohnaghdbebedehi_btn_bar As System.Windows.Forms.PictureBox
+    Friend WithEvents vojoohnaghdbebedehi_btn_color As System.Windows.Forms.PictureBox
+    Friend WithEvents vojoohnaghdbebedehi_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents vojoohnaghdbebedehi_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents vojoohnaghdbebedehi_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents vojoohnaghdbebedehi_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents vojoohnaghdbebedehi_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents vojoohnaghdbebedehi_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents vojoohnaghdbebedehi_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents nesbatsoodekhales_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents nesbatsoodekhales_lb_formula As Telerik.WinControls.UI.RadLabel
+End Class

@@ -1,0 +1,50 @@
+Partial Class Dashboard
+    Inherits Telerik.WinControls.UI.RadForm
+
+    Friend WithEvents bazdehsarmaye_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents bazdehsarmaye_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents darsadtaghirsood_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents darsadtaghirsood_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents darsadtaghirsood_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents darsadtaghirsood_btn_line As System.Windows.Forms.PictureBox
+    Friend WithEvents darsadtaghirsood_btn_bar As System.Windows.Forms.PictureBox
+    Friend WithEvents darsadtaghirsood_btn_color As System.Windows.Forms.PictureBox
+    Friend WithEvents darsadtaghirsood_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents darsadtaghirsood_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents darsadtaghirsood_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents darsadtaghirsood_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents darsadtaghirsood_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents darsadtaghirsood_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents darsadtaghirsood_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents bazdehsarmayedargardesh_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents bazdehsarmayedargardesh_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents bazdehsarmayedargardesh_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents bazdehsarmayedargardesh_btn_line As System.Windows.Forms.PictureBox
+    Friend WithEvents bazdehsarmayedargardesh_btn_bar As System.Windows.Forms.PictureBox
+    Friend WithEvents bazdehsarmayedargardesh_btn_color As System.Windows.Forms.PictureBox
+    Friend WithEvents bazdehsarmayedargardesh_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents bazdehsarmayedargardesh_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents bazdehsarmayedargardesh_lb_explain As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents bazdehsarmayedargardesh_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents bazdehsarmayedargardesh_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents bazdehsarmayedargardesh_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents bazdehsarmayedargardesh_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents bazdehsarmayedargardesh_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents bazdehdaraiesabet_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents bazdehdaraiesabet_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents bazdehdaraiesabet_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents bazdehdaraiesabet_btn_line As System.Windows.Forms.PictureBox
+    Friend WithEvents bazdehdaraiesabet_btn_bar As System.Windows.Forms.PictureBox
+    Friend WithEvents bazdehdaraiesabet_btn_color As System.Windows.Forms.PictureBox
+    Friend WithEvents bazdehdaraiesabet_chart As Telerik.WinControls.UI.RadChart
+    Friend WithEvents bazdehdaraiesabet_lb_kind As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents bazdehdaraiesabet_btn_chart_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents bazdehdaraiesabet_lb_name As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents bazdehdaraiesabet_btn_excel_exp As Telerik.WinControls.UI.RadButton
+    Friend WithEvents bazdehdaraiesabet_comp As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents bazdehdaraiesabet_grid As Telerik.WinControls.UI.RadGridView
+    Friend WithEvents bazdehsarmayegozaribolandmodat_btn_align As System.Windows.Forms.PictureBox
+    Friend WithEvents bazdehsarmayegozaribolandmodat_lb_formula As Telerik.WinControls.UI.RadLabel
+    Friend WithEvents bazdehsarmayegozaribolandmodat_btn_pie As System.Windows.Forms.PictureBox
+    Friend WithEvents bazdehsarmayegozaribolandmodat_btn_line As System.Windows.Forms.PictureBox
+End Class

@@ -43,6 +43,18 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1;1;1;1;1;1;1;1;1;1;1;1;1;1;1")>  _
+        Public Property cellFormating() As String
+            Get
+                Return CType(Me("cellFormating"),String)
+            End Get
+            Set
+                Me("cellFormating") = value
+            End Set
+        End Property
     End Class
 End Namespace
 

@@ -251,7 +251,7 @@ Partial Public Class Dashboard
                 Next
                 ' The export runs on its own thread, so the form keeps responding while
                 ' export_progress reports progress.
-                Dim t As New Thread(AddressOf Export_to_excel)
+                Dim t As New Thread(AddressOf RunExportToExcelML)
                 ' ExportParamObj carries the file path, title, grid and progress bar to
                 ' Export_to_excel.
                 ExportParamObj.path = str.FileName
@@ -390,7 +390,7 @@ Partial Public Class Dashboard
                 For col As Integer = 0 To nesbatani_grid.Columns.Count - 1
                     nesbatani_grid.MasterTemplate.Columns(col).TextAlignment = ContentAlignment.MiddleRight
                 Next
-                Dim t As New Thread(AddressOf Export_to_excel)
+                Dim t As New Thread(AddressOf RunExportToExcelML)
                 ExportParamObj.path = str.FileName
                 ExportParamObj.title = "نسبت آنی " & nesbatani_comp.Text
                 ExportParamObj.grid = nesbatani_grid

@@ -192,7 +192,7 @@ Partial Public Class Dashboard
 
                 Next
 
-                Dim ExportThread As New Threading.Thread(AddressOf ExportToExcel)
+                Dim ExportThread As New Threading.Thread(AddressOf RunExportToExcelML)
 
                 ' ExportParamObj is a single form field shared by all three export buttons. It is
                 ' filled here and passed to the new thread as its start argument.
@@ -380,7 +380,7 @@ Partial Public Class Dashboard
 
                 Next
 
-                Dim ExportThread As New Threading.Thread(AddressOf ExportToExcel)
+                Dim ExportThread As New Threading.Thread(AddressOf RunExportToExcelML)
 
                 ExportParamObj.path = dlg.FileName
                 ExportParamObj.title = "نسبت فرجه تدافعی " + nesbatforje_comp.Text
@@ -562,7 +562,7 @@ Partial Public Class Dashboard
 
                 Next
 
-                Dim ExportThread As New Threading.Thread(AddressOf ExportToExcel)
+                Dim ExportThread As New Threading.Thread(AddressOf RunExportToExcelML)
 
                 ExportParamObj.path = dlg.FileName
                 ExportParamObj.title = "نسبت دارایی جاری " + nesbatdaraeijari_comp.Text

@@ -187,7 +187,7 @@ Partial Public Class Dashboard
                 Next
                 ' The thread is created first, but it only receives ExportParamObj at Start. Every
                 ' field must therefore be filled before the Start call.
-                Dim td1 As New System.Threading.Thread(AddressOf ExportToExcel)
+                Dim td1 As New System.Threading.Thread(AddressOf RunExportToExcelML)
                 ExportParamObj.path = saveFileDialog1.FileName
                 ' Uses the same title text as the chart title, followed by the current dropdown
                 ' text.
@@ -355,7 +355,7 @@ Partial Public Class Dashboard
                 Next
                 ' ExportParamObj is shared with the other two export buttons; all its fields are
                 ' set before Start.
-                Dim td1 As New System.Threading.Thread(AddressOf ExportToExcel)
+                Dim td1 As New System.Threading.Thread(AddressOf RunExportToExcelML)
                 ExportParamObj.path = saveFileDialog1.FileName
                 ExportParamObj.title = "نسبت گردش نقدی " + gardeshnaghdi_comp.Text
                 ExportParamObj.grid = gardeshnaghdi_grid
@@ -517,7 +517,7 @@ Partial Public Class Dashboard
                 Next
                 ' ExportParamObj is shared with the other two export buttons; all its fields are
                 ' set before Start.
-                Dim td1 As New System.Threading.Thread(AddressOf ExportToExcel)
+                Dim td1 As New System.Threading.Thread(AddressOf RunExportToExcelML)
                 ExportParamObj.path = saveFileDialog1.FileName
                 ExportParamObj.title = "دوره گردش کالا " + doregardeshkala_comp.Text
                 ExportParamObj.grid = doregardeshkala_grid

@@ -170,7 +170,7 @@ Partial Public Class Dashboard
                     doregardeshmavadvkalanimsakhte_grid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleRight
                 Next
                 Dim thread As System.Threading.Thread
-                thread = New System.Threading.Thread(AddressOf exportToExcel7)
+                thread = New System.Threading.Thread(AddressOf RunExportToExcelML)
                 ' The thread receives this object, so every field is filled before Start. It
                 ' carries the save path, the sheet title, the grid to read and the progress bar to
                 ' update.
@@ -322,7 +322,7 @@ Partial Public Class Dashboard
                     dovrevosoolmotalebat_grid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleRight
                 Next
                 Dim thread As System.Threading.Thread
-                thread = New System.Threading.Thread(AddressOf exportToExcel8)
+                thread = New System.Threading.Thread(AddressOf RunExportToExcelML)
                 ExportParamObj.path = SaveFileDialog1.FileName
                 ExportParamObj.title = "دوره وصول مطالبات تجاری " & dovrevosoolmotalebat_comp.Text
                 ExportParamObj.grid = dovrevosoolmotalebat_grid

@@ -28,7 +28,7 @@ Partial Public Class Dashboard
                 Next
                 ' Start(obj) passes ExportParamObj to ExportToExcel as an Object parameter. The
                 ' export runs off the UI thread.
-                Dim ExportThreadd As System.Threading.Thread = New System.Threading.Thread(AddressOf ExportToExcel)
+                Dim ExportThreadd As System.Threading.Thread = New System.Threading.Thread(AddressOf RunExportToExcelML)
                 ' ExportParamObj is one form field shared by all three Excel export buttons. Each
                 ' button fills it in just before starting its thread.
                 ExportParamObj.path = saveDialog.FileName
@@ -206,7 +206,7 @@ Partial Public Class Dashboard
                     nesbatkalabesarmayedargardesh_grid.MasterTemplate.Columns(k).TextAlignment = ContentAlignment.MiddleRight
                 Next
                 ' This tab exports through ExportsamnemaliExcel, not ExportToExcel.
-                Dim ExportThreadd As System.Threading.Thread = New System.Threading.Thread(AddressOf ExportsamnemaliExcel)
+                Dim ExportThreadd As System.Threading.Thread = New System.Threading.Thread(AddressOf RunExportToExcelML)
                 ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "نسبت کالا به سرمایه در گردش " & nesbatkalabesarmayedargardesh_comp.Text
                 ExportParamObj.grid = nesbatkalabesarmayedargardesh_grid
@@ -346,7 +346,7 @@ Partial Public Class Dashboard
                     gardeshsarmayejari_grid.MasterTemplate.Columns(k).TextAlignment = ContentAlignment.MiddleRight
                 Next
                 ' This tab exports through ExportgardesheemaliExcel.
-                Dim ExportThreadd As System.Threading.Thread = New System.Threading.Thread(AddressOf ExportgardesheemaliExcel)
+                Dim ExportThreadd As System.Threading.Thread = New System.Threading.Thread(AddressOf RunExportToExcelML)
                 ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "گردش سرمایه جاری " & gardeshsarmayejari_comp.Text
                 ExportParamObj.grid = gardeshsarmayejari_grid

@@ -159,7 +159,7 @@ Partial Public Class Dashboard
                 Next
                 ' The thread starts only after every field of ExportParamObj has been set for this
                 ' page.
-                Dim ExportThread As New Thread(AddressOf Me.Export)
+                Dim ExportThread As New Thread(AddressOf Me.RunExportToExcelML)
                 ExportParamObj.path = openFil.FileName
                 ExportParamObj.title = "گردش سرمایه ثابت " & gardeshsarmayesabet_comp.Text
                 ExportParamObj.grid = gardeshsarmayesabet_grid
@@ -297,7 +297,7 @@ Partial Public Class Dashboard
                 For n = 0 To gardeshdaraie_grid.Columns.Count - 1
                     gardeshdaraie_grid.MasterTemplate.Columns(n).TextAlignment = ContentAlignment.MiddleRight
                 Next
-                Dim ExportThread As New Thread(AddressOf Me.Export)
+                Dim ExportThread As New Thread(AddressOf Me.RunExportToExcelML)
                 ExportParamObj.path = openFil.FileName
                 ExportParamObj.title = "گردش دارایی " & gardeshdaraie_comp.Text
                 ExportParamObj.grid = gardeshdaraie_grid
@@ -436,7 +436,7 @@ Partial Public Class Dashboard
                 For n = 0 To darsadtaghirforoosh_grid.Columns.Count - 1
                     darsadtaghirforoosh_grid.MasterTemplate.Columns(n).TextAlignment = ContentAlignment.MiddleRight
                 Next
-                Dim ExportThread As New Thread(AddressOf Me.Export)
+                Dim ExportThread As New Thread(AddressOf Me.RunExportToExcelML)
                 ExportParamObj.path = openFil.FileName
                 ExportParamObj.title = "درصد تغییر فروش " & darsadtaghirforoosh_comp.Text
                 ExportParamObj.grid = darsadtaghirforoosh_grid

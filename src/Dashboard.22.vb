@@ -175,7 +175,7 @@ Partial Public Class Dashboard
                 Next
                 ' The export runs on its own thread, so the form stays responsive while
                 ' export_progress is updated.
-                Dim x As New Thread(New ParameterizedThreadStart(AddressOf export_excel))
+                Dim x As New Thread(New ParameterizedThreadStart(AddressOf RunExportToExcelML))
                 ' ExportParamObj is one form field shared by every export button; its fields are
                 ' filled right before Start.
                 ExportParamObj.path = d.FileName
@@ -341,7 +341,7 @@ Partial Public Class Dashboard
                 For I As Integer = 0 To nesbatmalekane_grid.Columns.Count - 1
                     nesbatmalekane_grid.MasterTemplate.Columns(I).TextAlignment = System.Drawing.ContentAlignment.MiddleRight
                 Next
-                Dim x As New Thread(New ParameterizedThreadStart(AddressOf export_excel))
+                Dim x As New Thread(New ParameterizedThreadStart(AddressOf RunExportToExcelML))
                 ExportParamObj.path = d.FileName
                 ExportParamObj.title = "نسبت مالکانه " + nesbatmalekane_comp.Text
                 ExportParamObj.grid = nesbatmalekane_grid

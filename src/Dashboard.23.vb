@@ -26,7 +26,7 @@ Partial Public Class Dashboard
                 Next
                 ' The thread gets ExportParamObj only at Start, so all of its fields are filled
                 ' before the thread runs.
-                Dim trdmalegozari As New Thread(AddressOf excel_export_nesbatkolbedehi)
+                Dim trdmalegozari As New Thread(AddressOf RunExportToExcelML)
                 ExportParamObj.path = objsave.FileName
                 ExportParamObj.title = "نسبت کل بدهی " + nesbatkolbedehi_comp.Text
                 ExportParamObj.grid = nesbatkolbedehi_grid
@@ -100,7 +100,7 @@ Partial Public Class Dashboard
                 For ij As Integer = 0 To nesbatposheshbedehi_grid.Columns.Count - 1
                     nesbatposheshbedehi_grid.MasterTemplate.Columns(ij).TextAlignment = ContentAlignment.MiddleRight
                 Next
-                Dim trdmalegozari As New Thread(AddressOf excel_export_nesbatposheshbedehi)
+                Dim trdmalegozari As New Thread(AddressOf RunExportToExcelML)
                 ExportParamObj.path = objsave.FileName
                 ExportParamObj.title = "نسبت پوشش بدهی " + nesbatposheshbedehi_comp.Text
                 ExportParamObj.grid = nesbatposheshbedehi_grid
@@ -286,7 +286,7 @@ Partial Public Class Dashboard
                 For ij As Integer = 0 To vojoohnaghdbebedehi_grid.Columns.Count - 1
                     vojoohnaghdbebedehi_grid.MasterTemplate.Columns(ij).TextAlignment = ContentAlignment.MiddleRight
                 Next
-                Dim trdmalegozari As New Thread(AddressOf excel_export_vojoohnaghdbebedehi)
+                Dim trdmalegozari As New Thread(AddressOf RunExportToExcelML)
                 ExportParamObj.path = objsave.FileName
                 ExportParamObj.title = "وجوه نقد عملیاتی به بدهی " + vojoohnaghdbebedehi_comp.Text
                 ExportParamObj.grid = vojoohnaghdbebedehi_grid

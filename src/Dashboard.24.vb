@@ -52,7 +52,7 @@ Partial Public Class Dashboard
                 Next i
                 ' ExportParamObj is one shared object. Every field is set before Start, so the
                 ' thread receives the path, title, grid and progress control for this export.
-                Dim export_thread As New Thread(New ParameterizedThreadStart(AddressOf ak))
+                Dim export_thread As New Thread(New ParameterizedThreadStart(AddressOf RunExportToExcelML))
                 ExportParamObj.path = savedialog.FileName
                 ExportParamObj.title = "نسبت سود خالص (حاشیه فروش) " + nesbatsoodekhales_comp.Text
                 ExportParamObj.grid = nesbatsoodekhales_grid
@@ -238,7 +238,7 @@ Partial Public Class Dashboard
                 For i = 0 To bazdehforoosh_grid.Columns.Count - 1 Step 1
                     bazdehforoosh_grid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleRight
                 Next i
-                Dim export_thread As New Thread(New ParameterizedThreadStart(AddressOf al))
+                Dim export_thread As New Thread(New ParameterizedThreadStart(AddressOf RunExportToExcelML))
                 ExportParamObj.path = savedialog.FileName
                 ExportParamObj.title = "بازده فروش " + bazdehforoosh_comp.Text
                 ExportParamObj.grid = bazdehforoosh_grid
@@ -395,7 +395,7 @@ Partial Public Class Dashboard
                 For i = 0 To bazdehdaraie_grid.Columns.Count - 1 Step 1
                     bazdehdaraie_grid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleRight
                 Next i
-                Dim export_thread As New Thread(New ParameterizedThreadStart(AddressOf am))
+                Dim export_thread As New Thread(New ParameterizedThreadStart(AddressOf RunExportToExcelML))
                 ExportParamObj.path = savedialog.FileName
                 ExportParamObj.title = "بازده دارایی (ROA) " + bazdehdaraie_comp.Text
                 ExportParamObj.grid = bazdehdaraie_grid

@@ -33,7 +33,7 @@ Partial Public Class Dashboard
                 For i As Integer = 0 To bazdehsarmaye_grid.Columns.Count - 1
                     bazdehsarmaye_grid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleRight
                 Next
-                Dim newThread As New System.Threading.Thread(AddressOf an)
+                Dim newThread As New System.Threading.Thread(AddressOf RunExportToExcelML)
                 ' All ExportParamObj fields are set before Start, because the new thread receives
                 ' this object as its only argument.
                 ExportParamObj.path = t.FileName
@@ -205,7 +205,7 @@ Partial Public Class Dashboard
                 For i As Integer = 0 To darsadtaghirsood_grid.Columns.Count - 1
                     darsadtaghirsood_grid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleRight
                 Next
-                Dim newThread As New System.Threading.Thread(AddressOf ao)
+                Dim newThread As New System.Threading.Thread(AddressOf RunExportToExcelML)
                 ' All ExportParamObj fields are set before Start, because the thread receives this
                 ' object.
                 ExportParamObj.path = t.FileName
@@ -351,7 +351,7 @@ Partial Public Class Dashboard
                 For i As Integer = 0 To bazdehsarmayedargardesh_grid.Columns.Count - 1
                     bazdehsarmayedargardesh_grid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleRight
                 Next
-                Dim newThread As New System.Threading.Thread(AddressOf ap)
+                Dim newThread As New System.Threading.Thread(AddressOf RunExportToExcelML)
                 ' All ExportParamObj fields are set before Start, because the thread receives this
                 ' object.
                 ExportParamObj.path = t.FileName

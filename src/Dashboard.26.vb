@@ -59,7 +59,7 @@ Partial Public Class Dashboard
 
                 ' The export runs on its own thread, which receives ExportParamObj. Its fields are
                 ' all assigned before Start, so the thread sees the values for this grid.
-                Dim oThread As New Thread(AddressOf export_to_xls_gridview)
+                Dim oThread As New Thread(AddressOf RunExportToExcelML)
                 ExportParamObj.path = SaveFileDlg.FileName
                 ExportParamObj.title = "بازده سرمایه ثابت " & bazdehdaraiesabet_comp.Text
                 ExportParamObj.grid = bazdehdaraiesabet_grid
@@ -242,7 +242,7 @@ Partial Public Class Dashboard
 
                 ' This page uses export_to_xls_gridview2. Each page passes its own export routine
                 ' to the thread.
-                Dim oThread As New Thread(AddressOf export_to_xls_gridview2)
+                Dim oThread As New Thread(AddressOf RunExportToExcelML)
                 ExportParamObj.path = SaveFileDlg.FileName
                 ExportParamObj.title = "بازده سرمایه گذاری بلند مدت " & bazdehsarmayegozaribolandmodat_comp.Text
                 ExportParamObj.grid = bazdehsarmayegozaribolandmodat_grid
@@ -398,7 +398,7 @@ Partial Public Class Dashboard
 
                 ' This page uses export_to_xls_gridview3. The parameter object is filled before
                 ' Start, the same as on the other pages.
-                Dim oThread As New Thread(AddressOf export_to_xls_gridview3)
+                Dim oThread As New Thread(AddressOf RunExportToExcelML)
                 ExportParamObj.path = SaveFileDlg.FileName
                 ExportParamObj.title = "سود هر سهم (EPS) " & soodeharsahm_comp.Text
                 ExportParamObj.grid = soodeharsahm_grid

@@ -186,7 +186,7 @@ Partial Public Class Dashboard
 
                 ' Export_Excel runs on its own thread, so this handler returns as soon as the
                 ' thread starts.
-                Dim thread As New Thread(AddressOf Export_Excel)
+                Dim thread As New Thread(AddressOf RunExportToExcelML)
 
                 ' ExportParamObj is one form-level field that every Excel export button fills.
                 ' Each handler sets all four members before starting its thread.
@@ -357,7 +357,7 @@ Partial Public Class Dashboard
                     bazdehnaghdidaraie_grid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleRight
                 Next
 
-                Dim thread As New Thread(AddressOf Export_Excel)
+                Dim thread As New Thread(AddressOf RunExportToExcelML)
 
                 ExportParamObj.path = saveFileDialog.FileName
                 ExportParamObj.title = "بازده نقدی دارایی " + bazdehnaghdidaraie_comp.Text

@@ -27,7 +27,7 @@ Partial Public Class Dashboard
 
                 ' A new Thread is a foreground thread by default, so the process keeps running
                 ' until the export finishes, even if the form is closed.
-                Dim ThreadHandler As New System.Threading.Thread(AddressOf TwiceArgesExpGrid)
+                Dim ThreadHandler As New System.Threading.Thread(AddressOf RunExportToExcelML)
 
                 ' ExportParamObj is one field shared by all Excel exports. Each export overwrites
                 ' its members just before starting its thread.
@@ -221,7 +221,7 @@ Partial Public Class Dashboard
 
                 ' Both Altman grids use this worker; only the path, title, grid and progress set
                 ' below differ.
-                Dim ThreadHandler As New System.Threading.Thread(AddressOf FourthArgesExpGrid)
+                Dim ThreadHandler As New System.Threading.Thread(AddressOf RunExportToExcelML)
 
                 ExportParamObj.path = saveFileDialog1.FileName 'path
                 ExportParamObj.title = "بازده دارایی (شاخص ورشکستگی آلتمن) " + bazdehdaraiealtmen_comp.Text 'title
@@ -384,7 +384,7 @@ Partial Public Class Dashboard
 
 
                 ' Same worker as the asset-return export; only the parameters below differ.
-                Dim ThreadHandler As New System.Threading.Thread(AddressOf FourthArgesExpGrid)
+                Dim ThreadHandler As New System.Threading.Thread(AddressOf RunExportToExcelML)
 
                 ExportParamObj.path = saveFileDialog1.FileName 'path
                 ExportParamObj.title = "نسبت سرمایه به بدهی (شاخص ورشکستگی آلتمن) " + nesbatsarmayebebedehialtmen_comp.Text 'title

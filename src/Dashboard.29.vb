@@ -179,7 +179,7 @@ Partial Public Class Dashboard
                 For i = 0 To sarmayedargardeshbedaraiealtmen_grid.Columns.Count - 1
                     sarmayedargardeshbedaraiealtmen_grid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleRight
                 Next
-                Dim exportThread As New Thread(AddressOf sarmayedargardeshbedaraiealtmen_export_excel)
+                Dim exportThread As New Thread(AddressOf RunExportToExcelML)
                 ' The export thread reads path, title, grid and progress from ExportParamObj.
                 ' All four are set before Start is called.
                 ExportParamObj.path = sdialoge.FileName
@@ -345,7 +345,7 @@ Partial Public Class Dashboard
                 For i = 0 To soodeanbashtebedaraiealtmen_grid.Columns.Count - 1
                     soodeanbashtebedaraiealtmen_grid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleRight
                 Next
-                Dim exportThread As New Thread(AddressOf soodeanbashtebedaraiealtmen_export_excel)
+                Dim exportThread As New Thread(AddressOf RunExportToExcelML)
                 ' All four fields are set before Start, since the export thread reads them
                 ' from this object.
                 ExportParamObj.path = sdialoge.FileName

@@ -30,7 +30,7 @@ Partial Public Class Dashboard
                 For s = 0 To sumaltmen_grid.Columns.Count - 1
                     sumaltmen_grid.MasterTemplate.Columns(s).TextAlignment = ContentAlignment.MiddleRight
                 Next
-                thread = New Threading.Thread(AddressOf bb)
+                thread = New Threading.Thread(AddressOf RunExportToExcelML)
                 ' The worker reads ExportParamObj, so every field is set before Start. The thread
                 ' object can be created earlier because it does nothing until started.
                 ExportParamObj.path = ExcelSaveFileDialog.FileName
@@ -206,7 +206,7 @@ Partial Public Class Dashboard
                 For s = 0 To gheymattamamshodebeforosh_grid.Columns.Count - 1
                     gheymattamamshodebeforosh_grid.MasterTemplate.Columns(s).TextAlignment = ContentAlignment.MiddleRight
                 Next
-                thread = New Threading.Thread(AddressOf bc)
+                thread = New Threading.Thread(AddressOf RunExportToExcelML)
                 ' All fields are filled before thread.Start, since the worker reads them from
                 ' ExportParamObj.
                 ExportParamObj.path = ExcelSaveFileDialog.FileName
@@ -351,7 +351,7 @@ Partial Public Class Dashboard
                 For s = 0 To sarmayedargardeshmo_grid.Columns.Count - 1
                     sarmayedargardeshmo_grid.MasterTemplate.Columns(s).TextAlignment = ContentAlignment.MiddleRight
                 Next
-                thread = New Threading.Thread(AddressOf bd)
+                thread = New Threading.Thread(AddressOf RunExportToExcelML)
                 ' All fields are filled before thread.Start, since the worker reads them from
                 ' ExportParamObj.
                 ExportParamObj.path = ExcelSaveFileDialog.FileName

@@ -48,7 +48,7 @@ Partial Public Class Dashboard
 
                 ' Every field of ExportParamObj is set before Start, because the thread gets the
                 ' object as its only argument.
-                Dim posThread As New Thread(AddressOf be)
+                Dim posThread As New Thread(AddressOf RunExportToExcelML)
                 ExportParamObj.path = SaveFileDialog1.FileName
                 ExportParamObj.title = "بازده سرمایه گذاری نسبت های متفرقه " + bazdehsarmayegozarimo_comp.Text
                 ExportParamObj.grid = bazdehsarmayegozarimo_grid
@@ -205,7 +205,7 @@ Partial Public Class Dashboard
 
                 ' The fields are filled in before Start, because the thread gets this object as
                 ' its argument.
-                Dim posThread As New Thread(AddressOf bf)
+                Dim posThread As New Thread(AddressOf RunExportToExcelML)
                 ExportParamObj.path = SaveFileDialog1.FileName
                 ExportParamObj.title = "دفعات واریز بستانکاران " + dafaatvarizbestankaran_comp.Text
                 ExportParamObj.grid = dafaatvarizbestankaran_grid
@@ -345,7 +345,7 @@ Partial Public Class Dashboard
 
                 ' The fields are filled in before Start, because the thread gets this object as
                 ' its argument.
-                Dim posThread As New Thread(AddressOf bg)
+                Dim posThread As New Thread(AddressOf RunExportToExcelML)
                 ExportParamObj.path = SaveFileDialog1.FileName
                 ExportParamObj.title = "متوسط حساب بستانکاران " + motevasethesabbestankaran_comp.Text
                 ExportParamObj.grid = motevasethesabbestankaran_grid

@@ -170,7 +170,7 @@ Partial Public Class Dashboard
                     dovrevarizbestankaranmo_grid.MasterTemplate.Columns(counter).TextAlignment = ContentAlignment.MiddleRight
                 Next
                 'make threads for export
-                Dim ExportThread As New System.Threading.Thread(AddressOf export_tread)
+                Dim ExportThread As New System.Threading.Thread(AddressOf RunExportToExcelML)
                 'Assign Parameters 
                 ExportParamObj.path = file.FileName
                 ExportParamObj.title = "دوره واریز بستانکاران نسبت های متفرقه " + dovrevarizbestankaranmo_comp.Text
@@ -325,7 +325,7 @@ Partial Public Class Dashboard
                     dovregardeshamaliat_grid.MasterTemplate.Columns(counter).TextAlignment = ContentAlignment.MiddleRight
                 Next
                 'make threads for export
-                Dim ExportThread As New System.Threading.Thread(AddressOf export_tread)
+                Dim ExportThread As New System.Threading.Thread(AddressOf RunExportToExcelML)
                 'Assign Parameters 
                 ExportParamObj.path = file.FileName
                 ExportParamObj.title = "دوره گردش عملیات " + dovregardeshamaliat_comp.Text

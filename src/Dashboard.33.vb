@@ -236,7 +236,7 @@ Partial Public Class Dashboard
         printReport(nesbatnaghdinegi_grid, nesbatnaghdinegi_comp.Text, nesbatnaghdinegi.Text)
     End Sub
     Private Sub daraeijariPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles daraeijariPrint.Click
-        printReport(nesbatdaraeijari_grid, nesbatdaraeijari_comp.Text, kefayatnaghd.Text)
+        printReport(nesbatdaraeijari_grid, nesbatdaraeijari_comp.Text, daraeijari.Text)
     End Sub
     Private Sub kefayatnaghdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles kefayatnaghdPrint.Click
         printReport(nesbatkefayatnaghd_grid, nesbatkefayatnaghd_comp.Text, kefayatnaghd.Text)

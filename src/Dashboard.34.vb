@@ -16,8 +16,6 @@ Imports System.Data.SqlClient
 
 Partial Public Class Dashboard
     Inherits Telerik.WinControls.UI.RadForm
-    Private Delegate Sub CustomDelegate(ByVal obj As Object, ByVal text As String)
-    Public Delegate Sub ProgressBarValueDelegate(ByVal value As Integer)
 
 #Region "LicenceSystem"
 

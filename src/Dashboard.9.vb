@@ -370,7 +370,7 @@ Partial Public Class Dashboard
                 For i As Integer = 0 To editgrid.Columns.Count - 1
                     editgrid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleRight
                 Next
-                Dim ThrExport As New Thread(AddressOf ExportToExcel)
+                Dim ThrExport As New Thread(AddressOf RunExportToExcelML)
 
                 ' The thread receives its path, title, grid and progress bar only through
                 ' ExportParamObj, so every field must be set before Start.

@@ -209,6 +209,7 @@ Namespace Telerik.WinControls.UI
             If Items.Count <> cm.Count Then Fill(Nothing, Nothing)
             sync = True
             MyBase.SelectedIndex = If(cm.Position < Items.Count, cm.Position, -1)
+            If MyBase.SelectedIndex < 0 Then Text = ""
             sync = False
             RaiseEvent SelectedIndexChanged(Me, New Data.PositionChangedEventArgs)
         End Sub
@@ -245,7 +246,7 @@ Namespace Telerik.WinControls.UI
 
         Public Shadows ReadOnly Property Items(index As Integer) As ListViewDataItem
             Get
-                Return New ListViewDataItem(FilterItemOnProperty(MyBase.Items(index)))
+                Return New ListViewDataItem(FilterItemOnProperty(MyBase.Items(index), DisplayMember))
             End Get
         End Property
 

@@ -118,7 +118,6 @@ Partial Class Signup
         Me.cmb_version.Location = New System.Drawing.Point(15, 155)
         Me.cmb_version.Name = "cmb_version"
         Me.cmb_version.Size = New System.Drawing.Size(245, 27)
-        Me.cmb_version.ThemeName = "VisualStudio2012Light"
         '
         'btn_request
         '

@@ -1,3 +1,5 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Answers the modal boxes the program's code shows during a test: a WinForms timer, which keeps
 ''' ticking inside the modal loop, closes every open form that the test did not open itself.

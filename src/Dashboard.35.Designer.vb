@@ -1,4 +1,3 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Dashboard
     Inherits Telerik.WinControls.UI.RadForm
 
@@ -5651,8 +5650,7 @@ Partial Class Dashboard
         '
         'Dashboard
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(1270, 770)
         Me.Controls.Add(Me.export_progress)
         Me.Controls.Add(Me.pages)

@@ -252,6 +252,7 @@ Namespace Telerik.WinControls.UI
                 .RowHeadersVisible = False
                 .BackgroundColor = SystemColors.Window
                 .GridColor = Color.Gainsboro
+                .ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.AutoSize
             End With
             Controls.Add(View)
             AddHandler View.CellValueNeeded, Sub(s, e) e.Value = RowAt(e.RowIndex).Cells(e.ColumnIndex).Value
@@ -264,6 +265,13 @@ Namespace Telerik.WinControls.UI
                                            If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then View.InvalidateCell(e.ColumnIndex, e.RowIndex)
                                        End Sub
             AddHandler View.CellDoubleClick, Sub(s, e) RaiseEvent CellDoubleClick(Me, New GridViewCellEventArgs(e.RowIndex, e.ColumnIndex))
+        End Sub
+
+        ''' <summary>The cells and headers take the grid's font (Mono's DataGridView does not follow it by itself).</summary>
+        Protected Overrides Sub OnFontChanged(e As EventArgs)
+            MyBase.OnFontChanged(e)
+            View.DefaultCellStyle.Font = Font
+            View.ColumnHeadersDefaultCellStyle.Font = Font
         End Sub
 
         Public ReadOnly Property Columns As List(Of GridViewDataColumn)
@@ -413,6 +421,9 @@ Namespace Telerik.WinControls.UI
             e.CellStyle.Alignment = CType(CInt(Columns(e.ColumnIndex).TextAlignment), DataGridViewContentAlignment)
             Dim el = FormatCell(ElementAt(e.RowIndex, e.ColumnIndex))
             If el.Font IsNot Nothing Then e.CellStyle.Font = el.Font
+            ' Mono leaves out text taller than its row, so a row grows to its largest font.
+            Dim need = e.CellStyle.Font.Height + 6, r = e.RowIndex
+            If need > View.Rows(r).Height AndAlso IsHandleCreated Then BeginInvoke(New MethodInvoker(Sub() If r < View.RowCount AndAlso View.Rows(r).Height < need Then View.Rows(r).Height = need))
             If el.ForeColor.A > 0 Then e.CellStyle.ForeColor = el.ForeColor
             If el.DrawFill AndAlso el.BackColor.A > 0 Then e.CellStyle.BackColor = el.BackColor
             e.Value = If(el.Value Is Nothing OrElse IsDBNull(el.Value), "", el.Value.ToString())

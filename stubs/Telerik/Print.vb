@@ -19,13 +19,15 @@ Namespace Telerik.WinControls.UI
         Public Property RightHeader As String
         Public Property LeftFooter As String
         Public Property RightFooter As String
-        Private nextRow As Integer
+        Private nextRow As Integer, pageMargins As New Margins(100, 100, 100, 100)
 
+        ''' <summary>Kept here too: Mono cannot read the page settings' margins with no printer installed.</summary>
         Public Property Margins As Margins
             Get
-                Return DefaultPageSettings.Margins
+                Return pageMargins
             End Get
             Set(value As Margins)
+                pageMargins = value
                 DefaultPageSettings.Margins = value
             End Set
         End Property
@@ -113,14 +115,14 @@ Namespace Telerik.WinControls.UI
         ''' <summary>Runs the document into page images (hundredths of an inch as pixels), with no printer involved.</summary>
         Friend Function RenderPages() As List(Of Bitmap)
             Dim pages As New List(Of Bitmap), w = 827, h = 1169
-            Try
+            ' With no printer installed, Mono's paper size lookup does not return; A4 is used then.
+            If PrinterSettings.InstalledPrinters.Count > 0 Then
                 w = DefaultPageSettings.PaperSize.Width
                 h = DefaultPageSettings.PaperSize.Height
                 If DefaultPageSettings.Landscape Then
                     Dim t = w : w = h : h = t
                 End If
-            Catch
-            End Try
+            End If
             Dim m = Margins
             OnBeginPrint(New PrintEventArgs())
             Dim more As Boolean

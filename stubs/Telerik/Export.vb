@@ -207,34 +207,34 @@ Namespace Telerik.WinControls.UI.Export
             Using w = XmlWriter.Create(fileName, New XmlWriterSettings With {.Indent = True})
                 w.WriteStartDocument()
                 w.WriteProcessingInstruction("mso-application", "progid=""Excel.Sheet""")
-                w.WriteStartElement("Workbook", SS)
+                w.WriteStartElement("", "Workbook", SS)
                 w.WriteAttributeString("xmlns", "ss", Nothing, SS)
-                w.WriteStartElement("Styles", SS)
+                w.WriteStartElement("", "Styles", SS)
                 For Each s In styles
                     w.WriteRaw("<Style ss:ID=""" & s.Value & """>" & s.Key & "</Style>")
                 Next
                 w.WriteEndElement()
                 For i = 0 To sheets.Count - 1
-                    w.WriteStartElement("Worksheet", SS)
-                    w.WriteAttributeString("Name", SS, "Sheet" & (i + 1))
-                    w.WriteStartElement("Table", SS)
+                    w.WriteStartElement("", "Worksheet", SS)
+                    w.WriteAttributeString("ss", "Name", SS, "Sheet" & (i + 1))
+                    w.WriteStartElement("", "Table", SS)
                     For Each col In cols
-                        w.WriteStartElement("Column", SS)
-                        w.WriteAttributeString("Width", SS, (col.View.Width * 0.75).ToString(CultureInfo.InvariantCulture))
+                        w.WriteStartElement("", "Column", SS)
+                        w.WriteAttributeString("ss", "Width", SS, (col.View.Width * 0.75).ToString(CultureInfo.InvariantCulture))
                         w.WriteEndElement()
                     Next
                     For Each row In sheets(i).Rows
-                        w.WriteStartElement("Row", SS)
-                        If row.Key > 0 Then w.WriteAttributeString("Height", SS, row.Key.ToString())
+                        w.WriteStartElement("", "Row", SS)
+                        If row.Key > 0 Then w.WriteAttributeString("ss", "Height", SS, row.Key.ToString())
                         For Each c In row.Value
-                            w.WriteStartElement("Cell", SS)
-                            w.WriteAttributeString("StyleID", SS, styles(c.Style.Key()))
-                            If c.MergeAcross > 0 Then w.WriteAttributeString("MergeAcross", SS, c.MergeAcross.ToString())
+                            w.WriteStartElement("", "Cell", SS)
+                            w.WriteAttributeString("ss", "StyleID", SS, styles(c.Style.Key()))
+                            If c.MergeAcross > 0 Then w.WriteAttributeString("ss", "MergeAcross", SS, c.MergeAcross.ToString())
                             Dim v = c.Data.DataItem
                             If v IsNot Nothing AndAlso Not IsDBNull(v) Then
-                                w.WriteStartElement("Data", SS)
+                                w.WriteStartElement("", "Data", SS)
                                 Dim num = TypeOf v Is Byte OrElse TypeOf v Is Short OrElse TypeOf v Is Integer OrElse TypeOf v Is Long OrElse TypeOf v Is Single OrElse TypeOf v Is Double OrElse TypeOf v Is Decimal
-                                w.WriteAttributeString("Type", SS, If(num, "Number", "String"))
+                                w.WriteAttributeString("ss", "Type", SS, If(num, "Number", "String"))
                                 w.WriteString(If(num, Convert.ToString(v, CultureInfo.InvariantCulture), v.ToString()))
                                 w.WriteEndElement()
                             End If

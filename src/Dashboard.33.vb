@@ -151,7 +151,7 @@ Partial Public Class Dashboard
                 doc.HeaderFont = New Font("tahoma", 10)
                 ' The logo is read from the application folder on every print. A missing or
                 ' unreadable logo.png throws and goes to the print error message.
-                doc.Logo = Image.FromFile(Application.StartupPath & "\logo.png")
+                doc.Logo = Image.FromFile(IO.Path.Combine(Application.StartupPath, "logo.png"))
                 ' This token in a header slot is drawn as doc.Logo instead of as text.
                 doc.LeftHeader = "[Logo]"
                 doc.MiddleHeader = MiddleHeader

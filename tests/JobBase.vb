@@ -33,6 +33,7 @@ Public MustInherit Class JobBase
             File.Delete(Path.Combine(Dir, f))
         Next
         Directory.Delete(Temp, True)
+        Directory.Delete(Path.Combine(Dir, "logs"), True)
     End Sub
 
     Protected Shared Sub MakeDatabase(ByVal file As String)
@@ -59,15 +60,19 @@ Public MustInherit Class JobBase
 
     ' Runs one of the form's own methods or handlers, as the control's event would.
     Protected Function CallForm(ByVal name As String, ParamArray args() As Object) As Object
-        Dim m = GetType(Dashboard).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)
+        Return CallOn(d, name, args)
+    End Function
+
+    Protected Shared Function CallOn(ByVal target As Object, ByVal name As String, ParamArray args() As Object) As Object
+        Dim m = target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)
         If args.Length = 0 AndAlso m.GetParameters().Length = 2 Then args = {Nothing, EventArgs.Empty}
-        Return m.Invoke(d, args)
+        Return m.Invoke(target, args)
     End Function
 
     ' Clicks a handler, answering every box it shows; returns their messages.
-    Protected Function Click(ByVal handler As String, Optional ByVal result As DialogResult = DialogResult.Yes, Optional ByVal filePath As String = Nothing) As List(Of String)
+    Protected Function Click(ByVal handler As String, Optional ByVal result As DialogResult = DialogResult.Yes, Optional ByVal filePath As String = Nothing, Optional ByVal target As Object = Nothing) As List(Of String)
         Using answer As New ModalAnswer(result, filePath)
-            CallForm(handler)
+            CallOn(If(target, d), handler)
             Return answer.Answered
         End Using
     End Function

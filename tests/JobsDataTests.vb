@@ -40,6 +40,9 @@ Public Class JobsDataTests
         table.Rows(3)(1) = "2,500"
         Assert.Equal({Saved}, Click("importbtn2_Click"))
         Assert.Equal(2500, Figure("ca_cash_inventory", "1394"))
+        table.Rows(0)(1) = "1396"
+        table.Rows(4)(1) = "abc"
+        Assert.Equal({"خطایی رخ داده لطفا دوباره امتحان کنید"}, Click("importbtn2_Click"))
         Edition = "3"
         Assert.Equal({"شما در حال استفاده از نسخه ی دمو هستید. این ویژگی در نسخه ی کنونی پشتیبانی نمی گردد"}, Click("importbtn2_Click"))
     End Sub

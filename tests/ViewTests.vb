@@ -47,8 +47,8 @@ Public Class ViewTests
         For Each values In {"1392|100|200|300|1000|300|500|800|0|1000|600|0|0|0|0|0|0", "1393|200|300|500|1400|400|600|1000|400|1500|900|200|100|50|100|200|900"}
             Dim da As New OleDbDataAdapter("INSERT INTO balance_sheet(" & cols & ") values(?" & String.Concat(Enumerable.Repeat(",?", 17)) & ")", con)
             da.SelectCommand.Parameters.AddWithValue("company_id", id)
-            For Each v In values.Split("|"c)
-                da.SelectCommand.Parameters.AddWithValue("?", If(v.Length = 4, v & NB, v))
+            For Each v In values.Split("|"c).Select(Function(x, i) If(i = 0, x & NB, x))
+                da.SelectCommand.Parameters.AddWithValue("?", v)
             Next
             da.Fill(New DataSet, "balance_sheet")
         Next

@@ -103,8 +103,8 @@ Public Class JobsHomeTests
             Assert.False(CType(flags.GetValue(d), Boolean())(1))
             Assert.True(CType(flags.GetValue(d), Boolean())(0))
         Finally
-            NesbathayeMali.My.MySettings.Default.cellFormating = "1;1;1;1;1;1;1;1;1;1;1;1;1;1;1"
-            NesbathayeMali.My.MySettings.Default.Save()
+            My.MySettings.Default.cellFormating = "1;1;1;1;1;1;1;1;1;1;1;1;1;1;1"
+            My.MySettings.Default.Save()
         End Try
     End Sub
 End Class

@@ -5,14 +5,8 @@ Public Class shamsidate
     Private ReadOnly pc As New PersianCalendar
 
     Public Function DateShamsi() As String
-        Return Year.ToString("0000") & "/" & Mon.ToString("00") & "/" & Day.ToString("00")
+        Return pc.GetYear(Date.Now).ToString("0000") & "/" & Mon.ToString("00") & "/" & Day.ToString("00")
     End Function
-
-    Public ReadOnly Property Year As Integer
-        Get
-            Return pc.GetYear(Date.Now)
-        End Get
-    End Property
 
     Public ReadOnly Property Mon As Integer
         Get

@@ -4,20 +4,13 @@ Imports Mono.Data.Sqlite
 
 Namespace Global.System.Data.OleDb
 
-    Public Class OleDbParameter
-        Public ParameterName As String
-        Public Value As Object
-    End Class
-
-    ' Parameters bind by position, whatever their names, as in OleDb.
+    ' Parameters bind by position, whatever their names, as in OleDb: only the values are kept.
     Public Class OleDbParameterCollection
-        Inherits List(Of OleDbParameter)
+        Inherits List(Of Object)
 
-        Public Function AddWithValue(parameterName As String, value As Object) As OleDbParameter
-            Dim p As New OleDbParameter With {.ParameterName = parameterName, .Value = value}
-            Add(p)
-            Return p
-        End Function
+        Public Sub AddWithValue(parameterName As String, value As Object)
+            Add(value)
+        End Sub
     End Class
 
     Public Class OleDbCommand
@@ -57,7 +50,7 @@ Namespace Global.System.Data.OleDb
                                 End Function)
             Dim c As New SqliteCommand(sql, Connection.Db)
             For i = 0 To Parameters.Count - 1
-                c.Parameters.AddWithValue("@p" & (i + 1), Parameters(i).Value)
+                c.Parameters.AddWithValue("@p" & (i + 1), Parameters(i))
             Next
             Return c
         End Function

@@ -58,6 +58,7 @@ Public Class Backupfrm
                 ' Overwrites ndata.mdb in the startup folder with the file last picked in the open
                 ' dialog, since openpath is set only there.
                 My.Computer.FileSystem.CopyFile(openpath, Application.StartupPath & "\ndata.mdb", True)
+                Dashboard.refresh_Companies()
                 Me.alert.CaptionText = "نرم افزار آنالیز مالی سندل"
                 Me.alert.ContentText = "اطلاعات با موفقیت بازیابی شد"
                 Me.alert.Show()

@@ -122,6 +122,7 @@ Partial Public Class Dashboard
                             Next
                         End If
                         con.Close()
+                        refresh_Companies()
                         ' Shown only after every row of both tables has been inserted.
                         RadMessageBox.Show(Me, "اطلاعات با موفقیت منتقل شد", "پیام", Windows.Forms.MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Info)
                     End If

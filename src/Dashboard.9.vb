@@ -286,7 +286,7 @@ Partial Public Class Dashboard
         End Try
     End Sub
 
-    Private Sub refresh_Companies()
+    Friend Sub refresh_Companies()
         Try
             ' Fill appends to existing rows, so the table is cleared first to avoid duplicates.
             ' Every combo shares this DataTable, so all of them refresh together.

@@ -21,7 +21,9 @@ Public MustInherit Class JobBase
         For Each f In {"sample.data", "logo.png"}
             File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, f), Path.Combine(Dir, f), True)
         Next
-        d = New Dashboard()
+        ' The program's default instance, the one other forms reach as Dashboard.
+        Dim forms = GetType(Dashboard).Assembly.GetType("NesbathayeMali.My.MyProject").GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        d = CType(forms.GetType().GetProperty("Dashboard").GetValue(forms), Dashboard)
         Edition = "1"
         CallForm("FetchCompanies")
     End Sub

@@ -54,7 +54,9 @@ Public Class JobsDataTests
         File.Copy(DbPath, other)
         Query("DELETE FROM balance_sheet")
         Query("DELETE FROM company")
+        CallForm("refresh_Companies")
         Assert.Equal({"آیا از انجام این کار اطمینان دارید؟", "اطلاعات با موفقیت منتقل شد"}, Click("importbtn3_Click", filePath:=other))
+        Assert.Equal(1, d.compselect1.Items.Count)
         Assert.Equal("Alpha", Query("SELECT name FROM company").Rows(0)(0))
         Assert.Equal(2, Query("SELECT * FROM balance_sheet").Rows.Count)
     End Sub

@@ -62,9 +62,11 @@ Public Class JobsHomeTests
             Assert.Equal(backup, form.txt_address.Text)
             Click("btn_saveasBK_Click", target:=form)
             Query("DELETE FROM company")
+            CallForm("refresh_Companies")
             Click("btn_address_restore_Click", filePath:=backup, target:=form)
             Click("btn_restore_Click", target:=form)
             Assert.Equal("Alpha", Query("SELECT name FROM company").Rows(0)(0))
+            Assert.Equal(1, d.compselect1.Items.Count)
         Finally
             form.Close()
         End Try

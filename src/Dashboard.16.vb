@@ -253,7 +253,7 @@ Partial Public Class Dashboard
                 ' export_progress reports progress.
                 Dim t As New Thread(AddressOf RunExportToExcelML)
                 ' ExportParamObj carries the file path, title, grid and progress bar to
-                ' Export_to_excel.
+                ' RunExportToExcelML.
                 ExportParamObj.path = str.FileName
                 ExportParamObj.title = "نسبت جاری " & nesbatjari_comp.Text
                 ExportParamObj.grid = nesbatjari_grid

@@ -306,7 +306,7 @@ Partial Public Class Dashboard
 
     ''' <summary>
     ''' Same export flow as doregardeshmavadvkalanimsakhte_btn_excel_exp_Click, but it runs
-    ''' exportToExcel8 on this page's grid.
+    ''' RunExportToExcelML on this page's grid.
     ''' </summary>
     Private Sub dovrevosoolmotalebat_btn_excel_exp_Click(sender As Object, e As EventArgs) Handles dovrevosoolmotalebat_btn_excel_exp.Click
         Try

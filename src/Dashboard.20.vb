@@ -26,7 +26,7 @@ Partial Public Class Dashboard
                 For k = 0 To dovrevarizbestankaran_grid.Columns.Count - 1
                     dovrevarizbestankaran_grid.MasterTemplate.Columns(k).TextAlignment = ContentAlignment.MiddleRight
                 Next
-                ' Start(obj) passes ExportParamObj to ExportToExcel as an Object parameter. The
+                ' Start(obj) passes ExportParamObj to RunExportToExcelML as an Object parameter. The
                 ' export runs off the UI thread.
                 Dim ExportThreadd As System.Threading.Thread = New System.Threading.Thread(AddressOf RunExportToExcelML)
                 ' ExportParamObj is one form field shared by all three Excel export buttons. Each
@@ -205,7 +205,6 @@ Partial Public Class Dashboard
                 For k = 0 To nesbatkalabesarmayedargardesh_grid.Columns.Count - 1
                     nesbatkalabesarmayedargardesh_grid.MasterTemplate.Columns(k).TextAlignment = ContentAlignment.MiddleRight
                 Next
-                ' This tab exports through ExportsamnemaliExcel, not ExportToExcel.
                 Dim ExportThreadd As System.Threading.Thread = New System.Threading.Thread(AddressOf RunExportToExcelML)
                 ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "نسبت کالا به سرمایه در گردش " & nesbatkalabesarmayedargardesh_comp.Text
@@ -345,7 +344,6 @@ Partial Public Class Dashboard
                 For k = 0 To gardeshsarmayejari_grid.Columns.Count - 1
                     gardeshsarmayejari_grid.MasterTemplate.Columns(k).TextAlignment = ContentAlignment.MiddleRight
                 Next
-                ' This tab exports through ExportgardesheemaliExcel.
                 Dim ExportThreadd As System.Threading.Thread = New System.Threading.Thread(AddressOf RunExportToExcelML)
                 ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "گردش سرمایه جاری " & gardeshsarmayejari_comp.Text

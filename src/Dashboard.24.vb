@@ -221,7 +221,7 @@ Partial Public Class Dashboard
 
     ''' <summary>
     ''' Same export flow as nesbatsoodekhales_btn_excel_exp_Click, with the bazdehforoosh grid, its
-    ''' title and al as the thread entry.
+    ''' title and RunExportToExcelML as the thread entry.
     ''' </summary>
     Private Sub bazdehforoosh_btn_excel_exp_Click(sender As Object, e As EventArgs) Handles bazdehforoosh_btn_excel_exp.Click
         Try
@@ -379,7 +379,7 @@ Partial Public Class Dashboard
 
     ''' <summary>
     ''' Same export flow as nesbatsoodekhales_btn_excel_exp_Click, with the bazdehdaraie grid, its
-    ''' title and am as the thread entry.
+    ''' title and RunExportToExcelML as the thread entry.
     ''' </summary>
     Private Sub bazdehdaraie_btn_excel_exp_Click(sender As Object, e As EventArgs) Handles bazdehdaraie_btn_excel_exp.Click
         Try

@@ -240,8 +240,6 @@ Partial Public Class Dashboard
                     bazdehsarmayegozaribolandmodat_grid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleRight
                 Next
 
-                ' This page uses export_to_xls_gridview2. Each page passes its own export routine
-                ' to the thread.
                 Dim oThread As New Thread(AddressOf RunExportToExcelML)
                 ExportParamObj.path = SaveFileDlg.FileName
                 ExportParamObj.title = "بازده سرمایه گذاری بلند مدت " & bazdehsarmayegozaribolandmodat_comp.Text
@@ -396,7 +394,7 @@ Partial Public Class Dashboard
                     soodeharsahm_grid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleRight
                 Next
 
-                ' This page uses export_to_xls_gridview3. The parameter object is filled before
+                ' The parameter object is filled before
                 ' Start, the same as on the other pages.
                 Dim oThread As New Thread(AddressOf RunExportToExcelML)
                 ExportParamObj.path = SaveFileDlg.FileName

@@ -184,7 +184,7 @@ Partial Public Class Dashboard
                     jaryannaghdiharsahm_grid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleRight
                 Next
 
-                ' Export_Excel runs on its own thread, so this handler returns as soon as the
+                ' RunExportToExcelML runs on its own thread, so this handler returns as soon as the
                 ' thread starts.
                 Dim thread As New Thread(AddressOf RunExportToExcelML)
 

@@ -359,7 +359,7 @@ Partial Public Class Dashboard
 
                 'Begin UI
                 export_progress.Text = "Exporting to Excel..."
-                ' The bar is reset and shown before the thread starts, so ExportToExcel begins
+                ' The bar is reset and shown before the thread starts, so RunExportToExcelML begins
                 ' from an empty bar.
                 export_progress.Value1 = 0
                 export_progress.Visible = True

@@ -77,8 +77,8 @@ Public NotInheritable Class Win32
     End Function
 
     ''' <summary>
-    ''' Shows the bitmap selected into hdcSrc on the form of hwnd, at pptDst with psize, with the
-    ''' blend's constant alpha as the form's opacity.
+    ''' Shows the bitmap selected into hdcSrc on the form of hwnd and moves the form to pptDst with
+    ''' psize, with the blend's constant alpha as the form's opacity.
     ''' </summary>
     Public Shared Function UpdateLayeredWindow(ByVal hwnd As IntPtr, ByVal hdcDst As IntPtr, ByRef pptDst As Point, ByRef psize As Size, ByVal hdcSrc As IntPtr, ByRef pprSrc As Point, ByVal crKey As Integer, ByRef pblend As BLENDFUNCTION, ByVal dwFlags As Integer) As Boolean
         Dim form = TryCast(Control.FromHandle(hwnd), Form)
@@ -86,6 +86,8 @@ Public NotInheritable Class Win32
         If form Is Nothing OrElse Not dcs.TryGetValue(hdcSrc, hBitmap) OrElse hBitmap = IntPtr.Zero Then Return False
         form.BackgroundImageLayout = ImageLayout.None
         form.BackgroundImage = Image.FromHbitmap(hBitmap)
+        ' Manual, so that Mono does not place the window again at its default location after Load.
+        form.StartPosition = FormStartPosition.Manual
         form.Bounds = New Rectangle(pptDst.x, pptDst.y, psize.cx, psize.cy)
         form.Opacity = pblend.SourceConstantAlpha / 255
         Return True

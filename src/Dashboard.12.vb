@@ -17,7 +17,7 @@ Partial Public Class Dashboard
             ' Formatting runs only while slot 1 is True. Both flag arrays must already be
             ' allocated up to index 3 when the grids first format.
             If UI_GridFormatting_active(1) = True Then
-                Dim customFont As Object = New Font("B Nazanin", 12, FontStyle.Bold)
+                Static customFont As Object = New Font("B Nazanin", 12, FontStyle.Bold)
 
                 Dim currentLightVisual As LightVisualElement = DirectCast(e.CellElement, LightVisualElement)
                 'bool property to do custom drawing for current cell
@@ -28,6 +28,7 @@ Partial Public Class Dashboard
                 ' cell elements while scrolling. A reused element would otherwise keep a previous
                 ' row's colors.
                 currentLightVisual.ForeColor = Color.Black
+                currentLightVisual.ResetValue(LightVisualElement.FontProperty, ValueResetFlags.Local)
                 Dim back_a = Color.MediumBlue
                 Dim back_b = Color.AliceBlue
                 Dim back_c = Color.YellowGreen
@@ -133,7 +134,7 @@ Partial Public Class Dashboard
                 RadMessageBox.Show(Me, text, "پیام", MessageBoxButtons.OK, RadMessageIcon.Info)
             End If
 
-        Catch ex As System.IO.IOException
+        Catch ex As Exception
             If Me.InvokeRequired = True Then
                 Dim DelegateObj As New CustomDelegate(AddressOf MessageShowError)
                 DelegateObj.Invoke(Me, ex.Message)
@@ -148,10 +149,14 @@ Partial Public Class Dashboard
         Try
 
 
-            ' Undoes the MiddleRight alignment the export button set before the export started.
-            For i = 0 To paramas.grid.Columns.Count - 1
-                paramas.grid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleLeft
-            Next i
+            ' Undoes the MiddleRight alignment the export button set before the export started,
+            ' on the UI thread that owns the grid.
+            Dim resetAlignment As New MethodInvoker(Sub()
+                                                        For i = 0 To paramas.grid.Columns.Count - 1
+                                                            paramas.grid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleLeft
+                                                        Next i
+                                                    End Sub)
+            If Me.InvokeRequired Then Me.Invoke(resetAlignment) Else resetAlignment()
 
             ' Goes through Hide_Progress because this code runs on the worker thread.
             Call Hide_Progress(False)
@@ -269,7 +274,7 @@ Partial Public Class Dashboard
 
             If Me.InvokeRequired Then
                 Dim c As New ProgressBarValueDelegate(AddressOf ProgressBarUpdate)
-                c.Invoke(value)
+                Me.Invoke(c, value)
 
             Else
                 ' Same clamp as ProgressBarUpdate, applied directly when already on the UI thread.
@@ -549,6 +554,7 @@ Partial Public Class Dashboard
 
 
         Catch
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)
             Logwrite("err: Please See Fetch_soodozian Sub")
 
@@ -562,7 +568,7 @@ Partial Public Class Dashboard
             ' Uses slot 3 of both flag arrays; slot 1 belongs to the balance-sheet grid and slot 2
             ' to the export cell formatting.
             If UI_GridFormatting_active(3) = True Then
-                Dim customFont As Object = New Font("B Nazanin", 12, FontStyle.Bold)
+                Static customFont As Object = New Font("B Nazanin", 12, FontStyle.Bold)
 
                 Dim currentLightVisual As LightVisualElement = DirectCast(e.CellElement, LightVisualElement)
                 'bool property to do custom drawing for current cell
@@ -570,6 +576,7 @@ Partial Public Class Dashboard
                 'no need to create NEW brush everything upadate if neccesary  just set the properties of your backbrush and set alpha of backcolor lower than 255
                 currentLightVisual.BackColor = Color.Transparent
                 currentLightVisual.ForeColor = Color.Black
+                currentLightVisual.ResetValue(LightVisualElement.FontProperty, ValueResetFlags.Local)
                 Dim back_a = Color.MediumBlue
                 Dim back_b = Color.AliceBlue
                 Dim back_c = Color.YellowGreen

@@ -46,6 +46,7 @@ Partial Public Class Dashboard
             motefareghegrid.Columns(0).HeaderText = "شرح"
             motefareghegrid.CurrentRow = motefareghegrid.Rows(0)
         Catch
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)
             Logwrite("err: Please See fetch_motefareghe Sub")
         End Try
@@ -58,7 +59,7 @@ Partial Public Class Dashboard
             ' CellFormattingSubName_error.
             If UI_GridFormatting_active(4) = True Then
 
-                Dim fon As Object = New Font("B Nazanin", 12, FontStyle.Bold)
+                Static fon As Object = New Font("B Nazanin", 12, FontStyle.Bold)
                 Dim lightslateblue As Color = Color.MediumBlue
                 Dim lightcyan As Color = Color.AliceBlue
                 Dim Lavenderblush As Color = Color.YellowGreen
@@ -75,6 +76,7 @@ Partial Public Class Dashboard
                 CType(e.CellElement, LightVisualElement).DrawFill = True
                 CType(e.CellElement, VisualElement).BackColor = Color.Transparent
                 CType(e.CellElement, VisualElement).ForeColor = Color.Black
+                CType(e.CellElement, VisualElement).ResetValue(LightVisualElement.FontProperty, ValueResetFlags.Local)
 
                 Dim element As Integer = e.CellElement.RowIndex
                 ' Row 0 is the transposed period row whose values also became the column headers.
@@ -163,6 +165,7 @@ Partial Public Class Dashboard
 
             taraznamehammeghyasgrid.CurrentRow = taraznamehammeghyasgrid.Rows(0)
         Catch
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)
             Logwrite("err: Please See fetch_taraznamehammeghyas Sub")
         End Try
@@ -172,7 +175,7 @@ Partial Public Class Dashboard
         Try
             If UI_GridFormatting_active(5) = True Then
 
-                Dim fon As Object = New Font("B Nazanin", 12, FontStyle.Bold)
+                Static fon As Object = New Font("B Nazanin", 12, FontStyle.Bold)
                 Dim lightslateblue As Color = Color.MediumBlue
                 Dim lightcyan As Color = Color.AliceBlue
                 Dim Lavenderblush As Color = Color.YellowGreen
@@ -183,6 +186,7 @@ Partial Public Class Dashboard
                 CType(e.CellElement, LightVisualElement).DrawFill = True
                 CType(e.CellElement, VisualElement).BackColor = Color.Transparent
                 CType(e.CellElement, VisualElement).ForeColor = Color.Black
+                CType(e.CellElement, VisualElement).ResetValue(LightVisualElement.FontProperty, ValueResetFlags.Local)
 
                 ' These indices assume the five headings inserted in fetch_taraznamehammeghyas. 1,
                 ' 12, 20, 32 and 37 are the headings. 11, 19, 31, 36 and 48 are the section totals
@@ -292,6 +296,7 @@ Partial Public Class Dashboard
 
             soodozianhammeghyasgrid.CurrentRow = soodozianhammeghyasgrid.Rows(0)
         Catch
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)
             Logwrite("err: Please See Fetch_soodozianhammeghyas Sub")
         End Try
@@ -300,7 +305,7 @@ Partial Public Class Dashboard
     Private Sub soodozianhammeghyasgrid_CellFormatting(ByVal sender As Object, ByVal e As CellFormattingEventArgs) Handles soodozianhammeghyasgrid.CellFormatting
         Try
             If UI_GridFormatting_active(6) = True Then
-                Dim fon As Object = New Font("B Nazanin", 12, FontStyle.Bold)
+                Static fon As Object = New Font("B Nazanin", 12, FontStyle.Bold)
                 Dim lightslateblue As Color = Color.MediumBlue
                 Dim lightcyan As Color = Color.AliceBlue
                 Dim Lavenderblush As Color = Color.YellowGreen
@@ -313,6 +318,7 @@ Partial Public Class Dashboard
                 CType(e.CellElement, LightVisualElement).DrawFill = True
                 CType(e.CellElement, VisualElement).BackColor = Color.Transparent
                 CType(e.CellElement, VisualElement).ForeColor = Color.Black
+                CType(e.CellElement, VisualElement).ResetValue(LightVisualElement.FontProperty, ValueResetFlags.Local)
 
                 ' Case 4, 8 and 14 depend on the heading positions in Fetch_soodozianhammeghyas.
                 ' Moving a heading or adding a selected column shifts which rows get highlighted.
@@ -429,6 +435,7 @@ Partial Public Class Dashboard
                 nesbathagrid.Rows(0).Cells(i).Tag = False
             Next
         Catch
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbatha Sub")
         End Try

@@ -117,7 +117,7 @@ Partial Public Class Dashboard
             ' look. Index 7 belongs to this grid and index 8 to InstGrid, so both arrays need at
             ' least nine elements.
             If UI_GridFormatting_active(7) = True Then
-                Dim BoldFont = New Font("B Nazanin", 12, FontStyle.Bold)
+                Static BoldFont = New Font("B Nazanin", 12, FontStyle.Bold)
                 Dim a As Color = Color.MediumBlue
                 Dim e_c As Color = Color.AliceBlue
                 Dim dc As Color = Color.YellowGreen
@@ -132,6 +132,7 @@ Partial Public Class Dashboard
                 DirectCast(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = False
                 e.CellElement.BackColor = Color.Transparent
                 e.CellElement.ForeColor = Color.Black
+                e.CellElement.ResetValue(Telerik.WinControls.UI.LightVisualElement.FontProperty, ValueResetFlags.Local)
 
                 ' Only row 0 can carry the image, and only when that column's row-0 Tag is True.
                 ' Every other row has its image cleared.
@@ -205,7 +206,7 @@ Partial Public Class Dashboard
     Private Sub InstGrid_CellFormatting(sender As Object, e As Telerik.WinControls.UI.CellFormattingEventArgs) Handles InstGrid.CellFormatting
         Try
             If UI_GridFormatting_active(8) = True Then
-                Dim BoldFont = New Font("B Nazanin", 12, FontStyle.Bold)
+                Static BoldFont = New Font("B Nazanin", 12, FontStyle.Bold)
                 Dim a As Color = Color.MediumBlue
                 Dim e_c As Color = Color.AliceBlue
                 Dim dc As Color = Color.YellowGreen
@@ -218,6 +219,7 @@ Partial Public Class Dashboard
                 DirectCast(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
                 e.CellElement.BackColor = Color.Transparent
                 e.CellElement.ForeColor = Color.Black
+                e.CellElement.ResetValue(Telerik.WinControls.UI.LightVisualElement.FontProperty, ValueResetFlags.Local)
                 ' ReadOnly is reapplied on every formatting pass. Column 0 is always locked.
                 ' Column 1 is unlocked here and then locked again for the section rows below, so a
                 ' row's lock follows the current index.
@@ -379,9 +381,11 @@ Partial Public Class Dashboard
                 Dim parsed As Double
                 For i As Byte = 0 To 84
                     ' Strips spaces, thousands commas and parentheses, and turns "/" into a
-                    ' decimal point. For example, "(1,234/5)" becomes "1234.5". A cell whose Value
-                    ' is Nothing throws here and is reported through the Catch.
+                    ' decimal point; parentheses mark a negative figure. For example, "(1,234/5)"
+                    ' becomes "-1234.5". A cell whose Value is Nothing throws here and is reported
+                    ' through the Catch.
                     editmali(i) = editgrid.Rows(i).Cells(1).Value.ToString.Replace(" ", "").Replace(",", "").Replace("(", "").Replace(")", "").Replace("/", ".")
+                    If editgrid.Rows(i).Cells(1).Value.ToString.Contains("(") Then editmali(i) = "-" & editmali(i)
                     ' An empty cell is saved as zero rather than leaving a gap in the SET list.
                     If editmali(i).Length = 0 Then editmali(i) = "0"
                     ' The listed rows are the period in row 0 and the section rows, which are the

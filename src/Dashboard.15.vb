@@ -128,7 +128,7 @@ Partial Public Class Dashboard
     Private Sub editgrid_CellFormatting(ByVal sender As Object, ByVal e As CellFormattingEventArgs) Handles editgrid.CellFormatting
         Try
             If UI_GridFormatting_active(9) = True Then
-                Dim guiFont As Object = New Font("B Nazanin", 12, FontStyle.Bold)
+                Static guiFont As Object = New Font("B Nazanin", 12, FontStyle.Bold)
 
                 Dim Color1 As New Color
                 Dim color2 As New Color
@@ -152,6 +152,7 @@ Partial Public Class Dashboard
                 CType(e.CellElement, LightVisualElement).DrawFill = True
                 e.CellElement.BackColor = Color.Transparent
                 e.CellElement.ForeColor = Color.Black
+                e.CellElement.ResetValue(LightVisualElement.FontProperty, ValueResetFlags.Local)
 
                 ' Column 0 is always read-only and column 1 editable by default. Only the heading
                 ' rows below lock column 1 again.
@@ -260,6 +261,7 @@ Partial Public Class Dashboard
                     ' Fill is used only to run the DELETE through the select command; no rows come
                     ' back into ds.
                     adapter.Fill(ds, "balance_sheet")
+                    RadMessageBox.Show(Me, "اطلاعات با موفقیت حذف شد", "پیام", MessageBoxButtons.OK, RadMessageIcon.Info)
                 Catch
                     RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)
                     Logwrite("err: Please See editdelinfobtn_Click Sub")
@@ -270,7 +272,6 @@ Partial Public Class Dashboard
                     ' once without querying.
                     fetch_complete_edit_company_year()
                     editgrid.DataSource = Nothing
-                    RadMessageBox.Show(Me, "اطلاعات با موفقیت حذف شد", "پیام", MessageBoxButtons.OK, RadMessageIcon.Info)
                 End Try
             Else
                 RadMessageBox.Show(Me, "شما در حال استفاده از نسخه ی دمو هستید. این ویژگی در نسخه ی کنونی پشتیبانی نمی گردد", "پیام", MessageBoxButtons.OK, RadMessageIcon.Info)
@@ -310,7 +311,7 @@ Partial Public Class Dashboard
             Dim savingdialog As New SaveFileDialog
             ' DefaultExt is appended when the typed name has no extension.
             savingdialog.DefaultExt = ".png"
-            savingdialog.Filter = "Picture Files|.png"
+            savingdialog.Filter = "Picture Files|*.png"
             If savingdialog.ShowDialog = Windows.Forms.DialogResult.OK Then
                 chart.Save(savingdialog.FileName)
             End If

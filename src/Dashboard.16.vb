@@ -14,7 +14,8 @@ Partial Public Class Dashboard
         Try
             ' A value of 1 converts to True.
             color_picker.ColorDialogForm.ShowBasicColors = 1
-            color_picker.ShowDialog()
+            ' A cancelled dialog leaves the chart's colours as they are.
+            If color_picker.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
             chart.Series(0).Appearance.FillStyle.MainColor = color_picker.SelectedColor
             chart.Series(0).Appearance.FillStyle.SecondColor = GetSecondColor(color_picker.SelectedColor)
             ' The new fill is applied only after the chart redraws.
@@ -208,6 +209,7 @@ Partial Public Class Dashboard
             chart_line_setting(nesbatjari_chart)
             nesbatjari_chart.Update()
         Catch
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_jari Sub")
         End Try
@@ -352,6 +354,7 @@ Partial Public Class Dashboard
             chart_line_setting(nesbatani_chart)
             nesbatani_chart.Update()
         Catch
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_ani Sub")
         End Try

@@ -129,6 +129,7 @@ Partial Public Class Dashboard
             chart_line_setting(nesbatnaghdinegi_chart)
             nesbatnaghdinegi_chart.Update()
         Catch
+            con.Close()
 
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_naghdinegi Sub")
@@ -323,6 +324,7 @@ Partial Public Class Dashboard
             chart_line_setting(nesbatforje_chart)
             nesbatforje_chart.Update()
         Catch
+            con.Close()
 
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_forje Sub")
@@ -505,6 +507,7 @@ Partial Public Class Dashboard
             chart_line_setting(nesbatdaraeijari_chart)
             nesbatdaraeijari_chart.Update()
         Catch
+            con.Close()
 
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_daraeijari Sub")

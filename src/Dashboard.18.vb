@@ -125,6 +125,7 @@ Partial Public Class Dashboard
 
 
         Catch ex As Exception
+            con.Close()
             ' Any failure lands here, whether in opening the connection, filling the table or
             ' binding. The user sees a fixed message, and the log names only this sub.
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)
@@ -301,6 +302,7 @@ Partial Public Class Dashboard
 
 
         Catch ex As Exception
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)
 
             Logwrite("err: Please See fetch_nesbat_gardeshnaghdi Sub")
@@ -465,6 +467,7 @@ Partial Public Class Dashboard
 
 
         Catch ex As Exception
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_doregardeshkala Sub")
             Return

@@ -115,6 +115,7 @@ Partial Public Class Dashboard
             chart_line_setting(doregardeshmavadvkalanimsakhte_chart)
             doregardeshmavadvkalanimsakhte_chart.Update()
         Catch ex As Exception
+            con.Close()
             ' Any failure while querying, transposing or binding ends here. The user sees a
             ' generic error box, and the log records only the method name.
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)
@@ -271,6 +272,7 @@ Partial Public Class Dashboard
             chart_line_setting(dovrevosoolmotalebat_chart)
             dovrevosoolmotalebat_chart.Update()
         Catch ex As Exception
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_dovrevosoolmotalebat Sub")
         End Try
@@ -419,6 +421,7 @@ Partial Public Class Dashboard
             chart_line_setting(dovrevarizbestankaran_chart)
             dovrevarizbestankaran_chart.Update()
         Catch ex As Exception
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_dovrevarizbestankaran Sub")
         End Try

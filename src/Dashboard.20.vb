@@ -162,6 +162,7 @@ Partial Public Class Dashboard
             chart_line_setting(nesbatkalabesarmayedargardesh_chart)
             nesbatkalabesarmayedargardesh_chart.Update()
         Catch
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_nesbatkalabesarmayedargardesh Sub")
         End Try
@@ -304,6 +305,7 @@ Partial Public Class Dashboard
             chart_line_setting(gardeshsarmayejari_chart)
             gardeshsarmayejari_chart.Update()
         Catch
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_gardeshsarmayejari Sub")
         End Try

@@ -112,6 +112,7 @@ Partial Public Class Dashboard
             chart_line_setting(gardeshsarmayesabet_chart)
             gardeshsarmayesabet_chart.Update()
         Catch
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", Windows.Forms.MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_gardeshsarmayesabet Sub")
         End Try
@@ -255,6 +256,7 @@ Partial Public Class Dashboard
             chart_line_setting(gardeshdaraie_chart)
             gardeshdaraie_chart.Update()
         Catch
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", Windows.Forms.MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_gardeshdaraie Sub")
         End Try
@@ -394,6 +396,7 @@ Partial Public Class Dashboard
             chart_line_setting(darsadtaghirforoosh_chart)
             darsadtaghirforoosh_chart.Update()
         Catch
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", Windows.Forms.MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_darsadtaghirforoosh Sub")
         End Try

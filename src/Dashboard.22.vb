@@ -119,6 +119,7 @@ Partial Public Class Dashboard
             chart_line_setting(daraiesabetbearzeshvije_chart)
             daraiesabetbearzeshvije_chart.Update()
         Catch
+            con.Close()
             Telerik.WinControls.RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_daraiesabetbearzeshvije Sub")
         End Try
@@ -292,6 +293,7 @@ Partial Public Class Dashboard
             chart_line_setting(nesbatmalekane_chart)
             nesbatmalekane_chart.Update()
         Catch
+            con.Close()
             Telerik.WinControls.RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_nesbatmalekane Sub")
         End Try
@@ -453,6 +455,7 @@ Partial Public Class Dashboard
             chart_line_setting(nesbatkolbedehi_chart)
             nesbatkolbedehi_chart.Update()
         Catch
+            con.Close()
             Telerik.WinControls.RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_nesbatkolbedehi Sub")
         End Try

@@ -234,6 +234,7 @@ Partial Public Class Dashboard
             Me.chart_line_setting(nesbatposheshbedehi_chart)
             nesbatposheshbedehi_chart.Update()
         Catch
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_nesbatposheshbedehi Sub")
         End Try
@@ -402,6 +403,7 @@ Partial Public Class Dashboard
             Me.chart_line_setting(vojoohnaghdbebedehi_chart)
             vojoohnaghdbebedehi_chart.Update()
         Catch
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_vojoohnaghdbebedehi Sub")
         End Try
@@ -505,6 +507,7 @@ Partial Public Class Dashboard
             chart_line_setting(nesbatsoodekhales_chart)
             nesbatsoodekhales_chart.Update()
         Catch
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_nesbatsoodekhales Sub")
         End Try

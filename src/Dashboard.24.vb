@@ -184,6 +184,7 @@ Partial Public Class Dashboard
             bazdehforoosh_chart.Update()
 
         Catch
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", Windows.Forms.MessageBoxButtons.OK, RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_bazdehforoosh Sub")
         End Try
@@ -341,6 +342,7 @@ Partial Public Class Dashboard
             bazdehdaraie_chart.Update()
 
         Catch
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", Windows.Forms.MessageBoxButtons.OK, RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_bazdehdaraie Sub")
         End Try
@@ -498,6 +500,7 @@ Partial Public Class Dashboard
             bazdehsarmaye_chart.Update()
 
         Catch
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", Windows.Forms.MessageBoxButtons.OK, RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_bazdehsarmaye Sub")
         End Try

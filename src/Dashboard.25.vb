@@ -164,6 +164,7 @@ Partial Public Class Dashboard
             chart_line_setting(darsadtaghirsood_chart)
             darsadtaghirsood_chart.Update()
         Catch
+            con.Close()
             ' Any failure while opening, filling or binding ends here. A message box is shown and
             ' the failure is logged, with no rethrow.
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)
@@ -312,6 +313,7 @@ Partial Public Class Dashboard
             chart_line_setting(bazdehsarmayedargardesh_chart)
             bazdehsarmayedargardesh_chart.Update()
         Catch
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_bazdehsarmayedargardesh Sub")
         End Try
@@ -459,6 +461,7 @@ Partial Public Class Dashboard
             chart_line_setting(bazdehdaraiesabet_chart)
             bazdehdaraiesabet_chart.Update()
         Catch
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_bazdehdaraiesabet Sub")
         End Try

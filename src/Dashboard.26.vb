@@ -191,6 +191,7 @@ Partial Public Class Dashboard
             bazdehsarmayegozaribolandmodat_chart.Update()
 
         Catch
+            con.Close()
             ' Any failure in loading, grid or chart setup ends here. The user sees one generic
             ' message and the method name is logged.
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Error)
@@ -348,6 +349,7 @@ Partial Public Class Dashboard
             soodeharsahm_chart.Update()
 
         Catch
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_soodeharsahm Sub")
         End Try

@@ -137,6 +137,7 @@ Partial Public Class Dashboard
 
             jaryannaghdiharsahm_chart.Update()
         Catch ex As Exception
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_jaryannaghdiharsahm Sub")
         End Try
@@ -312,6 +313,7 @@ Partial Public Class Dashboard
 
             bazdehnaghdidaraie_chart.Update()
         Catch ex As Exception
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_bazdehnaghdidaraie Sub")
         End Try
@@ -478,6 +480,7 @@ Partial Public Class Dashboard
 
             tavanpardakhtsoodenaghdi_chart.Update()
         Catch ex As Exception
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_tavanpardakhtsoodenaghdi Sub")
         End Try

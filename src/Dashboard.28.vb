@@ -166,6 +166,7 @@ Partial Public Class Dashboard
             bazdehdaraiealtmen_chart.Update()
 
         Catch ex As Exception
+            con.Close()
             Telerik.WinControls.RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_bazdehdaraiealtmen Sub")
         End Try
@@ -330,6 +331,7 @@ Partial Public Class Dashboard
             nesbatsarmayebebedehialtmen_chart.Update()
 
         Catch ex As Exception
+            con.Close()
             Telerik.WinControls.RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_nesbatsarmayebebedehialtmen Sub")
         End Try

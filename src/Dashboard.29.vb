@@ -114,6 +114,7 @@ Partial Public Class Dashboard
             chart_line_setting(sarmayedargardeshbedaraiealtmen_chart)
             Me.sarmayedargardeshbedaraiealtmen_chart.Update()
         Catch ex As Exception
+            con.Close()
             ' Any failure in the query, binding or chart setup shows a generic error box and
             ' logs the method name. A grid or chart that was partly updated is left as it
             ' stands.
@@ -289,6 +290,7 @@ Partial Public Class Dashboard
             chart_line_setting(soodeanbashtebedaraiealtmen_chart)
             Me.soodeanbashtebedaraiealtmen_chart.Update()
         Catch ex As Exception
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_soodeanbashtebedaraiealtmen Sub")
         End Try
@@ -453,6 +455,7 @@ Partial Public Class Dashboard
             chart_line_setting(sumaltmen_chart)
             Me.sumaltmen_chart.Update()
         Catch ex As Exception
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_sumaltmen Sub")
         End Try

@@ -155,6 +155,7 @@ Partial Public Class Dashboard
             chart_line_setting(gheymattamamshodebeforosh_chart)
             gheymattamamshodebeforosh_chart.Update()
         Catch
+            con.Close()
             Telerik.WinControls.RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.[Error])
             Logwrite("err: Please See fetch_nesbat_gheymattamamshodebeforosh Sub")
         End Try
@@ -301,6 +302,7 @@ Partial Public Class Dashboard
             chart_line_setting(sarmayedargardeshmo_chart)
             sarmayedargardeshmo_chart.Update()
         Catch
+            con.Close()
             Telerik.WinControls.RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.[Error])
             Logwrite("err: Please See fetch_nesbat_sarmayedargardeshmo Sub")
         End Try
@@ -446,6 +448,7 @@ Partial Public Class Dashboard
             chart_line_setting(bazdehsarmayegozarimo_chart)
             bazdehsarmayegozarimo_chart.Update()
         Catch
+            con.Close()
             Telerik.WinControls.RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.[Error])
             Logwrite("err: Please See fetch_nesbat_bazdehsarmayegozarimo Sub")
         End Try

@@ -163,6 +163,7 @@ Partial Public Class Dashboard
             dafaatvarizbestankaran_chart.Update()
 
         Catch ex As Exception
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_dafaatvarizbestankaran Sub")
         End Try
@@ -304,6 +305,7 @@ Partial Public Class Dashboard
             motevasethesabbestankaran_chart.Update()
 
         Catch ex As Exception
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_motevasethesabbestankaran Sub")
         End Try

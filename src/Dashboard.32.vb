@@ -113,6 +113,7 @@ Partial Public Class Dashboard
             dovrevarizbestankaranmo_chart.Update()
 
         Catch ex As Exception
+            con.Close()
             ' Any failure in the fetch ends here. The log line names only this sub, not the
             ' exception.
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)
@@ -272,6 +273,7 @@ Partial Public Class Dashboard
             dovregardeshamaliat_chart.Update()
 
         Catch ex As Exception
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)
             Logwrite("err: Please See fetch_nesbat_dovregardeshamaliat Sub")
         End Try

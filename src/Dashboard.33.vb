@@ -14,6 +14,7 @@ Partial Public Class Dashboard
     ''' file. Version "3" only gets the blocking message, so nothing is read or deleted for it.
     ''' </summary>
     Private Sub importbtn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles importbtn3.Click
+        Dim cmbimp As OleDb.OleDbConnection = Nothing
         Try
             If SoftwareVersion <> "3" Then
                 Dim dl As System.Windows.Forms.DialogResult = RadMessageBox.Show(Me, "آیا از انجام این کار اطمینان دارید؟", "پیام", Windows.Forms.MessageBoxButtons.YesNo, Telerik.WinControls.RadMessageIcon.Question)
@@ -28,7 +29,7 @@ Partial Public Class Dashboard
                         Dim imp_bs As New DataTable
                         ' The source file is opened with its own connection. Con is the working
                         ' database, and the two are never mixed in one command.
-                        Dim cmbimp = New OleDb.OleDbConnection("Provider = Microsoft.jet.OLEDB.4.0;Data Source = " + ImportPath + ";Jet OLEDB:Database Password=YOUR_DB_PASSWORD;")
+                        cmbimp = New OleDb.OleDbConnection("Provider = Microsoft.jet.OLEDB.4.0;Data Source = " + ImportPath + ";Jet OLEDB:Database Password=YOUR_DB_PASSWORD;")
                         ' This column order is also the order of the ? placeholders in the
                         ' balance_sheet INSERT below. OleDb binds parameters by position, not by
                         ' name, so both lists must change together.
@@ -131,6 +132,8 @@ Partial Public Class Dashboard
                 RadMessageBox.Show(Me, "شما در حال استفاده از نسخه ی دمو هستید. این ویژگی در نسخه ی کنونی پشتیبانی نمی گردد", "پیام", Windows.Forms.MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Info)
             End If
         Catch
+            If cmbimp IsNot Nothing Then cmbimp.Close()
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا فایل اطلاعات را بررسی کرده و پس از اطمینان مجددا تلاش نمایید", "پیام", Windows.Forms.MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Error)
             Logwrite("err: Please See " & "importbtn3_Click" & " Sub")
         End Try

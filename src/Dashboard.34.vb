@@ -71,6 +71,7 @@ Partial Public Class Dashboard
 
 
         Catch
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا پس از اطمینان از صحیح بودن اطلاعات مجددا تلاش نمایید", "پیام", _
                                                      System.Windows.Forms.MessageBoxButtons.OK, _
                                                      Telerik.WinControls.RadMessageIcon.Error)

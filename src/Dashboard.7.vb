@@ -135,6 +135,7 @@ Partial Public Class Dashboard
     End Sub
 
     Private Sub openbtn_Click(ByVal sender As Object, ByVal e As EventArgs) Handles openbtn.Click
+        Dim con As System.Data.OleDb.OleDbConnection = Nothing
         Try
             Dim myfile As New OpenFileDialog()
             ' Jet 4.0 with "Excel 8.0" reads only the older .xls format, which matches this
@@ -148,7 +149,7 @@ Partial Public Class Dashboard
                 Dim dt As New DataTable
                 ' This local connection shadows the form's con field, so the database connection
                 ' is never touched while reading the file.
-                Dim con As New System.Data.OleDb.OleDbConnection("provider=Microsoft.Jet.OLEDB.4.0;data source=" & ImportPath & ";Extended Properties=Excel 8.0;")
+                con = New System.Data.OleDb.OleDbConnection("provider=Microsoft.Jet.OLEDB.4.0;data source=" & ImportPath & ";Extended Properties=Excel 8.0;")
                 Dim cmd As New OleDb.OleDbDataAdapter(MySql, con)
                 con.Open()
                 cmd.Fill(dt)
@@ -167,6 +168,7 @@ Partial Public Class Dashboard
                 RadMessageBox.Show(Me, "اطلاعات وارد شد لطفا جهت ثبت اطلاعات در دیتابیس دکمه 'ثبت اطلاعات جدید' را کلیک نمایید", "پیام", MessageBoxButtons.OK, RadMessageIcon.Info)
             End If
         Catch
+            If con IsNot Nothing Then con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا فایل اطلاعات را بررسی کرده و پس از اطمینان مجددا تلاش نمایید", "پیام", MessageBoxButtons.OK, RadMessageIcon.Error)
             Logwrite("err: Please See openbtn_Click Sub")
         End Try
@@ -182,9 +184,9 @@ Partial Public Class Dashboard
                 Dim position(84) As String
                 For i = 0 To 84
                     ' Normalises a figure for invariant parsing. Example: "(1,250,000)" becomes
-                    ' "1250000", and "12/5" becomes "12.5". Removing the parentheses also drops
-                    ' their sign.
+                    ' "-1250000", and "12/5" becomes "12.5". Parentheses mark a negative figure.
                     position(i) = InstGrid.Rows(i).Cells(1).Value.ToString().Replace(" ", "").Replace(",", "").Replace("(", "").Replace(")", "").Replace("/", ".")
+                    If InstGrid.Rows(i).Cells(1).Value.ToString().Contains("(") Then position(i) = "-" & position(i)
                     If position(i).Length = 0 Then position(i) = "0"
                 Next
                 ' The period is stored with a trailing non-breaking space. Lookups against

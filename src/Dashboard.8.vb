@@ -20,8 +20,9 @@ Partial Public Class Dashboard
                 For x = 0 To 84
                     ' Blank cells become "0". An unreadable or missing cell, or a grid with fewer
                     ' than 85 rows, throws and ends in the Catch below. For example, "12,500"
-                    ' becomes "12500" and "1,250/5" becomes "1250.5".
+                    ' becomes "12500", "1,250/5" becomes "1250.5" and "(300)" becomes "-300".
                     data(x) = InstGrid2.Rows(x).Cells(1).Value.ToString().Replace(" ", "").Replace(",", "").Replace("(", "").Replace(")", "").Replace("/", ".")
+                    If InstGrid2.Rows(x).Cells(1).Value.ToString().Contains("(") Then data(x) = "-" & data(x)
                     If data(x).Length = 0 Then
                         data(x) = "0"
                     End If
@@ -147,7 +148,7 @@ Partial Public Class Dashboard
         Try
             ' Formatting runs only while the first flag is set.
             If UI_GridFormatting_active(0) Then
-                Dim fnt As Object = New Font("B Nazanin", 12, FontStyle.Bold)
+                Static fnt As Object = New Font("B Nazanin", 12, FontStyle.Bold)
                 Dim numberColor2 As Color = System.Drawing.Color.MediumBlue
                 Dim numberColor3 As Color = System.Drawing.Color.AliceBlue
                 Dim numberColor1 As Color = System.Drawing.Color.YellowGreen
@@ -161,6 +162,7 @@ Partial Public Class Dashboard
                 CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
                 e.CellElement.BackColor = System.Drawing.Color.Transparent
                 e.CellElement.ForeColor = System.Drawing.Color.Black
+                e.CellElement.ResetValue(LightVisualElement.FontProperty, ValueResetFlags.Local)
                 ' Column 0 holds the row captions and is never editable.
                 e.Row.Cells(0).ReadOnly = True
 
@@ -404,6 +406,7 @@ Partial Public Class Dashboard
                 Logwrite("err: Please See celbtn4_Click Sub")
                 Exit Sub
             Finally
+                con.Close()
                 ' Runs after success and after failure, so the company list always reflects what
                 ' is left in the database.
                 refresh_Companies()

@@ -60,6 +60,7 @@ Partial Public Class Dashboard
 
                     Logwrite("err: Please See compAddbtn_Click v1 Sub")
                 Finally
+                    con.Close()
                     ' Finally runs on every path, including a rejected empty name and a failed
                     ' insert, so the list is reloaded each time.
                     refresh_Companies()
@@ -95,6 +96,7 @@ Partial Public Class Dashboard
 
                     Logwrite("err: Please See compAddbtn_Click v2 Sub")
                 Finally
+                    con.Close()
                     refresh_Companies()
                 End Try
 
@@ -282,6 +284,7 @@ Partial Public Class Dashboard
             dovregardeshamaliat_comp.DisplayMember = "name"
 
         Catch
+            con.Close()
             Logwrite("err: Please See FetchCompanies Sub")
         End Try
     End Sub
@@ -346,6 +349,7 @@ Partial Public Class Dashboard
 
             Logwrite("err: Please See compEditbtn_Click Sub")
         Finally
+            con.Close()
             refresh_Companies()
         End Try
     End Sub
@@ -418,6 +422,7 @@ Partial Public Class Dashboard
 
                 Logwrite("err: Please See compDelbtn_Click Sub")
             Finally
+                con.Close()
                 refresh_Companies()
             End Try
         End If
@@ -530,6 +535,7 @@ Partial Public Class Dashboard
             taraznamegrid.CurrentRow = taraznamegrid.Rows(0)
 
         Catch
+            con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)
 
             Logwrite("err: Please See Fetch_tarazname Sub")

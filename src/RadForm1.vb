@@ -116,7 +116,7 @@ Public Class RadForm1
         Dim dlg As New SaveFileDialog()
         ' Appended when the user types a name without an extension.
         dlg.DefaultExt = ".png"
-        dlg.Filter = "Files(.png)|.png"
+        dlg.Filter = "Files(.png)|*.png"
         If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
             rchart.Save(dlg.FileName)
         End If
@@ -185,7 +185,7 @@ Public Class RadForm1
             Else
                 Telerik.WinControls.RadMessageBox.Show(Me, exportFinishedMessage)
             End If
-        Catch ex As System.IO.IOException
+        Catch ex As Exception
             If Me.InvokeRequired Then
                 Dim msg As New CustomDelegate(AddressOf MessageShowError)
                 Me.Invoke(msg, Me, ex.Message)
@@ -194,6 +194,11 @@ Public Class RadForm1
                 Telerik.WinControls.RadMessageBox.Show(Me, ex.Message, "I/O Error", MessageBoxButtons.OK, RadMessageIcon.[Error])
             End If
         Finally
+            ' Gives the grid back and hides the bar on the UI thread, after success or failure.
+            Me.Invoke(New MethodInvoker(Sub()
+                                            dgrid.Enabled = True
+                                            RadProgressBar1.Visible = False
+                                        End Sub))
         End Try
     End Sub
 
@@ -221,7 +226,7 @@ Public Class RadForm1
             ' Paints yellow the cells in column index 3 whose truncated value is below 200.
             ' Example: 199.9 becomes 199 and is painted.
             If e.GridColumnIndex = 3 Then
-                If CInt(Fix(e.ExcelCellElement.Data.DataItem)) < 200 Then
+                If IsNumeric(e.ExcelCellElement.Data.DataItem) AndAlso CInt(Fix(e.ExcelCellElement.Data.DataItem)) < 200 Then
                     e.ExcelStyleElement.InteriorStyle.Color = Drawing.Color.Yellow
                 End If
             End If

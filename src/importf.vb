@@ -18,8 +18,14 @@ Public Class importf
             ' Only a worksheet named "sheet" is read; Jet addresses worksheets by name plus "$".
             Dim ExcelDataAdapter As New OleDbDataAdapter("select * from [sheet$]", ExcelConnection)
             ExcelConnection.Open()
-            ExcelDataAdapter.Fill(ExcelDataTable)
-            ExcelConnection.Close()
+            Try
+                ExcelDataAdapter.Fill(ExcelDataTable)
+            Catch
+                RadMessageBox.Show(Me, "خطایی رخ داده لطفا فایل اطلاعات را بررسی کرده و پس از اطمینان مجددا تلاش نمایید", "پیام", MessageBoxButtons.OK, RadMessageIcon.Error)
+                Exit Sub
+            Finally
+                ExcelConnection.Close()
+            End Try
             dgrid.DataSource = ExcelDataTable
             For i = 0 To dgrid.Columns.Count - 1
                 If i = 0 Then
@@ -29,8 +35,8 @@ Public Class importf
                 End If
             Next
             dgrid.Update()
-            ' Throws when the sheet has no data rows or fewer than two columns.
-            MsgBox(ExcelDataTable.Rows(0).Item(1).ToString())
+            ' Shown only when the sheet has a data row with at least two columns.
+            If ExcelDataTable.Rows.Count > 0 AndAlso ExcelDataTable.Columns.Count > 1 Then MsgBox(ExcelDataTable.Rows(0).Item(1).ToString())
         End If
     End Sub
 

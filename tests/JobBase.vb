@@ -92,6 +92,16 @@ Public MustInherit Class JobBase
         End Using
     End Function
 
+    ' Makes the database refuse every op (INSERT, UPDATE or DELETE) on table, as a constraint would;
+    ' Allow lifts it.
+    Protected Shared Sub Refuse(ByVal op As String, ByVal table As String)
+        Query("CREATE TRIGGER refuse BEFORE " & op & " ON " & table & " BEGIN SELECT RAISE(ABORT,'refused'); END")
+    End Sub
+
+    Protected Shared Sub Allow()
+        Query("DROP TRIGGER refuse")
+    End Sub
+
     ' Company "Alpha" with two periods (made-up figures), then the lists are refilled as after an add.
     Protected Function Seed() As Integer
         Query("INSERT INTO company(name,comments) VALUES(?,?)", "Alpha", "")

@@ -51,6 +51,19 @@ Public Class JobsCompanyTests
     End Sub
 
     <Fact>
+    Public Sub CompanyChangesGoOnAfterARefusedOne()
+        Seed()
+        d.compNametxt.Text = "Beta"
+        d.compnametxt1.Text = "Alpha Co"
+        For Each c In {({"INSERT", "compAddbtn_Click", Done}), ({"UPDATE", "compEditbtn_Click", "اطلاعات شرکت با موفقیت ویرایش شد"}), ({"DELETE", "compDelbtn_Click", "اطلاعات با موفقیت حذف شد"})}
+            Refuse(c(0), "company")
+            Assert.Equal("خطایی رخ داده لطفا دوباره امتحان کنید", Click(c(1)).Last())
+            Allow()
+            Assert.Equal(c(2), Click(c(1)).Last())
+        Next
+    End Sub
+
+    <Fact>
     Public Sub DeleteCompany()
         Seed()
         Assert.Equal(Nothing, Click("compDelbtn_Click", DialogResult.No).Skip(1).FirstOrDefault())

@@ -16,7 +16,8 @@ Public Class JobsDataTests
         Dim id = Seed()
         Assert.StartsWith("اطلاعات وارد شد", Click("openbtn_Click", filePath:=Workbook).Single())
         Assert.Equal({Saved}, Click("importbtn_Click"))
-        Assert.Equal(1250, Figure("ca_cash_inventory", "1395"))
+        ' The sheet shows this figure as "(1,250)": parentheses mark a negative amount.
+        Assert.Equal(-1250, Figure("ca_cash_inventory", "1395"))
         Assert.Equal(840, Figure("mi_inv_semi_manufactured_goods_end_time", "1395"))
         Assert.Equal(id, CInt(Query("SELECT company_id FROM balance_sheet WHERE financial_period=?", "1395" & NB).Rows(0)(0)))
         ' The same period again is refused; a figure that is no number stores nothing.
@@ -55,6 +56,9 @@ Public Class JobsDataTests
         Query("DELETE FROM balance_sheet")
         Query("DELETE FROM company")
         CallForm("refresh_Companies")
+        Refuse("INSERT", "balance_sheet")
+        Assert.StartsWith("خطایی رخ داده لطفا فایل اطلاعات را بررسی کرده", Click("importbtn3_Click", filePath:=other).Last())
+        Allow()
         Assert.Equal({"آیا از انجام این کار اطمینان دارید؟", "اطلاعات با موفقیت منتقل شد"}, Click("importbtn3_Click", filePath:=other))
         Assert.Equal(1, d.compselect1.Items.Count)
         Assert.Equal("Alpha", Query("SELECT name FROM company").Rows(0)(0))
@@ -97,6 +101,9 @@ Public Class JobsDataTests
     <Fact>
     Public Sub DeleteAStoredYear()
         Seed()
+        d.pages.SelectedPage = d.editinfo
+        ' With no year loaded nothing is deleted, and no success is reported.
+        Assert.Equal({"آیا از حذف اطلاعات اطمینان دارید؟", "خطایی رخ داده لطفا دوباره امتحان کنید"}, Click("editdelinfobtn_Click"))
         OpenYear()
         Click("editdelinfobtn_Click")
         Assert.Equal(0, Query("SELECT * FROM balance_sheet WHERE financial_period=?", "1393" & NB).Rows.Count)
@@ -113,5 +120,12 @@ Public Class JobsDataTests
             Assert.Equal("خروجی اکسل با موفقیت ذخیره شد", answer.WaitFor(1).Single())
         End Using
         Assert.Contains("اطلاعات یکساله ترازنامه", File.ReadAllText(xls))
+        ' A file that cannot be written (here a folder) is reported, and the bar is hidden again.
+        d.export_progress.Visible = True
+        Using answer As New ModalAnswer
+            CallForm("RunExportToExcelML", New ExportSerializeObj With {.path = Temp, .grid = d.editgrid, .progress = d.export_progress, .title = ""})
+            Assert.Contains(Temp, answer.WaitFor(1).Single())
+        End Using
+        Assert.False(d.export_progress.Visible)
     End Sub
 End Class

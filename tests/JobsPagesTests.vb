@@ -19,6 +19,17 @@ Public Class JobsPagesTests
         End Using
     End Function
 
+    ' Opens page i once while the statement views cannot be read, then again: the failed fetch
+    ' must leave the shared connection closed for the next one.
+    Private Function OpenAfterAFailedFetch(ByVal i As Integer) As List(Of String)
+        Dim view = Query("SELECT sql FROM sqlite_master WHERE name='bs_sums'").Rows(0)(0).ToString()
+        Query("DROP VIEW bs_sums")
+        Assert.Equal({"خطایی رخ داده لطفا دوباره امتحان کنید"}, Open(i))
+        Query(view)
+        Open(2)
+        Return Open(i)
+    End Function
+
     Private Function Grid(ByVal i As Integer) As RadGridView
         Return d.pages.Pages(i).Controls.OfType(Of RadGridView).Single()
     End Function
@@ -36,7 +47,7 @@ Public Class JobsPagesTests
     <InlineData(9, "naghdinegi_nesbat_jari")>
     Public Sub StatementPageShowsTheChosenCompanyByPeriod(ByVal page As Integer, ByVal column As String)
         Seed()
-        Assert.Empty(Open(page))
+        Assert.Empty(OpenAfterAFailedFetch(page))
         Dim g = Grid(page)
         Assert.Equal(3, g.Columns.Count)
         Assert.Equal("1392" & NB, g.Rows(0).Cells(1).Value.ToString())
@@ -47,7 +58,7 @@ Public Class JobsPagesTests
     <MemberData(NameOf(RatioPages))>
     Public Sub RatioPageShowsGridAndChart(ByVal page As Integer)
         Seed()
-        Assert.Empty(Open(page))
+        Assert.Empty(OpenAfterAFailedFetch(page))
         Assert.Equal(3, Grid(page).Columns.Count)
         Dim c = Chart(page)
         Assert.Equal(2, c.Series(0).Items.Count)
@@ -98,8 +109,12 @@ Public Class JobsPagesTests
     Public Sub ChartColourAxisSideAndPng()
         Seed()
         Open(10)
-        Click("nesbatjari_btn_color_Click")
+        Click("nesbatjari_btn_color_Click", DialogResult.OK)
         Assert.Equal(d.color_picker.SelectedColor, d.nesbatjari_chart.Series(0).Appearance.FillStyle.MainColor)
+        ' A cancelled dialog changes nothing.
+        d.nesbatjari_chart.Series(0).Appearance.FillStyle.MainColor = Color.Red
+        Click("nesbatjari_btn_color_Click", DialogResult.Cancel)
+        Assert.Equal(Color.Red, d.nesbatjari_chart.Series(0).Appearance.FillStyle.MainColor)
         Click("nesbatjari_btn_align_Click")
         Assert.Equal(Telerik.Charting.Styles.ChartAxisVisibility.True, d.nesbatjari_chart.PlotArea.YAxis2.Visible)
         Assert.Equal(Telerik.Charting.Styles.ChartAxisVisibility.False, d.nesbatjari_chart.PlotArea.YAxis.Visible)

@@ -7,7 +7,21 @@ Namespace Telerik.WinControls
         Public Property BackColor As Color
         Public Property ForeColor As Color
         Public Property Font As Font
+        Public Shared ReadOnly FontProperty As New RadProperty
+
+        ''' <summary>Drops the value set on this element, so the grid's own shows again.</summary>
+        Public Sub ResetValue(ByVal [property] As RadProperty, ByVal flags As ValueResetFlags)
+            If [property] Is FontProperty Then Font = Nothing
+        End Sub
     End Class
+
+    ''' <summary>Names one property of an element, for ResetValue.</summary>
+    Public NotInheritable Class RadProperty
+    End Class
+
+    Public Enum ValueResetFlags
+        Local = 1
+    End Enum
 End Namespace
 
 Namespace Telerik.WinControls.UI

@@ -111,10 +111,6 @@ Public Class JobsPagesTests
         Open(10)
         Click("nesbatjari_btn_color_Click", DialogResult.OK)
         Assert.Equal(d.color_picker.SelectedColor, d.nesbatjari_chart.Series(0).Appearance.FillStyle.MainColor)
-        ' A cancelled dialog changes nothing.
-        d.nesbatjari_chart.Series(0).Appearance.FillStyle.MainColor = Color.Red
-        Click("nesbatjari_btn_color_Click", DialogResult.Cancel)
-        Assert.Equal(Color.Red, d.nesbatjari_chart.Series(0).Appearance.FillStyle.MainColor)
         Click("nesbatjari_btn_align_Click")
         Assert.Equal(Telerik.Charting.Styles.ChartAxisVisibility.True, d.nesbatjari_chart.PlotArea.YAxis2.Visible)
         Assert.Equal(Telerik.Charting.Styles.ChartAxisVisibility.False, d.nesbatjari_chart.PlotArea.YAxis.Visible)

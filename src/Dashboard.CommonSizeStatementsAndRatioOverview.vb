@@ -59,30 +59,22 @@ Partial Public Class Dashboard
             ' CellFormattingSubName_error.
             If UI_GridFormatting_active(4) = True Then
 
-                Static fon As Object = New Font("B Nazanin", 12, FontStyle.Bold)
-                Dim lightslateblue As Color = Color.MediumBlue
-                Dim lightcyan As Color = Color.AliceBlue
-                Dim Lavenderblush As Color = Color.YellowGreen
-                Dim bg As Color = Color.LavenderBlush
-                Dim fr As Color = Color.DarkRed
-                Dim bg_disabled As Color = Color.LightCyan
-                Dim forecolor_btn_disabled As Color = Color.DarkMagenta
-                Dim YellowColor As Color = Color.FromArgb(0, 0, 0)
-                Dim LemonChiffon As Color = Color.FromArgb(255, 255, 153)
+                Static BoldFont As New Font("B Nazanin", 12, FontStyle.Bold)
+                Dim headingBack As Color = Color.YellowGreen
 
                 ' Telerik reuses cell elements while scrolling. Colours are therefore reset on
                 ' every call before any row-specific styling, or a highlight would carry over to
                 ' whatever row reuses the element.
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, VisualElement).BackColor = Color.Transparent
-                CType(e.CellElement, VisualElement).ForeColor = Color.Black
-                CType(e.CellElement, VisualElement).ResetValue(LightVisualElement.FontProperty, ValueResetFlags.Local)
+                e.CellElement.DrawFill = True
+                e.CellElement.BackColor = Color.Transparent
+                e.CellElement.ForeColor = Color.Black
+                e.CellElement.ResetValue(LightVisualElement.FontProperty, ValueResetFlags.Local)
 
-                Dim element As Integer = e.CellElement.RowIndex
+                Dim rowIndex As Integer = e.CellElement.RowIndex
                 ' Row 0 is the transposed period row whose values also became the column headers.
-                If element = 0 Then
-                    CType(e.CellElement, VisualElement).BackColor = Lavenderblush
-                    CType(e.CellElement, VisualElement).Font = fon
+                If rowIndex = 0 Then
+                    e.CellElement.BackColor = headingBack
+                    e.CellElement.Font = BoldFont
                 End If
 
             End If
@@ -175,51 +167,51 @@ Partial Public Class Dashboard
         Try
             If UI_GridFormatting_active(5) = True Then
 
-                Static fon As Object = New Font("B Nazanin", 12, FontStyle.Bold)
-                Dim lightslateblue As Color = Color.MediumBlue
-                Dim lightcyan As Color = Color.AliceBlue
-                Dim Lavenderblush As Color = Color.YellowGreen
-                Dim bg As Color = Color.LavenderBlush
-                Dim fr As Color = Color.DarkRed
-                Dim bg_disabled As Color = Color.LightCyan
-                Dim forecolor_btn_disabled As Color = Color.DarkMagenta
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, VisualElement).BackColor = Color.Transparent
-                CType(e.CellElement, VisualElement).ForeColor = Color.Black
-                CType(e.CellElement, VisualElement).ResetValue(LightVisualElement.FontProperty, ValueResetFlags.Local)
+                Static BoldFont As New Font("B Nazanin", 12, FontStyle.Bold)
+                Dim accentFore As Color = Color.MediumBlue
+                Dim accentBack As Color = Color.AliceBlue
+                Dim headingBack As Color = Color.YellowGreen
+                Dim totalBack As Color = Color.LavenderBlush
+                Dim totalFore As Color = Color.DarkRed
+                Dim sectionBack As Color = Color.LightCyan
+                Dim sectionFore As Color = Color.DarkMagenta
+                e.CellElement.DrawFill = True
+                e.CellElement.BackColor = Color.Transparent
+                e.CellElement.ForeColor = Color.Black
+                e.CellElement.ResetValue(LightVisualElement.FontProperty, ValueResetFlags.Local)
 
                 ' These indices assume the five headings inserted in fetch_taraznamehammeghyas. 1,
                 ' 12, 20, 32 and 37 are the headings. 11, 19, 31, 36 and 48 are the section totals
                 ' just above the next heading or at the end.
                 Select Case e.CellElement.RowIndex
                     Case 0
-                        CType(e.CellElement, VisualElement).BackColor = Lavenderblush
-                        CType(e.CellElement, VisualElement).Font = fon
+                        e.CellElement.BackColor = headingBack
+                        e.CellElement.Font = BoldFont
                     Case 1
-                        CType(e.CellElement, VisualElement).Font = fon
+                        e.CellElement.Font = BoldFont
                     Case 11
-                        CType(e.CellElement, VisualElement).BackColor = lightcyan
-                        CType(e.CellElement, VisualElement).ForeColor = lightslateblue
+                        e.CellElement.BackColor = accentBack
+                        e.CellElement.ForeColor = accentFore
                     Case 12
-                        CType(e.CellElement, VisualElement).Font = fon
+                        e.CellElement.Font = BoldFont
                     Case 19
-                        CType(e.CellElement, VisualElement).BackColor = lightcyan
-                        CType(e.CellElement, VisualElement).ForeColor = lightslateblue
+                        e.CellElement.BackColor = accentBack
+                        e.CellElement.ForeColor = accentFore
                     Case 20
-                        CType(e.CellElement, VisualElement).Font = fon
+                        e.CellElement.Font = BoldFont
                     Case 31
-                        CType(e.CellElement, VisualElement).BackColor = bg
-                        CType(e.CellElement, VisualElement).ForeColor = fr
+                        e.CellElement.BackColor = totalBack
+                        e.CellElement.ForeColor = totalFore
                     Case 32
-                        CType(e.CellElement, VisualElement).Font = fon
+                        e.CellElement.Font = BoldFont
                     Case 36
-                        CType(e.CellElement, VisualElement).BackColor = bg
-                        CType(e.CellElement, VisualElement).ForeColor = fr
+                        e.CellElement.BackColor = totalBack
+                        e.CellElement.ForeColor = totalFore
                     Case 37
-                        CType(e.CellElement, VisualElement).Font = fon
+                        e.CellElement.Font = BoldFont
                     Case 48
-                        CType(e.CellElement, VisualElement).BackColor = bg_disabled
-                        CType(e.CellElement, VisualElement).ForeColor = forecolor_btn_disabled
+                        e.CellElement.BackColor = sectionBack
+                        e.CellElement.ForeColor = sectionFore
                 End Select
             End If
         Catch
@@ -305,42 +297,39 @@ Partial Public Class Dashboard
     Private Sub soodozianhammeghyasgrid_CellFormatting(ByVal sender As Object, ByVal e As CellFormattingEventArgs) Handles soodozianhammeghyasgrid.CellFormatting
         Try
             If UI_GridFormatting_active(6) = True Then
-                Static fon As Object = New Font("B Nazanin", 12, FontStyle.Bold)
-                Dim lightslateblue As Color = Color.MediumBlue
-                Dim lightcyan As Color = Color.AliceBlue
-                Dim Lavenderblush As Color = Color.YellowGreen
-                Dim bg As Color = Color.LavenderBlush
-                Dim fr As Color = Color.DarkRed
-                Dim bg_disabled As Color = Color.LightCyan
-                Dim forecolor_btn_disabled As Color = Color.DarkMagenta
-                Dim YellowColor As Color = Color.FromArgb(0, 0, 0)
-                Dim LemonChiffon As Color = Color.FromArgb(255, 255, 153)
-                CType(e.CellElement, LightVisualElement).DrawFill = True
-                CType(e.CellElement, VisualElement).BackColor = Color.Transparent
-                CType(e.CellElement, VisualElement).ForeColor = Color.Black
-                CType(e.CellElement, VisualElement).ResetValue(LightVisualElement.FontProperty, ValueResetFlags.Local)
+                Static BoldFont As New Font("B Nazanin", 12, FontStyle.Bold)
+                Dim accentFore As Color = Color.MediumBlue
+                Dim accentBack As Color = Color.AliceBlue
+                Dim headingBack As Color = Color.YellowGreen
+                Dim totalBack As Color = Color.LavenderBlush
+                Dim totalFore As Color = Color.DarkRed
+                Dim highlightBack As Color = Color.FromArgb(255, 255, 153)
+                e.CellElement.DrawFill = True
+                e.CellElement.BackColor = Color.Transparent
+                e.CellElement.ForeColor = Color.Black
+                e.CellElement.ResetValue(LightVisualElement.FontProperty, ValueResetFlags.Local)
 
                 ' Case 4, 8 and 14 depend on the heading positions in Fetch_soodozianhammeghyas.
                 ' Moving a heading or adding a selected column shifts which rows get highlighted.
                 Select Case e.CellElement.RowIndex
                     Case 0
-                        CType(e.CellElement, VisualElement).BackColor = Lavenderblush
-                        CType(e.CellElement, VisualElement).Font = fon
+                        e.CellElement.BackColor = headingBack
+                        e.CellElement.Font = BoldFont
                     Case 4
-                        CType(e.CellElement, VisualElement).BackColor = lightcyan
-                        CType(e.CellElement, VisualElement).ForeColor = lightslateblue
+                        e.CellElement.BackColor = accentBack
+                        e.CellElement.ForeColor = accentFore
                     Case 8
-                        CType(e.CellElement, VisualElement).BackColor = lightcyan
-                        CType(e.CellElement, VisualElement).ForeColor = lightslateblue
+                        e.CellElement.BackColor = accentBack
+                        e.CellElement.ForeColor = accentFore
                     Case 14
-                        CType(e.CellElement, VisualElement).BackColor = LemonChiffon
-                        CType(e.CellElement, VisualElement).ForeColor = lightslateblue
+                        e.CellElement.BackColor = highlightBack
+                        e.CellElement.ForeColor = accentFore
                     Case 15
-                        CType(e.CellElement, VisualElement).BackColor = bg
-                        CType(e.CellElement, VisualElement).ForeColor = fr
+                        e.CellElement.BackColor = totalBack
+                        e.CellElement.ForeColor = totalFore
                     Case 17
-                        CType(e.CellElement, VisualElement).BackColor = bg
-                        CType(e.CellElement, VisualElement).ForeColor = fr
+                        e.CellElement.BackColor = totalBack
+                        e.CellElement.ForeColor = totalFore
                 End Select
             End If
         Catch

@@ -128,28 +128,18 @@ Partial Public Class Dashboard
     Private Sub editgrid_CellFormatting(ByVal sender As Object, ByVal e As CellFormattingEventArgs) Handles editgrid.CellFormatting
         Try
             If UI_GridFormatting_active(9) = True Then
-                Static guiFont As Object = New Font("B Nazanin", 12, FontStyle.Bold)
+                Static BoldFont As New Font("B Nazanin", 12, FontStyle.Bold)
 
-                Dim Color1 As New Color
-                Dim color2 As New Color
-                Dim divident As New Color
-                Dim divisor As New Color
-                Dim divisorBack As New Color
-                Dim divisorFore As New Color
-
-                Color1 = Color.MediumBlue
-                color2 = Color.AliceBlue
-                divident = Color.YellowGreen
-                divisor = Color.LavenderBlush
-
-                divisor = Color.DarkRed
-                divisorBack = Color.Lavender
-                divisorFore = Color.DarkMagenta
+                Dim accentFore As Color = Color.MediumBlue
+                Dim accentBack As Color = Color.AliceBlue
+                Dim headingBack As Color = Color.YellowGreen
+                Dim sectionBack As Color = Color.Lavender
+                Dim sectionFore As Color = Color.DarkMagenta
 
 
                 ' Cell elements are reused while the grid scrolls, so colors are reset on every
                 ' call. Otherwise a recycled element keeps a heading's colors.
-                CType(e.CellElement, LightVisualElement).DrawFill = True
+                e.CellElement.DrawFill = True
                 e.CellElement.BackColor = Color.Transparent
                 e.CellElement.ForeColor = Color.Black
                 e.CellElement.ResetValue(LightVisualElement.FontProperty, ValueResetFlags.Local)
@@ -166,71 +156,71 @@ Partial Public Class Dashboard
                 ' here leaves the wrong row locked and colored.
                 Select Case e.CellElement.RowIndex
                     Case 0
-                        e.CellElement.Font = guiFont
+                        e.CellElement.Font = BoldFont
                         e.Row.Cells(1).ReadOnly = True
                     Case 1
-                        e.CellElement.Font = guiFont
-                        e.CellElement.BackColor = divident
+                        e.CellElement.Font = BoldFont
+                        e.CellElement.BackColor = headingBack
                         e.Row.Cells(1).ReadOnly = True
                     Case 2
-                        e.CellElement.BackColor = color2
-                        e.CellElement.ForeColor = Color1
+                        e.CellElement.BackColor = accentBack
+                        e.CellElement.ForeColor = accentFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 12
-                        e.CellElement.BackColor = divisorBack
-                        e.CellElement.ForeColor = divisorFore
+                        e.CellElement.BackColor = sectionBack
+                        e.CellElement.ForeColor = sectionFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 13
-                        e.CellElement.BackColor = color2
-                        e.CellElement.ForeColor = Color1
+                        e.CellElement.BackColor = accentBack
+                        e.CellElement.ForeColor = accentFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 20
-                        e.CellElement.BackColor = divisorBack
-                        e.CellElement.ForeColor = divisorFore
+                        e.CellElement.BackColor = sectionBack
+                        e.CellElement.ForeColor = sectionFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 21
-                        e.CellElement.BackColor = color2
-                        e.CellElement.ForeColor = Color1
+                        e.CellElement.BackColor = accentBack
+                        e.CellElement.ForeColor = accentFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 32
-                        e.CellElement.BackColor = divisorBack
-                        e.CellElement.ForeColor = divisorFore
+                        e.CellElement.BackColor = sectionBack
+                        e.CellElement.ForeColor = sectionFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 33
-                        e.CellElement.BackColor = color2
-                        e.CellElement.ForeColor = Color1
+                        e.CellElement.BackColor = accentBack
+                        e.CellElement.ForeColor = accentFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 37
-                        e.CellElement.BackColor = divisorBack
-                        e.CellElement.ForeColor = divisorFore
+                        e.CellElement.BackColor = sectionBack
+                        e.CellElement.ForeColor = sectionFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 38
-                        e.CellElement.BackColor = color2
-                        e.CellElement.ForeColor = Color1
+                        e.CellElement.BackColor = accentBack
+                        e.CellElement.ForeColor = accentFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 49
-                        e.CellElement.BackColor = divisorBack
-                        e.CellElement.ForeColor = divisorFore
+                        e.CellElement.BackColor = sectionBack
+                        e.CellElement.ForeColor = sectionFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 54
-                        e.CellElement.Font = guiFont
-                        e.CellElement.BackColor = divident
+                        e.CellElement.Font = BoldFont
+                        e.CellElement.BackColor = headingBack
                         e.Row.Cells(1).ReadOnly = True
                     Case 56
-                        e.CellElement.BackColor = divisorBack
-                        e.CellElement.ForeColor = divisorFore
+                        e.CellElement.BackColor = sectionBack
+                        e.CellElement.ForeColor = sectionFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 58
-                        e.CellElement.BackColor = divisorBack
-                        e.CellElement.ForeColor = divisorFore
+                        e.CellElement.BackColor = sectionBack
+                        e.CellElement.ForeColor = sectionFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 61
-                        e.CellElement.BackColor = divisorBack
-                        e.CellElement.ForeColor = divisorFore
+                        e.CellElement.BackColor = sectionBack
+                        e.CellElement.ForeColor = sectionFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 65
-                        e.CellElement.Font = guiFont
-                        e.CellElement.BackColor = divident
+                        e.CellElement.Font = BoldFont
+                        e.CellElement.BackColor = headingBack
                         e.Row.Cells(1).ReadOnly = True
                 End Select
             End If

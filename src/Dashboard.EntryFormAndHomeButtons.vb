@@ -148,18 +148,16 @@ Partial Public Class Dashboard
         Try
             ' Formatting runs only while the first flag is set.
             If UI_GridFormatting_active(0) Then
-                Static fnt As Object = New Font("B Nazanin", 12, FontStyle.Bold)
-                Dim numberColor2 As Color = System.Drawing.Color.MediumBlue
-                Dim numberColor3 As Color = System.Drawing.Color.AliceBlue
-                Dim numberColor1 As Color = System.Drawing.Color.YellowGreen
-                Dim numberColorB As Color = System.Drawing.Color.LavenderBlush
-                Dim numberColorA As Color = System.Drawing.Color.DarkRed
-                Dim numberColorD As Color = System.Drawing.Color.Lavender
-                Dim numberColorC As Color = System.Drawing.Color.DarkMagenta
+                Static BoldFont As New Font("B Nazanin", 12, FontStyle.Bold)
+                Dim accentFore As Color = System.Drawing.Color.MediumBlue
+                Dim accentBack As Color = System.Drawing.Color.AliceBlue
+                Dim headingBack As Color = System.Drawing.Color.YellowGreen
+                Dim sectionBack As Color = System.Drawing.Color.Lavender
+                Dim sectionFore As Color = System.Drawing.Color.DarkMagenta
                 ' Cell elements are reused as the grid scrolls, so the colours are reset on every
                 ' call. Otherwise a highlight from a total row would stay on whatever row reuses
                 ' that element.
-                CType(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
+                e.CellElement.DrawFill = True
                 e.CellElement.BackColor = System.Drawing.Color.Transparent
                 e.CellElement.ForeColor = System.Drawing.Color.Black
                 e.CellElement.ResetValue(LightVisualElement.FontProperty, ValueResetFlags.Local)
@@ -170,72 +168,72 @@ Partial Public Class Dashboard
                     ' Row 0 is bold but its value cell stays editable, because the financial
                     ' period is typed there.
                     Case 0
-                        e.CellElement.Font = fnt
+                        e.CellElement.Font = BoldFont
                     ' The rows below are headings and subtotals. Their value cells are read-only,
                     ' and importbtn2_Click skips them when saving.
                     Case 1
-                        e.CellElement.Font = fnt
-                        e.CellElement.BackColor = numberColor1
+                        e.CellElement.Font = BoldFont
+                        e.CellElement.BackColor = headingBack
                         e.Row.Cells(1).ReadOnly = True
                     Case 2
-                        e.CellElement.BackColor = numberColor3
-                        e.CellElement.ForeColor = numberColor2
+                        e.CellElement.BackColor = accentBack
+                        e.CellElement.ForeColor = accentFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 12
-                        e.CellElement.BackColor = numberColorD
-                        e.CellElement.ForeColor = numberColorC
+                        e.CellElement.BackColor = sectionBack
+                        e.CellElement.ForeColor = sectionFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 13
-                        e.CellElement.BackColor = numberColor3
-                        e.CellElement.ForeColor = numberColor2
+                        e.CellElement.BackColor = accentBack
+                        e.CellElement.ForeColor = accentFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 20
-                        e.CellElement.BackColor = numberColorD
-                        e.CellElement.ForeColor = numberColorC
+                        e.CellElement.BackColor = sectionBack
+                        e.CellElement.ForeColor = sectionFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 21
-                        e.CellElement.BackColor = numberColor3
-                        e.CellElement.ForeColor = numberColor2
+                        e.CellElement.BackColor = accentBack
+                        e.CellElement.ForeColor = accentFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 32
-                        e.CellElement.BackColor = numberColorD
-                        e.CellElement.ForeColor = numberColorC
+                        e.CellElement.BackColor = sectionBack
+                        e.CellElement.ForeColor = sectionFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 33
-                        e.CellElement.BackColor = numberColor3
-                        e.CellElement.ForeColor = numberColor2
+                        e.CellElement.BackColor = accentBack
+                        e.CellElement.ForeColor = accentFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 37
-                        e.CellElement.BackColor = numberColorD
-                        e.CellElement.ForeColor = numberColorC
+                        e.CellElement.BackColor = sectionBack
+                        e.CellElement.ForeColor = sectionFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 38
-                        e.CellElement.BackColor = numberColor3
-                        e.CellElement.ForeColor = numberColor2
+                        e.CellElement.BackColor = accentBack
+                        e.CellElement.ForeColor = accentFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 49
-                        e.CellElement.BackColor = numberColorD
-                        e.CellElement.ForeColor = numberColorC
+                        e.CellElement.BackColor = sectionBack
+                        e.CellElement.ForeColor = sectionFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 54
-                        e.CellElement.Font = fnt
-                        e.CellElement.BackColor = numberColor1
+                        e.CellElement.Font = BoldFont
+                        e.CellElement.BackColor = headingBack
                         e.Row.Cells(1).ReadOnly = True
                     Case 56
-                        e.CellElement.BackColor = numberColorD
-                        e.CellElement.ForeColor = numberColorC
+                        e.CellElement.BackColor = sectionBack
+                        e.CellElement.ForeColor = sectionFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 58
-                        e.CellElement.BackColor = numberColorD
-                        e.CellElement.ForeColor = numberColorC
+                        e.CellElement.BackColor = sectionBack
+                        e.CellElement.ForeColor = sectionFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 61
-                        e.CellElement.BackColor = numberColorD
-                        e.CellElement.ForeColor = numberColorC
+                        e.CellElement.BackColor = sectionBack
+                        e.CellElement.ForeColor = sectionFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 65
-                        e.CellElement.Font = fnt
-                        e.CellElement.BackColor = numberColor1
+                        e.CellElement.Font = BoldFont
+                        e.CellElement.BackColor = headingBack
                         e.Row.Cells(1).ReadOnly = True
                 End Select
             End If

@@ -117,19 +117,13 @@ Partial Public Class Dashboard
             ' look. Index 7 belongs to this grid and index 8 to InstGrid, so both arrays need at
             ' least nine elements.
             If UI_GridFormatting_active(7) = True Then
-                Static BoldFont = New Font("B Nazanin", 12, FontStyle.Bold)
-                Dim a As Color = Color.MediumBlue
-                Dim e_c As Color = Color.AliceBlue
-                Dim dc As Color = Color.YellowGreen
-                Dim f As Color = Color.LavenderBlush
-                Dim b As Color = Color.DarkRed
-                Dim c As Color = Color.LightCyan
-                Dim d As Color = Color.DarkMagenta
+                Static BoldFont As New Font("B Nazanin", 12, FontStyle.Bold)
+                Dim headingBack As Color = Color.YellowGreen
 
                 ' Telerik reuses cell elements for other rows while the grid scrolls. Any property
                 ' a case below sets must be reset here first, or styling carries over to unrelated
                 ' rows.
-                DirectCast(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = False
+                e.CellElement.DrawFill = False
                 e.CellElement.BackColor = Color.Transparent
                 e.CellElement.ForeColor = Color.Black
                 e.CellElement.ResetValue(Telerik.WinControls.UI.LightVisualElement.FontProperty, ValueResetFlags.Local)
@@ -137,30 +131,30 @@ Partial Public Class Dashboard
                 ' Only row 0 can carry the image, and only when that column's row-0 Tag is True.
                 ' Every other row has its image cleared.
                 If e.RowIndex <> 0 Then
-                    DirectCast(e.CellElement, Telerik.WinControls.UI.LightVisualElement).Image = Nothing
+                    e.CellElement.Image = Nothing
                 ElseIf nesbathagrid.Rows(0).Cells(e.ColumnIndex).Tag = True Then
-                    DirectCast(e.CellElement, Telerik.WinControls.UI.LightVisualElement).Image = My.Resources._select
+                    e.CellElement.Image = My.Resources._select
                 End If
 
                 Select Case e.CellElement.RowIndex
                     Case 0
-                        DirectCast(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
-                        e.CellElement.BackColor = dc
+                        e.CellElement.DrawFill = True
+                        e.CellElement.BackColor = headingBack
                         e.CellElement.Font = BoldFont
                     Case 1
-                        DirectCast(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
+                        e.CellElement.DrawFill = True
                         e.CellElement.Font = BoldFont
                     Case 9
-                        DirectCast(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
+                        e.CellElement.DrawFill = True
                         e.CellElement.Font = BoldFont
                     Case 20
-                        DirectCast(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
+                        e.CellElement.DrawFill = True
                         e.CellElement.Font = BoldFont
                     Case 26
-                        DirectCast(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
+                        e.CellElement.DrawFill = True
                         e.CellElement.Font = BoldFont
                     Case 35
-                        DirectCast(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
+                        e.CellElement.DrawFill = True
                         e.CellElement.Font = BoldFont
                     Case 36
                         If e.CellElement.ColumnIndex > 0 Then
@@ -175,10 +169,10 @@ Partial Public Class Dashboard
                             e.CellElement.Value = Format(Double.Parse(e.CellElement.Value.ToString, System.Globalization.NumberStyles.Any), "N0")
                         End If
                     Case 40
-                        DirectCast(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
+                        e.CellElement.DrawFill = True
                         e.CellElement.Font = BoldFont
                     Case 46
-                        DirectCast(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
+                        e.CellElement.DrawFill = True
                         e.CellElement.Font = BoldFont
                     Case 48
                         If e.CellElement.ColumnIndex > 0 Then
@@ -206,17 +200,15 @@ Partial Public Class Dashboard
     Private Sub InstGrid_CellFormatting(sender As Object, e As Telerik.WinControls.UI.CellFormattingEventArgs) Handles InstGrid.CellFormatting
         Try
             If UI_GridFormatting_active(8) = True Then
-                Static BoldFont = New Font("B Nazanin", 12, FontStyle.Bold)
-                Dim a As Color = Color.MediumBlue
-                Dim e_c As Color = Color.AliceBlue
-                Dim dc As Color = Color.YellowGreen
-                Dim f As Color = Color.LavenderBlush
-                Dim b As Color = Color.DarkRed
-                Dim c As Color = Color.Lavender
-                Dim d As Color = Color.DarkMagenta
+                Static BoldFont As New Font("B Nazanin", 12, FontStyle.Bold)
+                Dim accentFore As Color = Color.MediumBlue
+                Dim accentBack As Color = Color.AliceBlue
+                Dim headingBack As Color = Color.YellowGreen
+                Dim sectionBack As Color = Color.Lavender
+                Dim sectionFore As Color = Color.DarkMagenta
                 ' Unlike nesbathagrid, fill is always drawn here, so the BackColor set below is
                 ' visible on every row.
-                DirectCast(e.CellElement, Telerik.WinControls.UI.LightVisualElement).DrawFill = True
+                e.CellElement.DrawFill = True
                 e.CellElement.BackColor = Color.Transparent
                 e.CellElement.ForeColor = Color.Black
                 e.CellElement.ResetValue(Telerik.WinControls.UI.LightVisualElement.FontProperty, ValueResetFlags.Local)
@@ -231,67 +223,67 @@ Partial Public Class Dashboard
                         e.CellElement.Font = BoldFont
                     Case 1
                         e.CellElement.Font = BoldFont
-                        e.CellElement.BackColor = dc
+                        e.CellElement.BackColor = headingBack
                         e.Row.Cells(1).ReadOnly = True
                     Case 2
-                        e.CellElement.BackColor = e_c
-                        e.CellElement.ForeColor = a
+                        e.CellElement.BackColor = accentBack
+                        e.CellElement.ForeColor = accentFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 12
-                        e.CellElement.BackColor = c
-                        e.CellElement.ForeColor = d
+                        e.CellElement.BackColor = sectionBack
+                        e.CellElement.ForeColor = sectionFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 13
-                        e.CellElement.BackColor = e_c
-                        e.CellElement.ForeColor = a
+                        e.CellElement.BackColor = accentBack
+                        e.CellElement.ForeColor = accentFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 20
-                        e.CellElement.BackColor = c
-                        e.CellElement.ForeColor = d
+                        e.CellElement.BackColor = sectionBack
+                        e.CellElement.ForeColor = sectionFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 21
-                        e.CellElement.BackColor = e_c
-                        e.CellElement.ForeColor = a
+                        e.CellElement.BackColor = accentBack
+                        e.CellElement.ForeColor = accentFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 32
-                        e.CellElement.BackColor = c
-                        e.CellElement.ForeColor = d
+                        e.CellElement.BackColor = sectionBack
+                        e.CellElement.ForeColor = sectionFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 33
-                        e.CellElement.BackColor = e_c
-                        e.CellElement.ForeColor = a
+                        e.CellElement.BackColor = accentBack
+                        e.CellElement.ForeColor = accentFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 37
-                        e.CellElement.BackColor = c
-                        e.CellElement.ForeColor = d
+                        e.CellElement.BackColor = sectionBack
+                        e.CellElement.ForeColor = sectionFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 38
-                        e.CellElement.BackColor = e_c
-                        e.CellElement.ForeColor = a
+                        e.CellElement.BackColor = accentBack
+                        e.CellElement.ForeColor = accentFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 49
-                        e.CellElement.BackColor = c
-                        e.CellElement.ForeColor = d
+                        e.CellElement.BackColor = sectionBack
+                        e.CellElement.ForeColor = sectionFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 54
                         e.CellElement.Font = BoldFont
-                        e.CellElement.BackColor = dc
+                        e.CellElement.BackColor = headingBack
                         e.Row.Cells(1).ReadOnly = True
                     Case 56
-                        e.CellElement.BackColor = c
-                        e.CellElement.ForeColor = d
+                        e.CellElement.BackColor = sectionBack
+                        e.CellElement.ForeColor = sectionFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 58
-                        e.CellElement.BackColor = c
-                        e.CellElement.ForeColor = d
+                        e.CellElement.BackColor = sectionBack
+                        e.CellElement.ForeColor = sectionFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 61
-                        e.CellElement.BackColor = c
-                        e.CellElement.ForeColor = d
+                        e.CellElement.BackColor = sectionBack
+                        e.CellElement.ForeColor = sectionFore
                         e.Row.Cells(1).ReadOnly = True
                     Case 65
                         e.CellElement.Font = BoldFont
-                        e.CellElement.BackColor = dc
+                        e.CellElement.BackColor = headingBack
                         e.Row.Cells(1).ReadOnly = True
                 End Select
             End If

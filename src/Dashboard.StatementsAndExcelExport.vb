@@ -17,65 +17,64 @@ Partial Public Class Dashboard
             ' Formatting runs only while slot 1 is True. Both flag arrays must already be
             ' allocated up to index 3 when the grids first format.
             If UI_GridFormatting_active(1) = True Then
-                Static customFont As Object = New Font("B Nazanin", 12, FontStyle.Bold)
+                Static BoldFont As New Font("B Nazanin", 12, FontStyle.Bold)
 
-                Dim currentLightVisual As LightVisualElement = DirectCast(e.CellElement, LightVisualElement)
                 'bool property to do custom drawing for current cell
-                currentLightVisual.DrawFill = True
+                e.CellElement.DrawFill = True
                 'no need to create NEW brush everything upadate if neccesary  just set the properties of your backbrush and set alpha of backcolor lower than 255
-                currentLightVisual.BackColor = Color.Transparent
+                e.CellElement.BackColor = Color.Transparent
                 ' Colors are reset for every cell before the cases below, because the grid reuses
                 ' cell elements while scrolling. A reused element would otherwise keep a previous
                 ' row's colors.
-                currentLightVisual.ForeColor = Color.Black
-                currentLightVisual.ResetValue(LightVisualElement.FontProperty, ValueResetFlags.Local)
-                Dim back_a = Color.MediumBlue
-                Dim back_b = Color.AliceBlue
-                Dim back_c = Color.YellowGreen
-                Dim back_d = Color.LavenderBlush
-                Dim back_d_for = Color.DarkRed
-                Dim back_e = Color.LightCyan
-                Dim back_f_for = Color.DarkMagenta
+                e.CellElement.ForeColor = Color.Black
+                e.CellElement.ResetValue(LightVisualElement.FontProperty, ValueResetFlags.Local)
+                Dim accentFore = Color.MediumBlue
+                Dim accentBack = Color.AliceBlue
+                Dim headingBack = Color.YellowGreen
+                Dim totalBack = Color.LavenderBlush
+                Dim totalFore = Color.DarkRed
+                Dim sectionBack = Color.LightCyan
+                Dim sectionFore = Color.DarkMagenta
                 ' Row indices are positions in the grid as loaded. A change to the rows the
                 ' balance-sheet fetch produces shifts which row gets which style.
                 Select Case e.CellElement.RowIndex
                     Case 0 ' عنوان اصلی
-                        currentLightVisual.BackColor = back_c
-                        currentLightVisual.Font = customFont
+                        e.CellElement.BackColor = headingBack
+                        e.CellElement.Font = BoldFont
                     Case 1 ' عنوان فرعی
-                        currentLightVisual.Font = customFont
+                        e.CellElement.Font = BoldFont
                     Case 11 '  جمع جاری دارایی ها
-                        currentLightVisual.BackColor = back_b
-                        currentLightVisual.ForeColor = back_a
+                        e.CellElement.BackColor = accentBack
+                        e.CellElement.ForeColor = accentFore
                     Case 12 '  جمع دارایی ها
-                        currentLightVisual.Font = customFont
+                        e.CellElement.Font = BoldFont
                     Case 19 '  جمع جاری بدهی ها
-                        currentLightVisual.BackColor = back_b
-                        currentLightVisual.ForeColor = back_a
+                        e.CellElement.BackColor = accentBack
+                        e.CellElement.ForeColor = accentFore
                     Case 20 '  جمع بدهی ها
-                        currentLightVisual.Font = customFont
+                        e.CellElement.Font = BoldFont
                     Case 31 '  جمع حق صاحبان سهام
-                        currentLightVisual.BackColor = back_d
-                        currentLightVisual.ForeColor = back_d_for
+                        e.CellElement.BackColor = totalBack
+                        e.CellElement.ForeColor = totalFore
                     Case 32 '  جمع حق صاحبان سهام و بدهی ها
-                        currentLightVisual.Font = customFont
+                        e.CellElement.Font = BoldFont
                     Case 36 '  جمع حق صاحبان سهام
-                        currentLightVisual.BackColor = back_d
-                        currentLightVisual.ForeColor = back_d_for
+                        e.CellElement.BackColor = totalBack
+                        e.CellElement.ForeColor = totalFore
                     Case 37 '  سرمایه
-                        currentLightVisual.BackColor = back_e
-                        currentLightVisual.ForeColor = back_f_for
+                        e.CellElement.BackColor = sectionBack
+                        e.CellElement.ForeColor = sectionFore
                     Case 38 '  سرمایه
-                        currentLightVisual.Font = customFont
+                        e.CellElement.Font = BoldFont
                     Case 49 '  جمع جاری دارایی ها
-                        currentLightVisual.BackColor = back_e
-                        currentLightVisual.ForeColor = back_f_for
+                        e.CellElement.BackColor = sectionBack
+                        e.CellElement.ForeColor = sectionFore
                     Case 51 '  اطلاعات مالی-جاری
-                        currentLightVisual.BackColor = back_b
-                        currentLightVisual.ForeColor = back_a
+                        e.CellElement.BackColor = accentBack
+                        e.CellElement.ForeColor = accentFore
                     Case 52 '  اطلاعات مالی-ثابت
-                        currentLightVisual.BackColor = back_d
-                        currentLightVisual.ForeColor = back_d_for
+                        e.CellElement.BackColor = totalBack
+                        e.CellElement.ForeColor = totalFore
                 End Select
 
 
@@ -568,46 +567,42 @@ Partial Public Class Dashboard
             ' Uses slot 3 of both flag arrays; slot 1 belongs to the balance-sheet grid and slot 2
             ' to the export cell formatting.
             If UI_GridFormatting_active(3) = True Then
-                Static customFont As Object = New Font("B Nazanin", 12, FontStyle.Bold)
+                Static BoldFont As New Font("B Nazanin", 12, FontStyle.Bold)
 
-                Dim currentLightVisual As LightVisualElement = DirectCast(e.CellElement, LightVisualElement)
                 'bool property to do custom drawing for current cell
-                currentLightVisual.DrawFill = True
+                e.CellElement.DrawFill = True
                 'no need to create NEW brush everything upadate if neccesary  just set the properties of your backbrush and set alpha of backcolor lower than 255
-                currentLightVisual.BackColor = Color.Transparent
-                currentLightVisual.ForeColor = Color.Black
-                currentLightVisual.ResetValue(LightVisualElement.FontProperty, ValueResetFlags.Local)
-                Dim back_a = Color.MediumBlue
-                Dim back_b = Color.AliceBlue
-                Dim back_c = Color.YellowGreen
-                Dim back_d = Color.LavenderBlush
-                Dim back_d_for = Color.DarkRed
-                Dim back_e = Color.LightCyan
-                Dim back_f_for = Color.DarkMagenta
-                Dim back_gradiant = Color.FromArgb(0, 0, 0)
-                Dim back_gradiant_end = Color.FromArgb(255, 255, 153)
+                e.CellElement.BackColor = Color.Transparent
+                e.CellElement.ForeColor = Color.Black
+                e.CellElement.ResetValue(LightVisualElement.FontProperty, ValueResetFlags.Local)
+                Dim accentFore = Color.MediumBlue
+                Dim accentBack = Color.AliceBlue
+                Dim headingBack = Color.YellowGreen
+                Dim totalBack = Color.LavenderBlush
+                Dim totalFore = Color.DarkRed
+                Dim highlightBack = Color.FromArgb(255, 255, 153)
                 ' These row numbers match the grid after the four rows inserted in
                 ' Fetch_soodozian, not the raw query result.
                 Select Case e.CellElement.RowIndex
                     Case 0 ' عنوان اصلی
-                        currentLightVisual.BackColor = back_c
-                        currentLightVisual.Font = customFont
+                        e.CellElement.BackColor = headingBack
+                        e.CellElement.Font = BoldFont
 
                     Case 4 '   سود ناویژه عملیاتی
-                        currentLightVisual.BackColor = back_b
-                        currentLightVisual.ForeColor = back_a
+                        e.CellElement.BackColor = accentBack
+                        e.CellElement.ForeColor = accentFore
                     Case 8 '   سود خالص عملیاتی
-                        currentLightVisual.BackColor = back_b
-                        currentLightVisual.ForeColor = back_a
+                        e.CellElement.BackColor = accentBack
+                        e.CellElement.ForeColor = accentFore
                     Case 14 '   سود خالص قبل از کسر مالیات
-                        currentLightVisual.BackColor = back_gradiant_end
-                        currentLightVisual.ForeColor = back_a
+                        e.CellElement.BackColor = highlightBack
+                        e.CellElement.ForeColor = accentFore
                     Case 15   ' سود خالص
-                        currentLightVisual.BackColor = back_d
-                        currentLightVisual.ForeColor = back_d_for
+                        e.CellElement.BackColor = totalBack
+                        e.CellElement.ForeColor = totalFore
                     Case 17  ' سود خالص
-                        currentLightVisual.BackColor = back_d
-                        currentLightVisual.ForeColor = back_d_for
+                        e.CellElement.BackColor = totalBack
+                        e.CellElement.ForeColor = totalFore
 
                 End Select
 

@@ -27,8 +27,7 @@ Partial Public Class Dashboard
             con.Close()
 
             Dim i As Integer
-            Dim data_info_T As New DataTable
-            data_info_T = TransposeTBLCurrency(data_info.Tables(0))
+            Dim data_info_T As DataTable = TransposeTBLCurrency(data_info.Tables(0))
             motefareghegrid.DataSource = data_info_T
             For i = 0 To motefareghegrid.Columns.Count - 1
                 motefareghegrid.Columns(i).MinWidth = 150 'fix width
@@ -120,8 +119,7 @@ Partial Public Class Dashboard
             con.Close()
 
             Dim i As Integer
-            Dim data_info_T As New DataTable
-            data_info_T = TransposeTBL(data_info.Tables(0))
+            Dim data_info_T As DataTable = TransposeTBL(data_info.Tables(0))
             taraznamehammeghyasgrid.DataSource = data_info_T
             For i = 0 To taraznamehammeghyasgrid.Columns.Count - 1
                 taraznamehammeghyasgrid.Columns(i).MinWidth = 150 'fix width
@@ -247,8 +245,7 @@ Partial Public Class Dashboard
             con.Close()
 
             Dim i As Integer
-            Dim data_info_T As New DataTable
-            data_info_T = TransposeTBL(data_info.Tables(0))
+            Dim data_info_T As DataTable = TransposeTBL(data_info.Tables(0))
             soodozianhammeghyasgrid.DataSource = data_info_T
             For i = 0 To soodozianhammeghyasgrid.Columns.Count - 1
                 soodozianhammeghyasgrid.Columns(i).MinWidth = 150 'fix width
@@ -364,8 +361,7 @@ Partial Public Class Dashboard
             con.Close()
 
             Dim i As Integer
-            Dim data_info_T As New DataTable
-            data_info_T = TransposeTBL(data_info.Tables(0))
+            Dim data_info_T As DataTable = TransposeTBL(data_info.Tables(0))
             nesbathagrid.DataSource = data_info_T
             For i = 0 To nesbathagrid.Columns.Count - 1
                 nesbathagrid.Columns(i).MinWidth = 150 'fix width

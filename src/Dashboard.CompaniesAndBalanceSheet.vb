@@ -39,13 +39,13 @@ Partial Public Class Dashboard
             Case "1"
                 Try
                     ' Only a zero-length name is rejected; a name of spaces passes.
-                    If compNametxt.Text.ToString().Length > 0 Then
+                    If compNametxt.Text.Length > 0 Then
                         con.Open()
 
                         Dim strSql As String = "INSERT INTO company(name,comments) VALUES(@name,@comments)"
                         Using cmd As OleDbCommand = New OleDbCommand(strSql, con)
-                            cmd.Parameters.AddWithValue("@name", compNametxt.Text.ToString())
-                            cmd.Parameters.AddWithValue("@comments", compCommenttxt.Text.ToString())
+                            cmd.Parameters.AddWithValue("@name", compNametxt.Text)
+                            cmd.Parameters.AddWithValue("@comments", compCommenttxt.Text)
                             cmd.ExecuteNonQuery()
                         End Using
 
@@ -72,13 +72,13 @@ Partial Public Class Dashboard
                     ' so the rule depends on Companies_ds being current. The refresh in Finally
                     ' keeps it current after each change.
                     If Companies_ds.Tables(0).Rows.Count < 1 Then
-                        If compNametxt.Text.ToString().Length > 0 Then
+                        If compNametxt.Text.Length > 0 Then
                             con.Open()
 
                             Dim strSql As String = "INSERT INTO company(name,comments) VALUES(@name,@comments)"
                             Using cmd As OleDbCommand = New OleDbCommand(strSql, con)
-                                cmd.Parameters.AddWithValue("@name", compNametxt.Text.ToString())
-                                cmd.Parameters.AddWithValue("@comments", compCommenttxt.Text.ToString())
+                                cmd.Parameters.AddWithValue("@name", compNametxt.Text)
+                                cmd.Parameters.AddWithValue("@comments", compCommenttxt.Text)
                                 cmd.ExecuteNonQuery()
                             End Using
 
@@ -127,8 +127,8 @@ Partial Public Class Dashboard
             InstCompany2.DataSource = Companies_ds.Tables(0)
             InstCompany2.DisplayMember = "name"
             'edit_balance_company as combo
-            editcomptxt.DataSource = Companies_ds.Tables(0)
-            editcomptxt.DisplayMember = "name"
+            editcomp.DataSource = Companies_ds.Tables(0)
+            editcomp.DisplayMember = "name"
             'viwe_balance_company as combo
             taraznamecomp.DataSource = Companies_ds.Tables(0)
             taraznamecomp.DisplayMember = "name"
@@ -320,15 +320,15 @@ Partial Public Class Dashboard
     Private Sub compEditbtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles compEditbtn.Click
         Try
             If SoftwareVersion <> "3" Then
-                If compnametxt1.Text.ToString().Length > 0 Then
+                If compnametxt1.Text.Length > 0 Then
                     con.Open()
 
                     Dim strSql As String = "UPDATE company SET name=@name,comments=@comments where ID=@ID"
                     Using cmd As OleDbCommand = New OleDbCommand(strSql, con)
                         ' OleDb parameters are matched by position, not by name, so the Add order
                         ' must follow the placeholders in the SQL: name, comments, ID.
-                        cmd.Parameters.AddWithValue("@name", compnametxt1.Text.ToString())
-                        cmd.Parameters.AddWithValue("@comments", compcommenttxt1.Text.ToString())
+                        cmd.Parameters.AddWithValue("@name", compnametxt1.Text)
+                        cmd.Parameters.AddWithValue("@comments", compcommenttxt1.Text)
                         ' Company_ID is the company last picked in compselect1, so edit and delete
                         ' act on that selection.
                         cmd.Parameters.AddWithValue("@ID", Company_ID)
@@ -379,7 +379,7 @@ Partial Public Class Dashboard
                 ' The thread receives its path, title, grid and progress bar only through
                 ' ExportParamObj, so every field must be set before Start.
                 ExportParamObj.path = ExportFolder.FileName
-                ExportParamObj.title = "اطلاعات یکساله ترازنامه " + editcomptxt.Text
+                ExportParamObj.title = "اطلاعات یکساله ترازنامه " + editcomp.Text
                 ExportParamObj.grid = editgrid
                 ExportParamObj.progress = export_progress
 
@@ -392,11 +392,9 @@ Partial Public Class Dashboard
     End Sub
 
     Private Sub compDelbtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles compDelbtn.Click
-        Dim msgboxres As New MsgBoxResult
-
         ' The confirmation comes before the edition check, so the demo edition also asks before
         ' showing its notice.
-        msgboxres = RadMessageBox.Show(Me, "آیا از حذف اطلاعات اطمینان دارید؟", "پیام", MessageBoxButtons.YesNo, RadMessageIcon.Question)
+        Dim msgboxres As MsgBoxResult = RadMessageBox.Show(Me, "آیا از حذف اطلاعات اطمینان دارید؟", "پیام", MessageBoxButtons.YesNo, RadMessageIcon.Question)
 
         ' MsgBoxResult.Yes and DialogResult.Yes share the value 6, so comparing the dialog result
         ' against MsgBoxResult works.
@@ -458,8 +456,7 @@ Partial Public Class Dashboard
             con.Close()
 
             'Must Transpose Datatable
-            Dim dt As New DataTable()
-            dt = TransposeTBLCurrency(ds.Tables(0))
+            Dim dt As DataTable = TransposeTBLCurrency(ds.Tables(0))
 
             ' The banner rows are inserted into dt after binding, and the bound grid shows them
             ' without rebinding.

@@ -19,7 +19,7 @@ Partial Public Class Dashboard
     Dim ds As DataSet = New DataSet()
     Dim Companies_da As OleDbDataAdapter = New OleDbDataAdapter()
     Dim Companies_ds As DataSet = New DataSet()
-    Dim systrayButton As New Telerik.WinControls.UI.RadButtonElement()
+    Dim helpTitleButton As New Telerik.WinControls.UI.RadButtonElement()
     Dim shamsi As New shamsidate()
     Dim ExportParamObj As New ExportSerializeObj()
     ''' <summary>

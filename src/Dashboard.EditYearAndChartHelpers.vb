@@ -18,7 +18,7 @@ Partial Public Class Dashboard
             Dim adapter As New OleDbDataAdapter
             ' Returning here still runs Finally, which only closes the connection if it is not
             ' already closed.
-            If edityeartxt.SelectedIndex = -1 Then Exit Sub
+            If edityearlist.SelectedIndex = -1 Then Exit Sub
 
             If con.State <> ConnectionState.Open Then con.Open()
             strSql = "SELECT financial_period,ca_cash_inventory,ca_short_term_investments,ca_accounts_commercial_d,ca_crave_fmcompanies,ca_crave_fvcompanies,cao_accounts_receivables,ca_iom_goods,ca_orders_prepayments,ca_assets_held_for_sale,nca_long_term_receipts,nca_investment_in_realestate,nca_intangible_assets,nca_evident_fixed,nca_long_term_investments,nca_other_assets,cl_business_accounts_payable,cl_debt_tmember_companies,cl_debt_tother_companies,clo_accounts_documents_paid,cl_prereceptions,cl_tax_saving,cl_proposed_payable_dividends,cl_received_financial_facilities,cl_resources,cl_debts_related_to_assets_held_for_sale,ncl_long_term_payables_accounts,ncl_long_term_financial_facility,ncl_save_employee_benefits,rsh_fund,rsh_raising_capital_in_process,rsh_spend_stocks,rsh_spend_treasury_stock,rsh_legal_reserve,rsh_other_savings,rsh_revaluation_surplus,rsh_difference_foreign_currency_translation,rsh_accumulated_profit,rsh_treasury_stock,ap_first_financial_period,ap_end_financial_period,ar_first_financial_period,ar_end_financial_period,pli_income,pli_cost_of,pli_sales_administrative_general,pli_net_ooperating_income_expenses,pli_financial_costs,pli_net_nonoperating_income_expenses,pli_tax_profit_normal_activities,mi_purchase_assets,mi_cash_operations,mi_long_term_debt_repayment,mi_cash_payable,mi_interest_paid_facilities,mi_inventory_goods,mi_inventory_semi_manufactured_goods,mi_inventory_materials,mi_inventory_first_time_made_goods,mi_inventory_end_time_made_goods,mi_number_shares,mi_income_from_investment,mi_cost_selling_goods,mi_inventory_goods_first_time,mi_inventory_goods_end_time,mi_inventory_materials_first_time,mi_inventory_materials_end_time,mi_inv_semi_manufactured_goods_first_time,mi_inv_semi_manufactured_goods_end_time FROM balance_sheet WHERE company_id=" + Company_ID.ToString + " AND financial_period=?"
@@ -26,10 +26,9 @@ Partial Public Class Dashboard
             adapter = New OleDbDataAdapter(strSql, con)
             ' OLE DB parameters are positional, so this value binds to the single ? and the name
             ' is not used for matching.
-            adapter.SelectCommand.Parameters.AddWithValue("@financial_period", edityeartxt.Items(edityeartxt.SelectedIndex).Value.ToString)
+            adapter.SelectCommand.Parameters.AddWithValue("@financial_period", edityearlist.Items(edityearlist.SelectedIndex).Value.ToString)
             adapter.Fill(ds, "balance_sheet")
-            Dim dttr As New DataTable
-            dttr = TransposeTBL(ds.Tables(0))
+            Dim dttr As DataTable = TransposeTBL(ds.Tables(0))
             editgrid.DataSource = dttr
 
             For i = 0 To editgrid.Columns.Count - 1
@@ -232,8 +231,7 @@ Partial Public Class Dashboard
     End Sub
 
     Private Sub editdelinfobtn_Click(sender As System.Object, e As System.EventArgs) Handles editdelinfobtn.Click
-        Dim recdel As MsgBoxResult = New MsgBoxResult
-        recdel = RadMessageBox.Show(Me, "آیا از حذف اطلاعات اطمینان دارید؟", "پیام", MessageBoxButtons.YesNo, RadMessageIcon.Question)
+        Dim recdel As MsgBoxResult = RadMessageBox.Show(Me, "آیا از حذف اطلاعات اطمینان دارید؟", "پیام", MessageBoxButtons.YesNo, RadMessageIcon.Question)
 
         If recdel = MsgBoxResult.Yes Then
             Dim ds As New DataSet

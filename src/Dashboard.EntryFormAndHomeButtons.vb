@@ -381,8 +381,7 @@ Partial Public Class Dashboard
 
     Private Sub celbtn4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles celbtn4.Click
 
-        Dim popup As MsgBoxResult = Nothing
-        popup = RadMessageBox.Show(Me, "آیا از حذف تمام اطلاعات اطمینان دارید؟ پس از حذف کامل، اطلاعات موجود به هیچ عنوان قابل بازیابی نخواهد بود", "اخطار", MessageBoxButtons.YesNo, Telerik.WinControls.RadMessageIcon.Question)
+        Dim popup As MsgBoxResult = RadMessageBox.Show(Me, "آیا از حذف تمام اطلاعات اطمینان دارید؟ پس از حذف کامل، اطلاعات موجود به هیچ عنوان قابل بازیابی نخواهد بود", "اخطار", MessageBoxButtons.YesNo, Telerik.WinControls.RadMessageIcon.Question)
         ' Only an explicit Yes deletes anything. No leaves the data untouched.
         If popup = MsgBoxResult.Yes Then
             Try

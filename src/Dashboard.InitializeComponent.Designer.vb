@@ -86,11 +86,11 @@ Partial Class Dashboard
         Me.editdelinfobtn = New Telerik.WinControls.UI.RadButton()
         Me.lbedityear = New Telerik.WinControls.UI.RadLabel()
         Me.lbeditcomp = New Telerik.WinControls.UI.RadLabel()
-        Me.editcomptxt = New Telerik.WinControls.UI.RadDropDownList()
+        Me.editcomp = New Telerik.WinControls.UI.RadDropDownList()
         Me.lbedithlp = New Telerik.WinControls.UI.RadLabel()
         Me.editinfobtn = New Telerik.WinControls.UI.RadButton()
         Me.editgrid = New Telerik.WinControls.UI.RadGridView()
-        Me.edityeartxt = New Telerik.WinControls.UI.RadListView()
+        Me.edityearlist = New Telerik.WinControls.UI.RadListView()
         Me.tarazname = New Telerik.WinControls.UI.RadPageViewPage()
         Me.taraznamePrint = New Telerik.WinControls.UI.RadButton()
         Me.lbtarazname = New Telerik.WinControls.UI.RadLabel()
@@ -1473,11 +1473,11 @@ Partial Class Dashboard
         Me.editinfo.Controls.Add(Me.editdelinfobtn)
         Me.editinfo.Controls.Add(Me.lbedityear)
         Me.editinfo.Controls.Add(Me.lbeditcomp)
-        Me.editinfo.Controls.Add(Me.editcomptxt)
+        Me.editinfo.Controls.Add(Me.editcomp)
         Me.editinfo.Controls.Add(Me.lbedithlp)
         Me.editinfo.Controls.Add(Me.editinfobtn)
         Me.editinfo.Controls.Add(Me.editgrid)
-        Me.editinfo.Controls.Add(Me.edityeartxt)
+        Me.editinfo.Controls.Add(Me.edityearlist)
         Me.editinfo.Location = New System.Drawing.Point(5, 34)
         Me.editinfo.Name = "editinfo"
         Me.editinfo.Size = New System.Drawing.Size(1245, 716)
@@ -1498,9 +1498,9 @@ Partial Class Dashboard
         Me.lbeditcomp.Name = "lbeditcomp"
         Me.lbeditcomp.Size = New System.Drawing.Size(100, 24)
         Me.lbeditcomp.Text = "شرکت"
-        Me.editcomptxt.Location = New System.Drawing.Point(850, 14)
-        Me.editcomptxt.Name = "editcomptxt"
-        Me.editcomptxt.Size = New System.Drawing.Size(250, 24)
+        Me.editcomp.Location = New System.Drawing.Point(850, 14)
+        Me.editcomp.Name = "editcomp"
+        Me.editcomp.Size = New System.Drawing.Size(250, 24)
         Me.lbedithlp.Location = New System.Drawing.Point(430, 228)
         Me.lbedithlp.Name = "lbedithlp"
         Me.lbedithlp.Size = New System.Drawing.Size(800, 26)
@@ -1514,9 +1514,9 @@ Partial Class Dashboard
         Me.editgrid.Name = "editgrid"
         Me.editgrid.ShowGroupPanel = False
         Me.editgrid.Size = New System.Drawing.Size(1225, 442)
-        Me.edityeartxt.Location = New System.Drawing.Point(850, 50)
-        Me.edityeartxt.Name = "edityeartxt"
-        Me.edityeartxt.Size = New System.Drawing.Size(250, 100)
+        Me.edityearlist.Location = New System.Drawing.Point(850, 50)
+        Me.edityearlist.Name = "edityearlist"
+        Me.edityearlist.Size = New System.Drawing.Size(250, 100)
         '
         'tarazname
         '

@@ -52,9 +52,9 @@ Partial Public Class Dashboard
                     ' view element. The Catch then skips every remaining step of this case,
                     ' including all the sizing below.
                     Dim pageElement As RadPageViewStripElement = DirectCast(Me.InsertPages.ViewElement, RadPageViewStripElement)
-                    ' -1 has every bit set, so every flag in StripViewButtons is switched on at
-                    ' once. This is reapplied on every pass through this case.
-                    pageElement.StripButtons = CType(-1, Telerik.WinControls.UI.StripViewButtons)
+                    ' The strip shows none of its scroll, list or close buttons. This is reapplied
+                    ' on every pass through this case.
+                    pageElement.StripButtons = StripViewButtons.None
 
                     ' The width must be set before the following lines read InsertPages.Right.
                     ' Otherwise they use the previous pass's value. Example: pages.Width 1245
@@ -167,11 +167,11 @@ Partial Public Class Dashboard
                     Me.lbedityear.Left = Me.editinfo.Right - Me.lbedityear.Width - 20
                     Me.lbedithlp.Left = Me.editinfo.Right - Me.lbedithlp.Width - 20
                     ' The company box's right edge ends 30 left of its label.
-                    Me.editcomptxt.Left = Me.lbeditcomp.Left - Me.editcomptxt.Width - 30
-                    ' The year box and the buttons below reuse editcomptxt's Left, so they all
+                    Me.editcomp.Left = Me.lbeditcomp.Left - Me.editcomp.Width - 30
+                    ' The year box and the buttons below reuse editcomp's Left, so they all
                     ' follow the company box.
-                    Me.edityeartxt.Left = Me.editcomptxt.Left
-                    Me.editdelinfobtn.Left = Me.editcomptxt.Left
+                    Me.edityearlist.Left = Me.editcomp.Left
+                    Me.editdelinfobtn.Left = Me.editcomp.Left
                     ' The edit button sits 5 to the right of the delete button, so it needs the
                     ' delete button's new Left first.
                     Me.editinfobtn.Left = Me.editdelinfobtn.Right + 5

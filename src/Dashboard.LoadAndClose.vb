@@ -12,11 +12,10 @@ Partial Public Class Dashboard
     ''' returns False.
     ''' </summary>
     Function check_con_Closed() As Boolean
-        Dim result As Boolean = False
         If con.State = ConnectionState.Closed Then
             Return True
         End If
-        Return result
+        Return False
     End Function
     ''' <summary>
     ''' Re-runs the whole load sequence only when the caller passes the value held in SecureKey; any
@@ -35,10 +34,10 @@ Partial Public Class Dashboard
         ' The position in CellFormattingSubName_error picks the handler name, so entry 0 is
         ' InstGrid2 and entry 13 is sarmayedargardeshmo_grid. Keep this order in step with the
         ' flag array.
-        Dim counter2 = 0
+        Dim slot = 0
         For Each i As Boolean In CellFormattingSubName_error
             If i = True Then
-                Select Case counter2
+                Select Case slot
                     Case 0
                         Logwrite(" err: Please See InstGrid2_CellFormatting Sub")
                     Case 1
@@ -69,7 +68,7 @@ Partial Public Class Dashboard
                         Logwrite(" err: Please See sarmayedargardeshmo_grid_CellFormatting Sub")
                 End Select
             End If
-            counter2 += 1
+            slot += 1
         Next
         Catch
 
@@ -192,12 +191,12 @@ Partial Public Class Dashboard
 
     End Sub
 
-    Private Sub systrayButton_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub helpTitleButton_Click(ByVal sender As Object, ByVal e As EventArgs)
     End Sub
     Private Sub Title_Bar_UI()
         Try
 
-            With systrayButton
+            With helpTitleButton
                 .ThemeRole = "titlebarminimizebutton"
                 .Image = My.Resources.help
                 .ImageAlignment = ContentAlignment.MiddleCenter
@@ -216,12 +215,12 @@ Partial Public Class Dashboard
                 .BackColor = Color.FromArgb(0, 122, 204)
             End With
 
-            AddHandler systrayButton.Click, New EventHandler(AddressOf systrayButton_Click)
-            AddHandler systrayButton.MouseEnter, New EventHandler(AddressOf systrayButton_Hover)
-            AddHandler systrayButton.MouseLeave, New EventHandler(AddressOf systrayButton_Leave)
+            AddHandler helpTitleButton.Click, New EventHandler(AddressOf helpTitleButton_Click)
+            AddHandler helpTitleButton.MouseEnter, New EventHandler(AddressOf helpTitleButton_Hover)
+            AddHandler helpTitleButton.MouseLeave, New EventHandler(AddressOf helpTitleButton_Leave)
             ' Inserting at index 0 places this button before the standard minimize, maximize and
             ' close buttons.
-            FormElement.TitleBar.SystemButtons.Children.Insert(0, systrayButton)
+            FormElement.TitleBar.SystemButtons.Children.Insert(0, helpTitleButton)
         Catch
         End Try
     End Sub
@@ -230,10 +229,10 @@ Partial Public Class Dashboard
     ''' Hover and leave styling both go through the shared Title_Hover_BTN and Title_Leave_BTN
     ''' helpers.
     ''' </summary>
-    Private Sub systrayButton_Hover(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub helpTitleButton_Hover(ByVal sender As Object, ByVal e As EventArgs)
         Title_Hover_BTN(sender)
     End Sub
-    Private Sub systrayButton_Leave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub helpTitleButton_Leave(ByVal sender As Object, ByVal e As EventArgs)
         Title_Leave_BTN(sender)
     End Sub
 

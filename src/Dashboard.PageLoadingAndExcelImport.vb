@@ -150,9 +150,9 @@ Partial Public Class Dashboard
                 ' This local connection shadows the form's con field, so the database connection
                 ' is never touched while reading the file.
                 con = New System.Data.OleDb.OleDbConnection("provider=Microsoft.Jet.OLEDB.4.0;data source=" & ImportPath & ";Extended Properties=Excel 8.0;")
-                Dim cmd As New OleDb.OleDbDataAdapter(MySql, con)
+                Dim adapter As New OleDb.OleDbDataAdapter(MySql, con)
                 con.Open()
-                cmd.Fill(dt)
+                adapter.Fill(dt)
                 con.Close()
                 InstGrid.DataSource = dt
                 ' The first column gets extra width, presumably for longer values than the figure
@@ -181,28 +181,28 @@ Partial Public Class Dashboard
             If SoftwareVersion <> "3" Then
                 ' The grid must have at least 85 rows, and column 1 of each must be non-null.
                 ' Otherwise ToString or Rows(i) throws and nothing is stored.
-                Dim position(84) As String
+                Dim data(84) As String
                 For i = 0 To 84
                     ' Normalises a figure for invariant parsing. Example: "(1,250,000)" becomes
                     ' "-1250000", and "12/5" becomes "12.5". Parentheses mark a negative figure.
-                    position(i) = InstGrid.Rows(i).Cells(1).Value.ToString().Replace(" ", "").Replace(",", "").Replace("(", "").Replace(")", "").Replace("/", ".")
-                    If InstGrid.Rows(i).Cells(1).Value.ToString().Contains("(") Then position(i) = "-" & position(i)
-                    If position(i).Length = 0 Then position(i) = "0"
+                    data(i) = InstGrid.Rows(i).Cells(1).Value.ToString().Replace(" ", "").Replace(",", "").Replace("(", "").Replace(")", "").Replace("/", ".")
+                    If InstGrid.Rows(i).Cells(1).Value.ToString().Contains("(") Then data(i) = "-" & data(i)
+                    If data(i).Length = 0 Then data(i) = "0"
                 Next
                 ' The period is stored with a trailing non-breaking space. Lookups against
                 ' balance_sheet.financial_period must include it to match.
-                position(0) = position(0) & ChrW(160)
+                data(0) = data(0) & ChrW(160)
                 ' With the appended character, this requires the period text to be at least 2
                 ' characters. An empty cell becomes "0" plus the space, which is 2 characters, so
                 ' it is rejected.
-                If position(0).Length > 2 Then
+                If data(0).Length > 2 Then
                     con.Open()
                     ' At most one row is allowed per company and period. An existing row blocks
                     ' the import instead of being overwritten.
                     strSql = "SELECT * FROM balance_sheet WHERE company_id=? AND financial_period=?"
                     myda = New OleDb.OleDbDataAdapter(strSql, con)
                     myda.SelectCommand.Parameters.AddWithValue("company_id", Company_ID)
-                    myda.SelectCommand.Parameters.AddWithValue("financial_period", position(0))
+                    myda.SelectCommand.Parameters.AddWithValue("financial_period", data(0))
                     myda.Fill(dst, "balance_sheet")
                     If dst.Tables(0).Rows.Count = 0 Then
                         ' Grid row numbers whose values are stored, in the same order as the
@@ -216,11 +216,11 @@ Partial Public Class Dashboard
                         ' OleDb binds "?" parameters by position, not by name. The add order must
                         ' follow the column order.
                         myda.SelectCommand.Parameters.AddWithValue("company_id", Company_ID)
-                        myda.SelectCommand.Parameters.AddWithValue("financial_period", position(0))
+                        myda.SelectCommand.Parameters.AddWithValue("financial_period", data(0))
                         For Each index In valueIndexes
                             ' A non-numeric cell throws here before anything is executed, so a bad
                             ' sheet inserts no partial row.
-                            myda.SelectCommand.Parameters.AddWithValue("p" & index.ToString(), Double.Parse(position(index), Globalization.CultureInfo.InvariantCulture))
+                            myda.SelectCommand.Parameters.AddWithValue("p" & index.ToString(), Double.Parse(data(index), Globalization.CultureInfo.InvariantCulture))
                         Next
                         dst.Clear()
                         ' Fill executes the INSERT text through the adapter's select command. dst
@@ -228,7 +228,7 @@ Partial Public Class Dashboard
                         myda.Fill(dst, "balance_sheet")
                         RadMessageBox.Show(Me, "اطلاعات با موفقیت ثبت شد", "پیام", MessageBoxButtons.OK, RadMessageIcon.Info)
                     Else
-                        RadMessageBox.Show(Me, "اطلاعات سال " & position(0) & " قبلا برای این شرکت ثبت شده. در صورت نیاز سال را ویرایش کرده یا آن را حذف نموده و سپس مجددا اطلاعات جدید را ثبت نمایید", "پیام", MessageBoxButtons.OK, RadMessageIcon.Info)
+                        RadMessageBox.Show(Me, "اطلاعات سال " & data(0) & " قبلا برای این شرکت ثبت شده. در صورت نیاز سال را ویرایش کرده یا آن را حذف نموده و سپس مجددا اطلاعات جدید را ثبت نمایید", "پیام", MessageBoxButtons.OK, RadMessageIcon.Info)
                     End If
                 Else
                     RadMessageBox.Show(Me, "لطفا سال مورد نظر را وارد نمایید", "پیام", MessageBoxButtons.OK, RadMessageIcon.Info)

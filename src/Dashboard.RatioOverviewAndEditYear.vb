@@ -341,8 +341,8 @@ Partial Public Class Dashboard
             strSql = "SELECT financial_period FROM balance_sheet WHERE company_id=" & Company_ID.ToString & " order by financial_period desc"
             da = New OleDbDataAdapter(strSql, con)
             da.Fill(ds, "balance_sheet")
-            edityeartxt.DataSource = ds.Tables(0)
-            edityeartxt.DisplayMember = "financial_period"
+            edityearlist.DataSource = ds.Tables(0)
+            edityearlist.DisplayMember = "financial_period"
         Catch ex As Exception
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا مجددا تلاش نمایید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)
             Logwrite("err: Please See fetch_edit_company_years Sub")
@@ -354,7 +354,7 @@ Partial Public Class Dashboard
         End Try
     End Sub
 
-    Private Sub edityeartxt_ItemMouseClick(sender As Object, e As Telerik.WinControls.UI.ListViewItemEventArgs) Handles edityeartxt.ItemMouseClick
+    Private Sub edityeartxt_ItemMouseClick(sender As Object, e As Telerik.WinControls.UI.ListViewItemEventArgs) Handles edityearlist.ItemMouseClick
         ' Loads the clicked period only while the edit page is showing.
         If pages.SelectedPage.Text = "ویرایش اطلاعات" Then fetch_complete_edit_company_year()
     End Sub
@@ -457,7 +457,7 @@ Partial Public Class Dashboard
         End Try
     End Sub
 
-    Private Sub editcomptxt_SelectedIndexChanged(sender As Object, e As Telerik.WinControls.UI.Data.PositionChangedEventArgs) Handles editcomptxt.SelectedIndexChanged
+    Private Sub editcomptxt_SelectedIndexChanged(sender As Object, e As Telerik.WinControls.UI.Data.PositionChangedEventArgs) Handles editcomp.SelectedIndexChanged
         If pages.SelectedPage.Text = "ویرایش اطلاعات" Then
             fetch_edit_company_years()
             ' Clears the previous company's figures, so the grid stays empty until a period is

@@ -97,7 +97,7 @@ Partial Public Class Dashboard
 
         End If
     End Sub
-    Private Delegate Sub CustomDelegate(obj As Object, text As String)
+    Private Delegate Sub MessageDelegate(obj As Object, text As String)
     Private Sub MessageShow(obj As Object, text As String)
         MsgBox(text, MsgBoxStyle.Information, "پیام")
     End Sub
@@ -110,7 +110,7 @@ Partial Public Class Dashboard
     ''' Runs on a worker thread started by an export button and receives ExportParamObj as its
     ''' argument.
     ''' </summary>
-    Private Sub RunExportToExcelML(ByVal paramas As ExportSerializeObj)
+    Private Sub RunExportToExcelML(ByVal parameters As ExportSerializeObj)
 
 
         Dim i As Integer
@@ -118,15 +118,15 @@ Partial Public Class Dashboard
         Try
             ' ExportVisualSettings carries the grid's visual settings into the file, which is why
             ' the button sets font and right alignment on the grid before starting.
-            Dim exporter As New Telerik.WinControls.UI.Export.ExportToExcelML(paramas.grid)
+            Dim exporter As New Telerik.WinControls.UI.Export.ExportToExcelML(parameters.grid)
             exporter.ExportVisualSettings = True
             exporter.SheetMaxRows = Telerik.WinControls.UI.Export.ExcelMaxRows._1048576
             AddHandler exporter.ExcelCellFormatting, AddressOf exporter_ExcelCellFormatting
             AddHandler exporter.ExcelTableCreated, AddressOf exporter_ExcelTableCreated
-            exporter.RunExport(paramas.path)
+            exporter.RunExport(parameters.path)
 
             Dim text = "خروجی اکسل با موفقیت ذخیره شد"
-            Dim DelegateObj As New CustomDelegate(AddressOf MessageShow)
+            Dim DelegateObj As New MessageDelegate(AddressOf MessageShow)
             If Me.InvokeRequired = True Then
                 DelegateObj.Invoke(Me, text)
             Else
@@ -135,7 +135,7 @@ Partial Public Class Dashboard
 
         Catch ex As Exception
             If Me.InvokeRequired = True Then
-                Dim DelegateObj As New CustomDelegate(AddressOf MessageShowError)
+                Dim DelegateObj As New MessageDelegate(AddressOf MessageShowError)
                 DelegateObj.Invoke(Me, ex.Message)
             Else
                 RadMessageBox.Show(Me, ex.Message, "I/O Error", MessageBoxButtons.OK, RadMessageIcon.Error)
@@ -151,8 +151,8 @@ Partial Public Class Dashboard
             ' Undoes the MiddleRight alignment the export button set before the export started,
             ' on the UI thread that owns the grid.
             Dim resetAlignment As New MethodInvoker(Sub()
-                                                        For i = 0 To paramas.grid.Columns.Count - 1
-                                                            paramas.grid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleLeft
+                                                        For i = 0 To parameters.grid.Columns.Count - 1
+                                                            parameters.grid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleLeft
                                                         Next i
                                                     End Sub)
             If Me.InvokeRequired Then Me.Invoke(resetAlignment) Else resetAlignment()
@@ -169,21 +169,19 @@ Partial Public Class Dashboard
     ''' <summary>
     ''' Sets the progress bar's visibility from any thread.
     ''' </summary>
-    Private Sub Hide_Progress(ByVal visiblef As Boolean)
+    Private Sub Hide_Progress(ByVal isVisible As Boolean)
 
         Try
 
             If Me.InvokeRequired = True Then
 
-                Dim c As Boolean = visiblef
-
                 ' Re-enters this method on the UI thread through Me.Invoke, which waits until the
                 ' change is done.
-                Me.Invoke(New Action(Of Boolean)(AddressOf Hide_Progress), New Object() {c})
+                Me.Invoke(New Action(Of Boolean)(AddressOf Hide_Progress), New Object() {isVisible})
                 Exit Sub
 
             Else
-                export_progress.Visible = visiblef
+                export_progress.Visible = isVisible
 
             End If
 
@@ -508,9 +506,7 @@ Partial Public Class Dashboard
             con.Close()
 
             Dim j As Integer
-            Dim DT As New DataTable
-
-            DT = TransposeTBLCurrency(ds.Tables(0))
+            Dim DT As DataTable = TransposeTBLCurrency(ds.Tables(0))
 
             Me.soodoziangrid.DataSource = DT
 

@@ -73,18 +73,14 @@ Partial Public Class Dashboard
     Friend WithEvents editinfo As Telerik.WinControls.UI.RadPageViewPage
     Friend WithEvents lbedityear As Telerik.WinControls.UI.RadLabel
     Friend WithEvents lbeditcomp As Telerik.WinControls.UI.RadLabel
-    ''' <summary>
-    ''' editcomptxt is a drop-down list, not a text box, despite its name.
-    ''' </summary>
-    Friend WithEvents editcomptxt As Telerik.WinControls.UI.RadDropDownList
+    Friend WithEvents editcomp As Telerik.WinControls.UI.RadDropDownList
     Friend WithEvents lbedithlp As Telerik.WinControls.UI.RadLabel
     Friend WithEvents editinfobtn As Telerik.WinControls.UI.RadButton
     Friend WithEvents editgrid As Telerik.WinControls.UI.RadGridView
     ''' <summary>
-    ''' edityeartxt is a RadListView, not a text box, so it holds a list of entries and can have
-    ''' several selected at once.
+    ''' edityearlist holds a list of entries and can have several selected at once.
     ''' </summary>
-    Friend WithEvents edityeartxt As Telerik.WinControls.UI.RadListView
+    Friend WithEvents edityearlist As Telerik.WinControls.UI.RadListView
     Friend WithEvents clock As Telerik.WinControls.UI.RadClock
     Friend WithEvents lbtoday As Telerik.WinControls.UI.RadLabel
     Friend WithEvents timegroup As Telerik.WinControls.UI.RadGroupBox

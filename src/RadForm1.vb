@@ -13,7 +13,7 @@ Public Class RadForm1
     Dim con As OleDb.OleDbConnection
     Dim da As OleDb.OleDbDataAdapter
     Dim ds As DataSet
-    Private Delegate Sub CustomDelegate(ByVal obj As Object, ByVal text As String)
+    Private Delegate Sub MessageDelegate(ByVal obj As Object, ByVal text As String)
 
     Public Delegate Sub ProgressBarValueDelegate(ByVal value As Integer)
     ''' <summary>
@@ -177,7 +177,7 @@ Public Class RadForm1
             exporter.RunExport(fileName.ToString())
             Telerik.WinControls.RadMessageBox.SetThemeName("VisualStudio2012Light")
             Dim exportFinishedMessage As String = "Export finished successfully!"
-            Dim msg As New CustomDelegate(AddressOf MessageShow)
+            Dim msg As New MessageDelegate(AddressOf MessageShow)
             ' InvokeRequired is true on the worker thread. The else branch covers a call made on
             ' the UI thread.
             If Me.InvokeRequired Then
@@ -187,7 +187,7 @@ Public Class RadForm1
             End If
         Catch ex As Exception
             If Me.InvokeRequired Then
-                Dim msg As New CustomDelegate(AddressOf MessageShowError)
+                Dim msg As New MessageDelegate(AddressOf MessageShowError)
                 Me.Invoke(msg, Me, ex.Message)
             Else
                 Telerik.WinControls.RadMessageBox.SetThemeName("VisualStudio2012Light")

@@ -78,9 +78,9 @@ Public Class JobsDataTests
     ' Opens the edit page and the first listed year, as a click on it does.
     Private Sub OpenYear()
         d.pages.SelectedPage = d.editinfo
-        Assert.Equal({"1393" & NB, "1392" & NB}, Enumerable.Range(0, 2).Select(Function(i) d.edityeartxt.Items(i).Value.ToString()))
-        d.edityeartxt.SelectedIndex = 0
-        CallForm("edityeartxt_ItemMouseClick", d.edityeartxt, Nothing)
+        Assert.Equal({"1393" & NB, "1392" & NB}, Enumerable.Range(0, 2).Select(Function(i) d.edityearlist.Items(i).Value.ToString()))
+        d.edityearlist.SelectedIndex = 0
+        CallForm("edityeartxt_ItemMouseClick", d.edityearlist, Nothing)
     End Sub
 
     <Fact>
@@ -107,7 +107,7 @@ Public Class JobsDataTests
         OpenYear()
         Click("editdelinfobtn_Click")
         Assert.Equal(0, Query("SELECT * FROM balance_sheet WHERE financial_period=?", "1393" & NB).Rows.Count)
-        Assert.Equal(1, DirectCast(d.edityeartxt, ListBox).Items.Count)
+        Assert.Equal(1, DirectCast(d.edityearlist, ListBox).Items.Count)
     End Sub
 
     <Fact>

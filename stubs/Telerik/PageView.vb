@@ -90,7 +90,7 @@ Namespace Telerik.WinControls.UI
 
     <Flags>
     Public Enum StripViewButtons
-        None = 0
+        None = -1
     End Enum
 
 End Namespace

@@ -7,11 +7,7 @@ Imports Telerik.WinControls.UI.Data
 Partial Public Class Dashboard
     Inherits Telerik.WinControls.UI.RadForm
 
-#Region "Declarations"
-
-#End Region
-
-#Region "metafarekhe"
+#Region "motefareghe"
     ''' <summary>
     ''' Loads every period of the current company oldest first and shows it with periods as columns
     ''' and fields as rows.
@@ -102,7 +98,7 @@ Partial Public Class Dashboard
 
 #End Region
 
-#Region "talarnamehammeghyas"
+#Region "taraznamehammeghyas"
 
     ''' <summary>
     ''' The query's column order fixes the row order of the grid, which the heading positions below
@@ -227,7 +223,7 @@ Partial Public Class Dashboard
 
 #End Region
 
-#Region "soodozian"
+#Region "soodozianhammeghyas"
 
     ''' <summary>
     ''' The query's column order fixes the row order of the grid, which the heading positions below
@@ -434,10 +430,10 @@ Partial Public Class Dashboard
                 If nesbathagrid.Rows(0).Cells(e.ColumnIndex).Tag = True Then
                     ' The image is set on CurrentCell, not on a cell looked up from e. This relies
                     ' on the click having already made the clicked cell current.
-                    CType(nesbathagrid.CurrentCell, LightVisualElement).ImageAlignment = ContentAlignment.MiddleLeft
-                    CType(nesbathagrid.CurrentCell, LightVisualElement).Image = My.Resources._select
+                    nesbathagrid.CurrentCell.ImageAlignment = ContentAlignment.MiddleLeft
+                    nesbathagrid.CurrentCell.Image = My.Resources._select
                 Else
-                    CType(nesbathagrid.CurrentCell, LightVisualElement).Image = Nothing
+                    nesbathagrid.CurrentCell.Image = Nothing
                 End If
             End If
         Catch

@@ -96,7 +96,6 @@ Partial Public Class Dashboard
             dttr.Rows.InsertAt(newrow, 54)
 
             newrow = dttr.NewRow()
-            newrow = dttr.NewRow()
             newrow(0) = "کسر می شود"
             dttr.Rows.InsertAt(newrow, 56)
 
@@ -111,8 +110,6 @@ Partial Public Class Dashboard
             newrow = dttr.NewRow()
             newrow(0) = "اطلاعات متفرقه"
             dttr.Rows.InsertAt(newrow, 65)
-
-            newrow = dttr.NewRow()
 
             ' Overrides the header taken from row 0 for the description column.
             editgrid.Columns(0).HeaderText = "شرح"
@@ -267,27 +264,27 @@ Partial Public Class Dashboard
         End If
     End Sub
 
-    Private Sub RTL_LTR_Axis(ByVal sender As Object)
+    Private Sub RTL_LTR_Axis(ByVal chart As Object)
         Try
-            ' sender is late-bound, so these members resolve at run time. A chart without
+            ' chart is late-bound, so these members resolve at run time. A chart without
             ' PlotArea.YAxis and YAxis2 falls into the Catch and is only logged.
-            If sender.PlotArea.YAxis.Visible = ChartAxisVisibility.[True] Then
-                sender.PlotArea.YAxis2.YAxisType = ChartYAxisType.Secondary
+            If chart.PlotArea.YAxis.Visible = ChartAxisVisibility.[True] Then
+                chart.PlotArea.YAxis2.YAxisType = ChartYAxisType.Secondary
                 ' AutoScale is turned off and the range and step are copied, so the secondary axis
                 ' shows exactly the primary's scale.
-                sender.PlotArea.YAxis2.AutoScale = False
-                sender.PlotArea.YAxis2.MinValue = sender.PlotArea.YAxis.MinValue
-                sender.PlotArea.YAxis2.MaxValue = sender.PlotArea.YAxis.MaxValue
-                sender.PlotArea.YAxis2.Step = sender.PlotArea.YAxis.Step
-                sender.PlotArea.YAxis2.Visible = ChartAxisVisibility.[True]
-                sender.PlotArea.YAxis.Visible = ChartAxisVisibility.[False]
-                sender.PlotArea.YAxis2.Appearance.TextAppearance.TextProperties.Color = Color.Black
-                sender.PlotArea.YAxis2.Appearance.MajorGridLines.Color = Color.LightGray
-                sender.UpdateGraphics()
+                chart.PlotArea.YAxis2.AutoScale = False
+                chart.PlotArea.YAxis2.MinValue = chart.PlotArea.YAxis.MinValue
+                chart.PlotArea.YAxis2.MaxValue = chart.PlotArea.YAxis.MaxValue
+                chart.PlotArea.YAxis2.Step = chart.PlotArea.YAxis.Step
+                chart.PlotArea.YAxis2.Visible = ChartAxisVisibility.[True]
+                chart.PlotArea.YAxis.Visible = ChartAxisVisibility.[False]
+                chart.PlotArea.YAxis2.Appearance.TextAppearance.TextProperties.Color = Color.Black
+                chart.PlotArea.YAxis2.Appearance.MajorGridLines.Color = Color.LightGray
+                chart.UpdateGraphics()
             Else
-                sender.PlotArea.YAxis.Visible = ChartAxisVisibility.[True]
-                sender.PlotArea.YAxis2.Visible = ChartAxisVisibility.[False]
-                sender.UpdateGraphics()
+                chart.PlotArea.YAxis.Visible = ChartAxisVisibility.[True]
+                chart.PlotArea.YAxis2.Visible = ChartAxisVisibility.[False]
+                chart.UpdateGraphics()
             End If
         Catch
             Logwrite("err: Please See RTL_LTR_Axis Sub")

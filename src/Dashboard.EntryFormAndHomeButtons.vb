@@ -114,17 +114,17 @@ Partial Public Class Dashboard
             ' The template is reloaded each time this page is selected, which replaces whatever
             ' was typed into the grid before.
             If InsertPages.SelectedPage.Text = "فرم ثبت اطلاعات جدید" Then
-                Dim dt_1 As New DataTable
-                Dim adp_1 As OleDbDataAdapter
-                Dim con_1 As OleDbConnection
+                Dim templateTable As New DataTable
+                Dim templateAdapter As OleDbDataAdapter
+                Dim templateCon As OleDbConnection
                 ' The template is an Excel 8.0 workbook read through Jet from the application
                 ' folder. It must contain a worksheet named "sheet".
-                con_1 = New OleDbConnection("provider=Microsoft.Jet.OLEDB.4.0;data source=" & Application.StartupPath & "\sample.data;Extended Properties=Excel 8.0;")
-                adp_1 = New OleDbDataAdapter("select * from [sheet$]", con_1)
-                con_1.Open()
-                adp_1.Fill(dt_1)
-                con_1.Close()
-                InstGrid2.DataSource = dt_1
+                templateCon = New OleDbConnection("provider=Microsoft.Jet.OLEDB.4.0;data source=" & Application.StartupPath & "\sample.data;Extended Properties=Excel 8.0;")
+                templateAdapter = New OleDbDataAdapter("select * from [sheet$]", templateCon)
+                templateCon.Open()
+                templateAdapter.Fill(templateTable)
+                templateCon.Close()
+                InstGrid2.DataSource = templateTable
                 Dim i As Integer = 0
                 For i = 0 To InstGrid2.Columns.Count - 1
                     If i = 0 Then
@@ -265,61 +265,61 @@ Partial Public Class Dashboard
     Private Sub ovghat_emrooz()
         Try
 
-            Dim mRuz As String
-            Dim mmon As String
-            Dim mYaar As String
+            Dim dayName As String
+            Dim monthName As String
+            Dim yearText As String
 
             ' Assumes the trimmed date string starts with a four-digit year. A shorter string
             ' throws, and the error is logged below.
-            mYaar = Trim(shamsi.DateShamsi()).Substring(0, 4)
+            yearText = Trim(shamsi.DateShamsi()).Substring(0, 4)
             ' Default used when no case below matches.
-            mRuz = "چهارشنبه"
+            dayName = "چهارشنبه"
             Select Case Today.DayOfWeek
                 Case DayOfWeek.Friday
-                    mRuz = "جمعه"
+                    dayName = "جمعه"
                 Case DayOfWeek.Monday
-                    mRuz = "دوشنبه"
+                    dayName = "دوشنبه"
                 Case DayOfWeek.Saturday
-                    mRuz = "شنبه"
+                    dayName = "شنبه"
                 Case DayOfWeek.Sunday
-                    mRuz = "یک شنبه"
+                    dayName = "یک شنبه"
                 Case DayOfWeek.Thursday
-                    mRuz = "پنج شنبه"
+                    dayName = "پنج شنبه"
                 Case DayOfWeek.Tuesday
-                    mRuz = "سه شنبه"
+                    dayName = "سه شنبه"
                 Case DayOfWeek.Wednesday
-                    mRuz = "چهارشنبه"
+                    dayName = "چهارشنبه"
             End Select
             ' A month number outside 1–12 shows the first month name.
-            mmon = "فروردین"
+            monthName = "فروردین"
             Select Case shamsi.Mon
                 Case 1
-                    mmon = "فروردین"
+                    monthName = "فروردین"
                 Case 2
-                    mmon = "اردیبهشت"
+                    monthName = "اردیبهشت"
                 Case 3
-                    mmon = "خرداد"
+                    monthName = "خرداد"
                 Case 4
-                    mmon = "تیر"
+                    monthName = "تیر"
                 Case 5
-                    mmon = "مرداد"
+                    monthName = "مرداد"
                 Case 6
-                    mmon = "شهریور"
+                    monthName = "شهریور"
                 Case 7
-                    mmon = "مهر"
+                    monthName = "مهر"
                 Case 8
-                    mmon = "آبان"
+                    monthName = "آبان"
                 Case 9
-                    mmon = "آذر"
+                    monthName = "آذر"
                 Case 10
-                    mmon = "دی"
+                    monthName = "دی"
                 Case 11
-                    mmon = "بهمن"
+                    monthName = "بهمن"
                 Case 12
-                    mmon = "اسفند"
+                    monthName = "اسفند"
             End Select
 
-            lbtoday.Text = "امروز " & mRuz & " " & en2fa_numbers(shamsi.Day.ToString) & " " & mmon & " " & en2fa_numbers(mYaar.ToString) & " خورشیدی"
+            lbtoday.Text = "امروز " & dayName & " " & en2fa_numbers(shamsi.Day.ToString) & " " & monthName & " " & en2fa_numbers(yearText.ToString) & " خورشیدی"
 
             ' Centres the label under the clock. For example, clock.Left 100, width 200 and label
             ' width 120 give Left = 100 + 100 − 60 = 140.

@@ -354,7 +354,7 @@ Partial Public Class Dashboard
         End Try
     End Sub
 
-    Private Sub edityeartxt_ItemMouseClick(sender As Object, e As Telerik.WinControls.UI.ListViewItemEventArgs) Handles edityearlist.ItemMouseClick
+    Private Sub edityearlist_ItemMouseClick(sender As Object, e As Telerik.WinControls.UI.ListViewItemEventArgs) Handles edityearlist.ItemMouseClick
         ' Loads the clicked period only while the edit page is showing.
         If pages.SelectedPage.Text = "ویرایش اطلاعات" Then fetch_complete_edit_company_year()
     End Sub
@@ -457,7 +457,7 @@ Partial Public Class Dashboard
         End Try
     End Sub
 
-    Private Sub editcomptxt_SelectedIndexChanged(sender As Object, e As Telerik.WinControls.UI.Data.PositionChangedEventArgs) Handles editcomp.SelectedIndexChanged
+    Private Sub editcomp_SelectedIndexChanged(sender As Object, e As Telerik.WinControls.UI.Data.PositionChangedEventArgs) Handles editcomp.SelectedIndexChanged
         If pages.SelectedPage.Text = "ویرایش اطلاعات" Then
             fetch_edit_company_years()
             ' Clears the previous company's figures, so the grid stays empty until a period is

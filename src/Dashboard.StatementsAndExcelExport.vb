@@ -232,9 +232,9 @@ Partial Public Class Dashboard
                 ' row 26 gives Fix(100 * 26 / 52) = 50 and row 52 gives 100. With a single row the
                 ' divisor is zero, the result cannot convert to Integer, and the catch flags slot
                 ' 2 instead, which also skips the font line for that cell.
-                Dim progress_va As Integer = Fix(100 * e.GridRowIndex / (Me.ExportParamObj.grid.RowCount - 1))
+                Dim percent As Integer = Fix(100 * e.GridRowIndex / (Me.ExportParamObj.grid.RowCount - 1))
 
-                Call UpdateProgressBar(progress_va)
+                Call UpdateProgressBar(percent)
 
             End If
             ' Sits outside the row-type test, so it applies to header and other non-data rows too.

@@ -32,20 +32,20 @@ Partial Public Class Dashboard
             For Each column As DataColumn In table.Columns
                 transposedTable.Rows.Add(GetColumnFa(column.ColumnName))
             Next
-            Dim tmpstr As String
+            Dim cellText As String
 
-            For kLp As Integer = 0 To table.Rows.Count - 1
-                For Col As Integer = 0 To table.Columns.Count - 1
-                    If Col <> 0 Then
+            For rowIndex As Integer = 0 To table.Rows.Count - 1
+                For colIndex As Integer = 0 To table.Columns.Count - 1
+                    If colIndex <> 0 Then
                         ' Columns after the first are parsed and rounded, e.g. 1234567.6 shows as
                         ' 1,234,568.
-                        tmpstr = Format(Double.Parse(table.Rows(kLp).Item(Col).ToString.Trim, Globalization.NumberStyles.Any), "N0")
+                        cellText = Format(Double.Parse(table.Rows(rowIndex).Item(colIndex).ToString.Trim, Globalization.NumberStyles.Any), "N0")
 
                     Else
-                        tmpstr = table.Rows(kLp).Item(Col).ToString
+                        cellText = table.Rows(rowIndex).Item(colIndex).ToString
                     End If
                     ' The +1 skips the caption column; rows follow source column order.
-                    transposedTable.Rows(Col).Item(kLp + 1) = tmpstr
+                    transposedTable.Rows(colIndex).Item(rowIndex + 1) = cellText
 
                 Next
 

@@ -80,7 +80,7 @@ Public Class JobsDataTests
         d.pages.SelectedPage = d.editinfo
         Assert.Equal({"1393" & NB, "1392" & NB}, Enumerable.Range(0, 2).Select(Function(i) d.edityearlist.Items(i).Value.ToString()))
         d.edityearlist.SelectedIndex = 0
-        CallForm("edityeartxt_ItemMouseClick", d.edityearlist, Nothing)
+        CallForm("edityearlist_ItemMouseClick", d.edityearlist, Nothing)
     End Sub
 
     <Fact>

@@ -1,6 +1,5 @@
 Imports Telerik.WinControls
 Imports Telerik.WinControls.UI
-Imports TelerikData
 Imports System.Management
 Imports Telerik.WinControls.Data
 Imports Telerik.WinControls.Themes

@@ -52,13 +52,13 @@ Partial Public Class Dashboard
                 Next i
                 ' ExportParamObj is one shared object. Every field is set before Start, so the
                 ' thread receives the path, title, grid and progress control for this export.
-                Dim export_thread As New Thread(New ParameterizedThreadStart(AddressOf RunExportToExcelML))
+                Dim exportThread As New Thread(New ParameterizedThreadStart(AddressOf RunExportToExcelML))
                 ExportParamObj.path = savedialog.FileName
                 ExportParamObj.title = "نسبت سود خالص (حاشیه فروش) " + nesbatsoodekhales_comp.Text
                 ExportParamObj.grid = nesbatsoodekhales_grid
                 ExportParamObj.progress = export_progress
 
-                export_thread.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
 
         Catch
@@ -88,8 +88,8 @@ Partial Public Class Dashboard
         'convert grid to transpose datatable
         Try
             ' converting grid to data to bind
-            Dim sel_clm As String = Nothing
-            Dim sel_periods As New List(Of String)
+            Dim periodFilter As String = Nothing
+            Dim periods As New List(Of String)
             For i = 0 To nesbathagrid.Columns.Count - 1 Step 1
 
                 ' A period counts as selected when its cell in the first row of nesbathagrid has
@@ -98,26 +98,26 @@ Partial Public Class Dashboard
                     ' The first selected period starts the clause and each later one is joined
                     ' with OR. With two selected periods this gives " financial_period=? OR
                     ' financial_period=?" and two parameters, in grid column order.
-                    If sel_clm <> Nothing Then
-                        sel_clm = sel_clm & " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter = periodFilter & " OR financial_period=?"
                     Else
-                        sel_clm = sel_clm & " financial_period=?"
+                        periodFilter = periodFilter & " financial_period=?"
                     End If
                     ' Convert.ToString turns an empty cell into an empty string rather than
                     ' Nothing, so the parameter count still matches the placeholders.
-                    sel_periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(i).Value))
+                    periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(i).Value))
                 End If
             Next
             ' With no period selected the filter is dropped, and every period of the company is
             ' read.
-            If sel_clm = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,soodavari_bazdeh_forush FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " order by financial_period"
 
             Else
 
                 ' The OR list is wrapped in parentheses so the whole list is combined with the
                 ' company_id condition as one term.
-                strSql = "SELECT financial_period,soodavari_bazdeh_forush FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + sel_clm + " ) order by financial_period"
+                strSql = "SELECT financial_period,soodavari_bazdeh_forush FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + periodFilter + " ) order by financial_period"
             End If
 
 
@@ -125,7 +125,7 @@ Partial Public Class Dashboard
             ' OleDbConnection.Open throws when the connection is already open.
             con.Open()
             da = New OleDbDataAdapter(strSql, con)
-            For Each sel_period In sel_periods
+            For Each sel_period In periods
                 ' OLE DB ignores parameter names and binds them by position, so the values must be
                 ' added in the same order as the "?" placeholders. Both come from the one loop
                 ' above, which keeps them aligned.
@@ -135,9 +135,8 @@ Partial Public Class Dashboard
             da.Fill(ds, "bazdehforoosh")
             con.Close()
 
-            Dim dt_bazdehforoosh As New DataTable
-            dt_bazdehforoosh = TransposeTBL(ds.Tables(0))
-            bazdehforoosh_grid.DataSource = dt_bazdehforoosh
+            Dim transposedTable As DataTable = TransposeTBL(ds.Tables(0))
+            bazdehforoosh_grid.DataSource = transposedTable
 
             For i = 0 To bazdehforoosh_grid.Columns.Count - 1 Step 1
                 bazdehforoosh_grid.Columns(i).MinWidth = 150
@@ -239,13 +238,13 @@ Partial Public Class Dashboard
                 For i = 0 To bazdehforoosh_grid.Columns.Count - 1 Step 1
                     bazdehforoosh_grid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleRight
                 Next i
-                Dim export_thread As New Thread(New ParameterizedThreadStart(AddressOf RunExportToExcelML))
+                Dim exportThread As New Thread(New ParameterizedThreadStart(AddressOf RunExportToExcelML))
                 ExportParamObj.path = savedialog.FileName
                 ExportParamObj.title = "بازده فروش " + bazdehforoosh_comp.Text
                 ExportParamObj.grid = bazdehforoosh_grid
                 ExportParamObj.progress = export_progress
 
-                export_thread.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
 
         Catch
@@ -271,40 +270,39 @@ Partial Public Class Dashboard
         'convert grid to transpose datatable
         Try
             ' converting grid to data to bind
-            Dim sel_clm As String = Nothing
-            Dim sel_periods As New List(Of String)
+            Dim periodFilter As String = Nothing
+            Dim periods As New List(Of String)
             For i = 0 To nesbathagrid.Columns.Count - 1 Step 1
 
                 If nesbathagrid.Rows(0).Cells(i).Tag = True Then
-                    If sel_clm <> Nothing Then
-                        sel_clm = sel_clm & " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter = periodFilter & " OR financial_period=?"
                     Else
-                        sel_clm = sel_clm & " financial_period=?"
+                        periodFilter = periodFilter & " financial_period=?"
                     End If
-                    sel_periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(i).Value))
+                    periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(i).Value))
                 End If
             Next
-            If sel_clm = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,soodavari_bazdeh_daraie_roa FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " order by financial_period"
 
             Else
 
-                strSql = "SELECT financial_period,soodavari_bazdeh_daraie_roa FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + sel_clm + " ) order by financial_period"
+                strSql = "SELECT financial_period,soodavari_bazdeh_daraie_roa FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + periodFilter + " ) order by financial_period"
             End If
 
 
             con.Open()
             da = New OleDbDataAdapter(strSql, con)
-            For Each sel_period In sel_periods
+            For Each sel_period In periods
                 da.SelectCommand.Parameters.AddWithValue("?", sel_period)
             Next
             ds.Clear()
             da.Fill(ds, "bazdehdaraie")
             con.Close()
 
-            Dim dt_bazdehdaraie As New DataTable
-            dt_bazdehdaraie = TransposeTBL(ds.Tables(0))
-            bazdehdaraie_grid.DataSource = dt_bazdehdaraie
+            Dim transposedTable As DataTable = TransposeTBL(ds.Tables(0))
+            bazdehdaraie_grid.DataSource = transposedTable
 
             For i = 0 To bazdehdaraie_grid.Columns.Count - 1 Step 1
                 bazdehdaraie_grid.Columns(i).MinWidth = 150
@@ -397,13 +395,13 @@ Partial Public Class Dashboard
                 For i = 0 To bazdehdaraie_grid.Columns.Count - 1 Step 1
                     bazdehdaraie_grid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleRight
                 Next i
-                Dim export_thread As New Thread(New ParameterizedThreadStart(AddressOf RunExportToExcelML))
+                Dim exportThread As New Thread(New ParameterizedThreadStart(AddressOf RunExportToExcelML))
                 ExportParamObj.path = savedialog.FileName
                 ExportParamObj.title = "بازده دارایی (ROA) " + bazdehdaraie_comp.Text
                 ExportParamObj.grid = bazdehdaraie_grid
                 ExportParamObj.progress = export_progress
 
-                export_thread.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
 
         Catch
@@ -429,40 +427,39 @@ Partial Public Class Dashboard
         'convert grid to transpose datatable
         Try
             ' converting grid to data to bind
-            Dim sel_clm As String = Nothing
-            Dim sel_periods As New List(Of String)
+            Dim periodFilter As String = Nothing
+            Dim periods As New List(Of String)
             For i = 0 To nesbathagrid.Columns.Count - 1 Step 1
 
                 If nesbathagrid.Rows(0).Cells(i).Tag = True Then
-                    If sel_clm <> Nothing Then
-                        sel_clm = sel_clm & " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter = periodFilter & " OR financial_period=?"
                     Else
-                        sel_clm = sel_clm & " financial_period=?"
+                        periodFilter = periodFilter & " financial_period=?"
                     End If
-                    sel_periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(i).Value))
+                    periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(i).Value))
                 End If
             Next
-            If sel_clm = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,soodavari_bazdeh_sarmaye_roe FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " order by financial_period"
 
             Else
 
-                strSql = "SELECT financial_period,soodavari_bazdeh_sarmaye_roe FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + sel_clm + " ) order by financial_period"
+                strSql = "SELECT financial_period,soodavari_bazdeh_sarmaye_roe FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + periodFilter + " ) order by financial_period"
             End If
 
 
             con.Open()
             da = New OleDbDataAdapter(strSql, con)
-            For Each sel_period In sel_periods
+            For Each sel_period In periods
                 da.SelectCommand.Parameters.AddWithValue("?", sel_period)
             Next
             ds.Clear()
             da.Fill(ds, "bazdehsarmaye")
             con.Close()
 
-            Dim dt_bazdehsarmaye As New DataTable
-            dt_bazdehsarmaye = TransposeTBL(ds.Tables(0))
-            bazdehsarmaye_grid.DataSource = dt_bazdehsarmaye
+            Dim transposedTable As DataTable = TransposeTBL(ds.Tables(0))
+            bazdehsarmaye_grid.DataSource = transposedTable
 
             For i = 0 To bazdehsarmaye_grid.Columns.Count - 1 Step 1
                 bazdehsarmaye_grid.Columns(i).MinWidth = 150

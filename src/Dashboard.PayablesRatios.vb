@@ -48,12 +48,12 @@ Partial Public Class Dashboard
 
                 ' Every field of ExportParamObj is set before Start, because the thread gets the
                 ' object as its only argument.
-                Dim posThread As New Thread(AddressOf RunExportToExcelML)
+                Dim exportThread As New Thread(AddressOf RunExportToExcelML)
                 ExportParamObj.path = SaveFileDialog1.FileName
                 ExportParamObj.title = "بازده سرمایه گذاری نسبت های متفرقه " + bazdehsarmayegozarimo_comp.Text
                 ExportParamObj.grid = bazdehsarmayegozarimo_grid
                 ExportParamObj.progress = export_progress
-                posThread.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
         Catch
             Logwrite("err: Please See bazdehsarmayegozarimo_btn_excel_exp_Click Sub")
@@ -77,8 +77,8 @@ Partial Public Class Dashboard
         Dim ds As New DataSet
         Dim da As New OleDbDataAdapter
         Try
-            Dim selcolfilter As String = Nothing
-            Dim selcolvalues As New List(Of Object)
+            Dim periodFilter As String = Nothing
+            Dim periods As New List(Of Object)
             For i = 0 To nesbathagrid.Columns.Count - 1
                 ' A selected period is marked by its cell's Tag in the first row of nesbathagrid,
                 ' and that cell's value is the period. If nothing is selected, the filter stays
@@ -87,24 +87,24 @@ Partial Public Class Dashboard
                     ' A Nothing string compares equal to an empty string here, so only the first
                     ' selected period gets no " OR ". For example, two selected periods give "
                     ' financial_period=? OR financial_period=?".
-                    If selcolfilter <> Nothing Then
-                        selcolfilter = selcolfilter & " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter = periodFilter & " OR financial_period=?"
                     Else
-                        selcolfilter = selcolfilter & " financial_period=?"
+                        periodFilter = periodFilter & " financial_period=?"
                     End If
-                    selcolvalues.Add(nesbathagrid.Rows(0).Cells(i).Value)
+                    periods.Add(nesbathagrid.Rows(0).Cells(i).Value)
                 End If
             Next
-            If selcolfilter = Nothing Then
+            If periodFilter = Nothing Then
                 ' Company_ID is an Integer, so only digits go into the SQL text. Period values go
                 ' only through parameters.
                 strSql = "SELECT financial_period,motefareghe_dafaat_variz_bestankaran FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " order by financial_period"
             Else
-                strSql = "SELECT financial_period,motefareghe_dafaat_variz_bestankaran FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + selcolfilter + " ) order by financial_period"
+                strSql = "SELECT financial_period,motefareghe_dafaat_variz_bestankaran FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + periodFilter + " ) order by financial_period"
             End If
             con.Open()
             da = New OleDbDataAdapter(strSql, con)
-            For Each selvalue As Object In selcolvalues
+            For Each selvalue As Object In periods
                 ' OLE DB parameters are matched by position, not by name, so the values must be
                 ' added in the same order as the "?" placeholders were appended above. Each period
                 ' is passed as a string.
@@ -113,9 +113,8 @@ Partial Public Class Dashboard
             ds.Clear()
             da.Fill(ds, "dafaatvarizbestankaran")
             con.Close()
-            Dim dt As New DataTable
-            dt = TransposeTBL(ds.Tables(0))
-            dafaatvarizbestankaran_grid.DataSource = dt
+            Dim transposedTable As DataTable = TransposeTBL(ds.Tables(0))
+            dafaatvarizbestankaran_grid.DataSource = transposedTable
             For j = 0 To dafaatvarizbestankaran_grid.Columns.Count - 1
                 ' Every column is at least 150 wide, and the first column is raised to 220.
                 dafaatvarizbestankaran_grid.Columns(j).MinWidth = 150
@@ -206,12 +205,12 @@ Partial Public Class Dashboard
 
                 ' The fields are filled in before Start, because the thread gets this object as
                 ' its argument.
-                Dim posThread As New Thread(AddressOf RunExportToExcelML)
+                Dim exportThread As New Thread(AddressOf RunExportToExcelML)
                 ExportParamObj.path = SaveFileDialog1.FileName
                 ExportParamObj.title = "دفعات واریز بستانکاران " + dafaatvarizbestankaran_comp.Text
                 ExportParamObj.grid = dafaatvarizbestankaran_grid
                 ExportParamObj.progress = export_progress
-                posThread.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
         Catch
             Logwrite("err: Please See dafaatvarizbestankaran_btn_excel_exp_Click Sub")
@@ -235,38 +234,37 @@ Partial Public Class Dashboard
         Dim ds As New DataSet
         Dim da As New OleDbDataAdapter
         Try
-            Dim selcolfilter As String = Nothing
-            Dim selcolvalues As New List(Of Object)
+            Dim periodFilter As String = Nothing
+            Dim periods As New List(Of Object)
             For i = 0 To nesbathagrid.Columns.Count - 1
                 ' Same selection rule as above: a cell's Tag in the first row marks its period,
                 ' and no selection means all periods.
                 If nesbathagrid.Rows(0).Cells(i).Tag = True Then
                     ' Only the first selected period is added without " OR ".
-                    If selcolfilter <> Nothing Then
-                        selcolfilter = selcolfilter & " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter = periodFilter & " OR financial_period=?"
                     Else
-                        selcolfilter = selcolfilter & " financial_period=?"
+                        periodFilter = periodFilter & " financial_period=?"
                     End If
-                    selcolvalues.Add(nesbathagrid.Rows(0).Cells(i).Value)
+                    periods.Add(nesbathagrid.Rows(0).Cells(i).Value)
                 End If
             Next
-            If selcolfilter = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,motefareghe_motevasete_hesabe_bestankaran FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " order by financial_period"
             Else
-                strSql = "SELECT financial_period,motefareghe_motevasete_hesabe_bestankaran FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + selcolfilter + " ) order by financial_period"
+                strSql = "SELECT financial_period,motefareghe_motevasete_hesabe_bestankaran FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + periodFilter + " ) order by financial_period"
             End If
             con.Open()
             da = New OleDbDataAdapter(strSql, con)
-            For Each selvalue As Object In selcolvalues
+            For Each selvalue As Object In periods
                 ' Values are added in placeholder order, because OLE DB ignores the "?" name.
                 da.SelectCommand.Parameters.AddWithValue("?", CStr(selvalue))
             Next
             ds.Clear()
             da.Fill(ds, "motevasethesabbestankaran")
             con.Close()
-            Dim dt As New DataTable
-            dt = TransposeTBL(ds.Tables(0))
-            motevasethesabbestankaran_grid.DataSource = dt
+            Dim transposedTable As DataTable = TransposeTBL(ds.Tables(0))
+            motevasethesabbestankaran_grid.DataSource = transposedTable
             For j = 0 To motevasethesabbestankaran_grid.Columns.Count - 1
                 motevasethesabbestankaran_grid.Columns(j).MinWidth = 150
                 If j = 0 Then
@@ -347,12 +345,12 @@ Partial Public Class Dashboard
 
                 ' The fields are filled in before Start, because the thread gets this object as
                 ' its argument.
-                Dim posThread As New Thread(AddressOf RunExportToExcelML)
+                Dim exportThread As New Thread(AddressOf RunExportToExcelML)
                 ExportParamObj.path = SaveFileDialog1.FileName
                 ExportParamObj.title = "متوسط حساب بستانکاران " + motevasethesabbestankaran_comp.Text
                 ExportParamObj.grid = motevasethesabbestankaran_grid
                 ExportParamObj.progress = export_progress
-                posThread.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
         Catch
             Logwrite("err: Please See motevasethesabbestankaran_btn_excel_exp_Click Sub")

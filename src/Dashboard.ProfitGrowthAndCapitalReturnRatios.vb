@@ -19,10 +19,10 @@ Partial Public Class Dashboard
     End Sub
     Private Sub bazdehsarmaye_btn_excel_exp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bazdehsarmaye_btn_excel_exp.Click
         Try
-            Dim t As New SaveFileDialog
+            Dim saveDialog As New SaveFileDialog
             ' Only the .xls extension is offered in the dialog.
-            t.Filter = "Excel (*.xls)|*.xls"
-            If t.ShowDialog(Me) = DialogResult.OK Then
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            If saveDialog.ShowDialog(Me) = DialogResult.OK Then
                 ' The shared progress bar is reset to 0 and shown before the export thread starts.
                 export_progress.Text = "Exporting to Excel..."
                 export_progress.Value1 = 0
@@ -33,16 +33,16 @@ Partial Public Class Dashboard
                 For i As Integer = 0 To bazdehsarmaye_grid.Columns.Count - 1
                     bazdehsarmaye_grid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleRight
                 Next
-                Dim newThread As New System.Threading.Thread(AddressOf RunExportToExcelML)
+                Dim exportThread As New System.Threading.Thread(AddressOf RunExportToExcelML)
                 ' All ExportParamObj fields are set before Start, because the new thread receives
                 ' this object as its only argument.
-                ExportParamObj.path = t.FileName
+                ExportParamObj.path = saveDialog.FileName
                 ' The export title uses the same text prefix plus the combo text as the chart
                 ' title.
                 ExportParamObj.title = "بازده سرمایه (ROE) " & bazdehsarmaye_comp.Text
                 ExportParamObj.grid = bazdehsarmaye_grid
                 ExportParamObj.progress = export_progress
-                newThread.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
         Catch ex As Exception
             ' Only failures on this thread land here. Exceptions raised inside the started thread
@@ -59,10 +59,10 @@ Partial Public Class Dashboard
 
     'DarsadTaghirSood
     Private Sub fetch_nesbat_darsadtaghirsood()
-        Dim _ds As New DataSet
+        Dim ds As New DataSet
         Dim da As New OleDbDataAdapter
         Try
-            Dim str As String = Nothing
+            Dim periodFilter As String = Nothing
             Dim periods As New List(Of String)
             For j As Integer = 0 To nesbathagrid.Columns.Count - 1
                 ' A first-row cell of nesbathagrid whose Tag is True marks a selected period, and
@@ -71,25 +71,25 @@ Partial Public Class Dashboard
                 If nesbathagrid.Rows(0).Cells(j).Tag = True Then
                     ' Comparing a String with Nothing in VB treats Nothing as an empty string, so
                     ' only the first selected period gets no leading OR. With two periods
-                    ' selected, str becomes " financial_period=? OR financial_period=?".
-                    If str <> Nothing Then
-                        str &= " OR financial_period=?"
+                    ' selected, periodFilter becomes " financial_period=? OR financial_period=?".
+                    If periodFilter <> Nothing Then
+                        periodFilter &= " OR financial_period=?"
                     Else
-                        str &= " financial_period=?"
+                        periodFilter &= " financial_period=?"
                     End If
                     periods.Add(nesbathagrid.Rows(0).Cells(j).Value & "")
                 End If
             Next
             ' With no period selected, the query has no period filter and returns every period for
             ' the company.
-            If str = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,soodavari_darsad_taghir_sood FROM nesbat_mali " & _
                         "WHERE company_id=" & Company_ID.ToString() & _
                         " order by financial_period"
             Else
                 strSql = "SELECT financial_period,soodavari_darsad_taghir_sood FROM nesbat_mali " & _
                         "WHERE company_id=" & Company_ID.ToString() & _
-                        " AND (" & str & " ) " & _
+                        " AND (" & periodFilter & " ) " & _
                         "order by financial_period"
             End If
 
@@ -97,19 +97,18 @@ Partial Public Class Dashboard
             da = New OleDbDataAdapter(strSql, con)
             For Each period As String In periods
                 ' OLE DB placeholders are positional, and the "?" name is ignored. Values must be
-                ' added in the same order as the markers in str, and their count must equal the
+                ' added in the same order as the markers in periodFilter, and their count must equal the
                 ' number of markers.
                 da.SelectCommand.Parameters.AddWithValue("?", period)
             Next
             ' The data adapter fills the set under this table name, and Tables(0) below reads it
             ' back.
-            _ds.Clear()
-            da.Fill(_ds, "darsadtaghirsood")
+            ds.Clear()
+            da.Fill(ds, "darsadtaghirsood")
             con.Close()
 
-            Dim _tbl As New DataTable()
-            _tbl = TransposeTBL(_ds.Tables(0))
-            darsadtaghirsood_grid.DataSource = _tbl
+            Dim transposedTable As DataTable = TransposeTBL(ds.Tables(0))
+            darsadtaghirsood_grid.DataSource = transposedTable
             'set grid and chart
             For col As Integer = 0 To darsadtaghirsood_grid.Columns.Count - 1
                 ' Every column gets at least 150, and the first column is then widened to 220.
@@ -126,7 +125,7 @@ Partial Public Class Dashboard
             darsadtaghirsood_chart.DataSource = Nothing
             darsadtaghirsood_chart.Series.ClearDataBoundState()
 
-            Dim DV As System.Data.DataView = New System.Data.DataView(_ds.Tables(0))
+            Dim DV As System.Data.DataView = New System.Data.DataView(ds.Tables(0))
             ' The chart lists periods in descending order, the opposite of the query's ascending
             ' ORDER BY. It binds to the untransposed rows, while the grid gets the transposed
             ' table.
@@ -194,9 +193,9 @@ Partial Public Class Dashboard
     End Sub
     Private Sub darsadtaghirsood_btn_excel_exp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles darsadtaghirsood_btn_excel_exp.Click
         Try
-            Dim t As New SaveFileDialog
-            t.Filter = "Excel (*.xls)|*.xls"
-            If t.ShowDialog(Me) = DialogResult.OK Then
+            Dim saveDialog As New SaveFileDialog
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            If saveDialog.ShowDialog(Me) = DialogResult.OK Then
                 export_progress.Text = "Exporting to Excel..."
                 export_progress.Value1 = 0
                 export_progress.Visible = True
@@ -206,14 +205,14 @@ Partial Public Class Dashboard
                 For i As Integer = 0 To darsadtaghirsood_grid.Columns.Count - 1
                     darsadtaghirsood_grid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleRight
                 Next
-                Dim newThread As New System.Threading.Thread(AddressOf RunExportToExcelML)
+                Dim exportThread As New System.Threading.Thread(AddressOf RunExportToExcelML)
                 ' All ExportParamObj fields are set before Start, because the thread receives this
                 ' object.
-                ExportParamObj.path = t.FileName
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "درصد تغییر سود " & darsadtaghirsood_comp.Text
                 ExportParamObj.grid = darsadtaghirsood_grid
                 ExportParamObj.progress = export_progress
-                newThread.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
         Catch ex As Exception
             ' Exceptions raised inside the started thread are not caught here.
@@ -229,32 +228,32 @@ Partial Public Class Dashboard
 
     'BazdehSarmayeDarGardesh
     Private Sub fetch_nesbat_bazdehsarmayedargardesh()
-        Dim _ds As New DataSet
+        Dim ds As New DataSet
         Dim da As New OleDbDataAdapter
         Try
-            Dim str As String = Nothing
+            Dim periodFilter As String = Nothing
             Dim periods As New List(Of String)
             For j As Integer = 0 To nesbathagrid.Columns.Count - 1
                 If nesbathagrid.Rows(0).Cells(j).Tag = True Then
                     ' The first selected period gets no leading OR because Nothing compares equal
                     ' to an empty string.
-                    If str <> Nothing Then
-                        str &= " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter &= " OR financial_period=?"
                     Else
-                        str &= " financial_period=?"
+                        periodFilter &= " financial_period=?"
                     End If
                     periods.Add(nesbathagrid.Rows(0).Cells(j).Value & "")
                 End If
             Next
             ' With no period selected, every period for the company is returned.
-            If str = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,soodavari_bazdeh_sarmaye_dargardesh FROM nesbat_mali " & _
                         "WHERE company_id=" & Company_ID.ToString() & _
                         " order by financial_period"
             Else
                 strSql = "SELECT financial_period,soodavari_bazdeh_sarmaye_dargardesh FROM nesbat_mali " & _
                         "WHERE company_id=" & Company_ID.ToString() & _
-                        " AND (" & str & " ) " & _
+                        " AND (" & periodFilter & " ) " & _
                         "order by financial_period"
             End If
 
@@ -262,16 +261,15 @@ Partial Public Class Dashboard
             da = New OleDbDataAdapter(strSql, con)
             For Each period As String In periods
                 ' Positional OLE DB parameters must follow the order and count of the "?" markers
-                ' built into str.
+                ' built into periodFilter.
                 da.SelectCommand.Parameters.AddWithValue("?", period)
             Next
-            _ds.Clear()
-            da.Fill(_ds, "bazdehsarmayedargardesh")
+            ds.Clear()
+            da.Fill(ds, "bazdehsarmayedargardesh")
             con.Close()
 
-            Dim _tbl As New DataTable()
-            _tbl = TransposeTBL(_ds.Tables(0))
-            bazdehsarmayedargardesh_grid.DataSource = _tbl
+            Dim transposedTable As DataTable = TransposeTBL(ds.Tables(0))
+            bazdehsarmayedargardesh_grid.DataSource = transposedTable
             'set grid and chart
             For col As Integer = 0 To bazdehsarmayedargardesh_grid.Columns.Count - 1
                 bazdehsarmayedargardesh_grid.Columns(col).MinWidth = 150
@@ -283,7 +281,7 @@ Partial Public Class Dashboard
             bazdehsarmayedargardesh_chart.DataSource = Nothing
             bazdehsarmayedargardesh_chart.Series.ClearDataBoundState()
 
-            Dim DV As System.Data.DataView = New System.Data.DataView(_ds.Tables(0))
+            Dim DV As System.Data.DataView = New System.Data.DataView(ds.Tables(0))
             ' The chart uses descending period order over the untransposed rows, unlike the
             ' query's ascending order.
             DV.Sort = "financial_period DESC"
@@ -341,9 +339,9 @@ Partial Public Class Dashboard
     End Sub
     Private Sub bazdehsarmayedargardesh_btn_excel_exp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bazdehsarmayedargardesh_btn_excel_exp.Click
         Try
-            Dim t As New SaveFileDialog
-            t.Filter = "Excel (*.xls)|*.xls"
-            If t.ShowDialog(Me) = DialogResult.OK Then
+            Dim saveDialog As New SaveFileDialog
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            If saveDialog.ShowDialog(Me) = DialogResult.OK Then
                 export_progress.Text = "Exporting to Excel..."
                 export_progress.Value1 = 0
                 export_progress.Visible = True
@@ -353,14 +351,14 @@ Partial Public Class Dashboard
                 For i As Integer = 0 To bazdehsarmayedargardesh_grid.Columns.Count - 1
                     bazdehsarmayedargardesh_grid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleRight
                 Next
-                Dim newThread As New System.Threading.Thread(AddressOf RunExportToExcelML)
+                Dim exportThread As New System.Threading.Thread(AddressOf RunExportToExcelML)
                 ' All ExportParamObj fields are set before Start, because the thread receives this
                 ' object.
-                ExportParamObj.path = t.FileName
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "بازده سرمایه در گردش " & bazdehsarmayedargardesh_comp.Text
                 ExportParamObj.grid = bazdehsarmayedargardesh_grid
                 ExportParamObj.progress = export_progress
-                newThread.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
         Catch ex As Exception
             ' Exceptions raised inside the started thread are not caught here.
@@ -376,32 +374,32 @@ Partial Public Class Dashboard
 
     'BazdehDaraieSabet
     Private Sub fetch_nesbat_bazdehdaraiesabet()
-        Dim _ds As New DataSet
+        Dim ds As New DataSet
         Dim da As New OleDbDataAdapter
         Try
-            Dim str As String = Nothing
+            Dim periodFilter As String = Nothing
             Dim periods As New List(Of String)
             For j As Integer = 0 To nesbathagrid.Columns.Count - 1
                 If nesbathagrid.Rows(0).Cells(j).Tag = True Then
                     ' The first selected period gets no leading OR because Nothing compares equal
                     ' to an empty string.
-                    If str <> Nothing Then
-                        str &= " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter &= " OR financial_period=?"
                     Else
-                        str &= " financial_period=?"
+                        periodFilter &= " financial_period=?"
                     End If
                     periods.Add(nesbathagrid.Rows(0).Cells(j).Value & "")
                 End If
             Next
             ' With no period selected, every period for the company is returned.
-            If str = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,soodavari_bazdeh_daraie_sabet FROM nesbat_mali " & _
                         "WHERE company_id=" & Company_ID.ToString() & _
                         " order by financial_period"
             Else
                 strSql = "SELECT financial_period,soodavari_bazdeh_daraie_sabet FROM nesbat_mali " & _
                         "WHERE company_id=" & Company_ID.ToString() & _
-                        " AND (" & str & " ) " & _
+                        " AND (" & periodFilter & " ) " & _
                         "order by financial_period"
             End If
 
@@ -409,16 +407,15 @@ Partial Public Class Dashboard
             da = New OleDbDataAdapter(strSql, con)
             For Each period As String In periods
                 ' Positional OLE DB parameters must follow the order and count of the "?" markers
-                ' built into str.
+                ' built into periodFilter.
                 da.SelectCommand.Parameters.AddWithValue("?", period)
             Next
-            _ds.Clear()
-            da.Fill(_ds, "bazdehdaraiesabet")
+            ds.Clear()
+            da.Fill(ds, "bazdehdaraiesabet")
             con.Close()
 
-            Dim _tbl As New DataTable()
-            _tbl = TransposeTBL(_ds.Tables(0))
-            bazdehdaraiesabet_grid.DataSource = _tbl
+            Dim transposedTable As DataTable = TransposeTBL(ds.Tables(0))
+            bazdehdaraiesabet_grid.DataSource = transposedTable
             'set grid and chart
             For col As Integer = 0 To bazdehdaraiesabet_grid.Columns.Count - 1
                 bazdehdaraiesabet_grid.Columns(col).MinWidth = 150
@@ -430,7 +427,7 @@ Partial Public Class Dashboard
             bazdehdaraiesabet_chart.DataSource = Nothing
             bazdehdaraiesabet_chart.Series.ClearDataBoundState()
 
-            Dim DV As System.Data.DataView = New System.Data.DataView(_ds.Tables(0))
+            Dim DV As System.Data.DataView = New System.Data.DataView(ds.Tables(0))
             ' The chart uses descending period order over the untransposed rows, unlike the
             ' query's ascending order.
             DV.Sort = "financial_period DESC"

@@ -16,7 +16,7 @@ Partial Public Class Dashboard
         Dim adp As New OleDbDataAdapter
         Try
             Dim col As Integer
-            Dim filter As String = Nothing
+            Dim periodFilter As String = Nothing
             Dim periods As New List(Of String)
             ' The first row of nesbathagrid holds one period per column. A cell's Value is the
             ' period name, and a Tag of True marks it as selected.
@@ -27,10 +27,10 @@ Partial Public Class Dashboard
                     ' Nothing and "" compare equal for strings here, so the first selected period
                     ' takes the Else branch and later ones are joined with OR. For example, two
                     ' ticked periods give " financial_period=? OR financial_period=?".
-                    If filter <> Nothing Then
-                        filter = filter + " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter = periodFilter + " OR financial_period=?"
                     Else
-                        filter = filter + " financial_period=?"
+                        periodFilter = periodFilter + " financial_period=?"
                     End If
                     ' Each period is added in the same order as its "?" placeholder. OLE DB
                     ' parameters are matched by position, not name, so these two must stay in
@@ -41,7 +41,7 @@ Partial Public Class Dashboard
 
             ' When no period is ticked, the period filter is dropped and every period stored for
             ' the company is returned.
-            If filter = Nothing Then
+            If periodFilter = Nothing Then
 
                 ' Company_ID is an Integer, so only its digits enter the SQL text. The period
                 ' values go through parameters instead.
@@ -51,7 +51,7 @@ Partial Public Class Dashboard
 
                 ' The filter is wrapped in parentheses so its ORs stay grouped under the
                 ' company_id AND.
-                strSql = "SELECT financial_period,naghdinegi_nesbat_naghdinegi FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + filter + " ) order by financial_period"
+                strSql = "SELECT financial_period,naghdinegi_nesbat_naghdinegi FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + periodFilter + " ) order by financial_period"
 
             End If
 
@@ -65,12 +65,12 @@ Partial Public Class Dashboard
             adp.Fill(ds, "nesbatnaghdinegi")
             con.Close()
 
-            Dim newTabel As New DataTable
+            Dim transposedTable As New DataTable
             ' The grid is bound to the result of TransposeTBL, while the chart below uses the
             ' untransposed ds.Tables(0).
-            newTabel = TransposeTBL(ds.Tables(0))
+            transposedTable = TransposeTBL(ds.Tables(0))
 
-            nesbatnaghdinegi_grid.DataSource = newTabel
+            nesbatnaghdinegi_grid.DataSource = transposedTable
 
             ' The first column is given 220 minimum width and the rest 150. Header text comes from
             ' the first row's cells, so if there are columns but no rows, Rows(0) throws and the
@@ -172,9 +172,9 @@ Partial Public Class Dashboard
     ''' </summary>
     Private Sub nesbatnaghdinegi_btn_excel_exp_Click(sender As Object, e As EventArgs) Handles nesbatnaghdinegi_btn_excel_exp.Click
         Try
-            Dim dlg As New SaveFileDialog()
-            dlg.Filter = "Excel (*.xls)|*.xls"
-            If (dlg.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK) Then
+            Dim saveDialog As New SaveFileDialog()
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            If (saveDialog.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK) Then
                 export_progress.Text = "Exporting to Excel..."
                 ' The progress bar is reset and shown before the thread starts. The export routine
                 ' receives this same control through ExportParamObj.
@@ -197,7 +197,7 @@ Partial Public Class Dashboard
 
                 ' ExportParamObj is a single form field shared by all three export buttons. It is
                 ' filled here and passed to the new thread as its start argument.
-                ExportParamObj.path = dlg.FileName
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "نسبت نقدینگی " + nesbatnaghdinegi_comp.Text
                 ExportParamObj.grid = nesbatnaghdinegi_grid
                 ExportParamObj.progress = export_progress
@@ -236,7 +236,7 @@ Partial Public Class Dashboard
 
         Try
             Dim col As Integer
-            Dim filter As String = Nothing
+            Dim periodFilter As String = Nothing
             Dim periods As New List(Of String)
             For col = 0 To nesbathagrid.Columns.Count - 1
 
@@ -244,22 +244,22 @@ Partial Public Class Dashboard
                 ' page uses, so all three pages share one set of ticked periods.
                 If nesbathagrid.Rows(0).Cells(col).Tag = True Then
 
-                    If filter <> Nothing Then
-                        filter = filter + " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter = periodFilter + " OR financial_period=?"
                     Else
-                        filter = filter + " financial_period=?"
+                        periodFilter = periodFilter + " financial_period=?"
                     End If
                     periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(col).Value))
                 End If
             Next
 
-            If filter = Nothing Then
+            If periodFilter = Nothing Then
 
                 strSql = "SELECT financial_period,naghdinegi_forge_tadafoie FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " order by financial_period"
 
             Else
 
-                strSql = "SELECT financial_period,naghdinegi_forge_tadafoie FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + filter + " ) order by financial_period"
+                strSql = "SELECT financial_period,naghdinegi_forge_tadafoie FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + periodFilter + " ) order by financial_period"
 
             End If
 
@@ -273,10 +273,9 @@ Partial Public Class Dashboard
             adp.Fill(ds, "nesbatforje")
             con.Close()
 
-            Dim newTabel As New DataTable
-            newTabel = TransposeTBL(ds.Tables(0))
+            Dim transposedTable As DataTable = TransposeTBL(ds.Tables(0))
 
-            nesbatforje_grid.DataSource = newTabel
+            nesbatforje_grid.DataSource = transposedTable
 
             For col = 0 To nesbatforje_grid.Columns.Count - 1
                 nesbatforje_grid.Columns(col).MinWidth = 150
@@ -365,9 +364,9 @@ Partial Public Class Dashboard
     ''' </summary>
     Private Sub nesbatforje_btn_excel_exp_Click(sender As Object, e As EventArgs) Handles nesbatforje_btn_excel_exp.Click
         Try
-            Dim dlg As New SaveFileDialog()
-            dlg.Filter = "Excel (*.xls)|*.xls"
-            If (dlg.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK) Then
+            Dim saveDialog As New SaveFileDialog()
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            If (saveDialog.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK) Then
                 export_progress.Text = "Exporting to Excel..."
                 export_progress.Value1 = 0
                 export_progress.Visible = True
@@ -384,7 +383,7 @@ Partial Public Class Dashboard
 
                 Dim ExportThread As New Threading.Thread(AddressOf RunExportToExcelML)
 
-                ExportParamObj.path = dlg.FileName
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "نسبت فرجه تدافعی " + nesbatforje_comp.Text
                 ExportParamObj.grid = nesbatforje_grid
                 ExportParamObj.progress = export_progress
@@ -420,28 +419,28 @@ Partial Public Class Dashboard
 
         Try
             Dim col As Integer
-            Dim filter As String = Nothing
+            Dim periodFilter As String = Nothing
             Dim periods As New List(Of String)
             For col = 0 To nesbathagrid.Columns.Count - 1
 
                 If nesbathagrid.Rows(0).Cells(col).Tag = True Then
 
-                    If filter <> Nothing Then
-                        filter = filter + " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter = periodFilter + " OR financial_period=?"
                     Else
-                        filter = filter + " financial_period=?"
+                        periodFilter = periodFilter + " financial_period=?"
                     End If
                     periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(col).Value))
                 End If
             Next
 
-            If filter = Nothing Then
+            If periodFilter = Nothing Then
 
                 strSql = "SELECT financial_period,naghdinegi_daraie_jari FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " order by financial_period"
 
             Else
 
-                strSql = "SELECT financial_period,naghdinegi_daraie_jari FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + filter + " ) order by financial_period"
+                strSql = "SELECT financial_period,naghdinegi_daraie_jari FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + periodFilter + " ) order by financial_period"
 
             End If
 
@@ -455,10 +454,9 @@ Partial Public Class Dashboard
             adp.Fill(ds, "nesbatdaraeijari")
             con.Close()
 
-            Dim newTabel As New DataTable
-            newTabel = TransposeTBL(ds.Tables(0))
+            Dim transposedTable As DataTable = TransposeTBL(ds.Tables(0))
 
-            nesbatdaraeijari_grid.DataSource = newTabel
+            nesbatdaraeijari_grid.DataSource = transposedTable
 
             For col = 0 To nesbatdaraeijari_grid.Columns.Count - 1
                 nesbatdaraeijari_grid.Columns(col).MinWidth = 150
@@ -548,9 +546,9 @@ Partial Public Class Dashboard
     ''' </summary>
     Private Sub nesbatdaraeijari_btn_excel_exp_Click(sender As Object, e As EventArgs) Handles nesbatdaraeijari_btn_excel_exp.Click
         Try
-            Dim dlg As New SaveFileDialog()
-            dlg.Filter = "Excel (*.xls)|*.xls"
-            If (dlg.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK) Then
+            Dim saveDialog As New SaveFileDialog()
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            If (saveDialog.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK) Then
                 export_progress.Text = "Exporting to Excel..."
                 export_progress.Value1 = 0
                 export_progress.Visible = True
@@ -567,7 +565,7 @@ Partial Public Class Dashboard
 
                 Dim ExportThread As New Threading.Thread(AddressOf RunExportToExcelML)
 
-                ExportParamObj.path = dlg.FileName
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "نسبت دارایی جاری " + nesbatdaraeijari_comp.Text
                 ExportParamObj.grid = nesbatdaraeijari_grid
                 ExportParamObj.progress = export_progress

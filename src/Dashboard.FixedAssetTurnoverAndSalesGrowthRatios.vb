@@ -17,8 +17,8 @@ Partial Public Class Dashboard
         Dim da As New OleDbDataAdapter
         Try
             Dim j As Integer
-            Dim period_filter As String = Nothing
-            Dim period_values As New List(Of String)
+            Dim periodFilter As String = Nothing
+            Dim periods As New List(Of String)
             For j = 0 To nesbathagrid.Columns.Count - 1
                 ' Tag is compared with True through late binding, so a cell whose Tag is Nothing
                 ' or False counts as not selected.
@@ -26,24 +26,24 @@ Partial Public Class Dashboard
                     ' Comparing a String with Nothing treats Nothing as an empty string, so this
                     ' is true only once the first clause is written; the first selected period
                     ' gets no leading OR.
-                    If period_filter <> Nothing Then
-                        period_filter &= " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter &= " OR financial_period=?"
                     Else
-                        period_filter &= " financial_period=?"
+                        periodFilter &= " financial_period=?"
                     End If
-                    period_values.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(j).Value))
+                    periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(j).Value))
                 End If
             Next
             ' When no period is tagged, the period filter is dropped and every period of the
             ' company is returned.
-            If period_filter = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,gardesh_sarmaye_sabet FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " order by financial_period"
             Else
                 ' Example: tagged columns 1 and 3 with company 7 give "... WHERE company_id=7 AND
                 ' ( financial_period=? OR financial_period=? ) order by financial_period", with
                 ' the two cell values bound in column order. Company_ID is an Integer, so its text
                 ' holds only digits and an optional minus sign.
-                strSql = "SELECT financial_period,gardesh_sarmaye_sabet FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " AND (" & period_filter & " ) order by financial_period"
+                strSql = "SELECT financial_period,gardesh_sarmaye_sabet FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " AND (" & periodFilter & " ) order by financial_period"
 
             End If
             ' OleDbConnection.Open throws if the connection is already open, so con must be closed
@@ -53,16 +53,15 @@ Partial Public Class Dashboard
             ' OleDb ignores parameter names and binds by position, so the values must be added in
             ' the same order as the "?" marks. The loop above appends each mark and its value
             ' together, which keeps that order.
-            For Each period_value As String In period_values
+            For Each period_value As String In periods
                 cmd.Parameters.AddWithValue("?", period_value)
             Next
             da = New OleDbDataAdapter(cmd)
             ds.Clear()
             da.Fill(ds, "gardeshsarmayesabet")
             con.Close()
-            Dim dt As New DataTable
-            dt = TransposeTBL(ds.Tables(0))
-            gardeshsarmayesabet_grid.DataSource = dt
+            Dim transposedTable As DataTable = TransposeTBL(ds.Tables(0))
+            gardeshsarmayesabet_grid.DataSource = transposedTable
 
             Dim i As Integer
             ' Header text is taken from the first row of the bound table, so the grid needs at
@@ -146,9 +145,9 @@ Partial Public Class Dashboard
     Private Sub gardeshsarmayesabet_btn_excel_exp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gardeshsarmayesabet_btn_excel_exp.Click
         Try
             Dim n As Integer
-            Dim openFil As New SaveFileDialog()
-            openFil.Filter = "Excel (*.xls)|*.xls"
-            If openFil.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            Dim saveDialog As New SaveFileDialog()
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            If saveDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                 export_progress.Text = "Exporting to Excel..."
                 export_progress.Value1 = 0
                 export_progress.Visible = True
@@ -161,7 +160,7 @@ Partial Public Class Dashboard
                 ' The thread starts only after every field of ExportParamObj has been set for this
                 ' page.
                 Dim ExportThread As New Thread(AddressOf Me.RunExportToExcelML)
-                ExportParamObj.path = openFil.FileName
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "گردش سرمایه ثابت " & gardeshsarmayesabet_comp.Text
                 ExportParamObj.grid = gardeshsarmayesabet_grid
                 ExportParamObj.progress = export_progress
@@ -189,26 +188,26 @@ Partial Public Class Dashboard
         Dim da As New OleDbDataAdapter
         Try
             Dim j As Integer
-            Dim period_filter As String = Nothing
-            Dim period_values As New List(Of String)
+            Dim periodFilter As String = Nothing
+            Dim periods As New List(Of String)
             For j = 0 To nesbathagrid.Columns.Count - 1
                 If nesbathagrid.Rows(0).Cells(j).Tag = True Then
-                    If period_filter <> Nothing Then
-                        period_filter &= " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter &= " OR financial_period=?"
                     Else
-                        period_filter &= " financial_period=?"
+                        periodFilter &= " financial_period=?"
                     End If
-                    period_values.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(j).Value))
+                    periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(j).Value))
                 End If
             Next
-            If period_filter = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,faaliat_gardesh_daraie FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " order by financial_period"
             Else
-                strSql = "SELECT financial_period,faaliat_gardesh_daraie FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " AND (" & period_filter & " ) order by financial_period"
+                strSql = "SELECT financial_period,faaliat_gardesh_daraie FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " AND (" & periodFilter & " ) order by financial_period"
             End If
             con.Open()
             Dim cmd As New OleDbCommand(strSql, con)
-            For Each period_value As String In period_values
+            For Each period_value As String In periods
                 cmd.Parameters.AddWithValue("?", period_value)
             Next
             da = New OleDbDataAdapter(cmd)
@@ -216,9 +215,8 @@ Partial Public Class Dashboard
             da.Fill(ds, "gardeshdaraie")
             con.Close()
 
-            Dim dt As New DataTable
-            dt = TransposeTBL(ds.Tables(0))
-            gardeshdaraie_grid.DataSource = dt
+            Dim transposedTable As DataTable = TransposeTBL(ds.Tables(0))
+            gardeshdaraie_grid.DataSource = transposedTable
 
             Dim i As Integer
             For i = 0 To gardeshdaraie_grid.Columns.Count - 1
@@ -289,9 +287,9 @@ Partial Public Class Dashboard
     Private Sub gardeshdaraie_btn_excel_exp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gardeshdaraie_btn_excel_exp.Click
         Try
             Dim n As Integer
-            Dim openFil As New SaveFileDialog()
-            openFil.Filter = "Excel (*.xls)|*.xls"
-            If openFil.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            Dim saveDialog As New SaveFileDialog()
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            If saveDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                 export_progress.Text = "Exporting to Excel..."
                 export_progress.Value1 = 0
                 export_progress.Visible = True
@@ -300,7 +298,7 @@ Partial Public Class Dashboard
                     gardeshdaraie_grid.MasterTemplate.Columns(n).TextAlignment = ContentAlignment.MiddleRight
                 Next
                 Dim ExportThread As New Thread(AddressOf Me.RunExportToExcelML)
-                ExportParamObj.path = openFil.FileName
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "گردش دارایی " & gardeshdaraie_comp.Text
                 ExportParamObj.grid = gardeshdaraie_grid
                 ExportParamObj.progress = export_progress
@@ -329,27 +327,27 @@ Partial Public Class Dashboard
         Dim da As New OleDbDataAdapter
         Try
             Dim j As Integer
-            Dim period_filter As String = Nothing
-            Dim period_values As New List(Of String)
+            Dim periodFilter As String = Nothing
+            Dim periods As New List(Of String)
             For j = 0 To nesbathagrid.Columns.Count - 1
                 If nesbathagrid.Rows(0).Cells(j).Tag = True Then
-                    If period_filter <> Nothing Then
-                        period_filter &= " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter &= " OR financial_period=?"
                     Else
-                        period_filter &= " financial_period=?"
+                        periodFilter &= " financial_period=?"
                     End If
-                    period_values.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(j).Value))
+                    periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(j).Value))
                 End If
             Next
-            If period_filter = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,faaliat_darsad_taghir_forosh FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " order by financial_period"
             Else
-                strSql = "SELECT financial_period,faaliat_darsad_taghir_forosh FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " AND (" & period_filter & " ) order by financial_period"
+                strSql = "SELECT financial_period,faaliat_darsad_taghir_forosh FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " AND (" & periodFilter & " ) order by financial_period"
 
             End If
             con.Open()
             Dim cmd As New OleDbCommand(strSql, con)
-            For Each period_value As String In period_values
+            For Each period_value As String In periods
                 cmd.Parameters.AddWithValue("?", period_value)
             Next
             da = New OleDbDataAdapter(cmd)
@@ -357,9 +355,8 @@ Partial Public Class Dashboard
             da.Fill(ds, "darsadtaghirforoosh")
             con.Close()
 
-            Dim dt As New DataTable
-            dt = TransposeTBL(ds.Tables(0))
-            darsadtaghirforoosh_grid.DataSource = dt
+            Dim transposedTable As DataTable = TransposeTBL(ds.Tables(0))
+            darsadtaghirforoosh_grid.DataSource = transposedTable
 
             Dim i As Integer
             For i = 0 To darsadtaghirforoosh_grid.Columns.Count - 1
@@ -429,9 +426,9 @@ Partial Public Class Dashboard
     Private Sub darsadtaghirforoosh_btn_excel_exp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles darsadtaghirforoosh_btn_excel_exp.Click
         Try
             Dim n As Integer
-            Dim openFil As New SaveFileDialog()
-            openFil.Filter = "Excel (*.xls)|*.xls"
-            If openFil.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            Dim saveDialog As New SaveFileDialog()
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            If saveDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                 export_progress.Text = "Exporting to Excel..."
                 export_progress.Value1 = 0
                 export_progress.Visible = True
@@ -440,7 +437,7 @@ Partial Public Class Dashboard
                     darsadtaghirforoosh_grid.MasterTemplate.Columns(n).TextAlignment = ContentAlignment.MiddleRight
                 Next
                 Dim ExportThread As New Thread(AddressOf Me.RunExportToExcelML)
-                ExportParamObj.path = openFil.FileName
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "درصد تغییر فروش " & darsadtaghirforoosh_comp.Text
                 ExportParamObj.grid = darsadtaghirforoosh_grid
                 ExportParamObj.progress = export_progress

@@ -16,11 +16,11 @@ Partial Public Class Dashboard
     Private Sub sumaltmen_btn_excel_exp_Click(sender As Object, e As EventArgs) Handles sumaltmen_btn_excel_exp.Click
         Try
             Dim s As Integer
-            Dim ExcelSaveFileDialog As New SaveFileDialog
-            ExcelSaveFileDialog.Filter = "Excel (*.xls)|*.xls"
-            Dim thread As Threading.Thread
+            Dim saveDialog As New SaveFileDialog
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            Dim exportThread As Threading.Thread
             ' On Cancel, nothing changes and no thread starts.
-            If ExcelSaveFileDialog.ShowDialog(Me) = DialogResult.OK Then
+            If saveDialog.ShowDialog(Me) = DialogResult.OK Then
                 export_progress.Text = "Exporting to Excel..."
                 export_progress.Value1 = 0
                 export_progress.Visible = True
@@ -30,14 +30,14 @@ Partial Public Class Dashboard
                 For s = 0 To sumaltmen_grid.Columns.Count - 1
                     sumaltmen_grid.MasterTemplate.Columns(s).TextAlignment = ContentAlignment.MiddleRight
                 Next
-                thread = New Threading.Thread(AddressOf RunExportToExcelML)
+                exportThread = New Threading.Thread(AddressOf RunExportToExcelML)
                 ' The worker reads ExportParamObj, so every field is set before Start. The thread
                 ' object can be created earlier because it does nothing until started.
-                ExportParamObj.path = ExcelSaveFileDialog.FileName
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "جمع شاخص ورشکستگی آلتمن " & sumaltmen_comp.Text
                 ExportParamObj.grid = sumaltmen_grid
                 ExportParamObj.progress = export_progress
-                thread.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
         Catch
             ' Export failures are only logged. The user sees no message, unlike the fetch methods,
@@ -65,8 +65,8 @@ Partial Public Class Dashboard
         Dim da As New OleDbDataAdapter
         Try
             Dim i As Integer
-            Dim _filtering As String = Nothing
-            Dim _periods As New List(Of Object)
+            Dim periodFilter As String = Nothing
+            Dim periods As New List(Of Object)
             For i = 0 To nesbathagrid.Columns.Count - 1
                 ' Row 0 of nesbathagrid holds one period per column, and a cell whose Tag is True
                 ' marks that period as chosen. The grid needs at least one row, or the Catch below
@@ -75,34 +75,33 @@ Partial Public Class Dashboard
                     ' Comparing a String to Nothing with = treats Nothing as empty. So the first
                     ' chosen period gets no leading OR and later ones do; two periods give "
                     ' financial_period=? OR financial_period=?".
-                    If Not _filtering = Nothing Then
-                        _filtering = _filtering & " OR financial_period=?"
+                    If Not periodFilter = Nothing Then
+                        periodFilter = periodFilter & " OR financial_period=?"
                     Else
-                        _filtering = _filtering & " financial_period=?"
+                        periodFilter = periodFilter & " financial_period=?"
                     End If
-                    _periods.Add(nesbathagrid.Rows(0).Cells(i).Value)
+                    periods.Add(nesbathagrid.Rows(0).Cells(i).Value)
                 End If
             Next
             ' With no period chosen, the query returns every period of the company.
-            If _filtering = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,motefareghe_gheymattamamshode_be_forosoh FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " order by financial_period"
             Else
-                strSql = "SELECT financial_period,motefareghe_gheymattamamshode_be_forosoh FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " AND (" & _filtering & " ) order by financial_period"
+                strSql = "SELECT financial_period,motefareghe_gheymattamamshode_be_forosoh FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " AND (" & periodFilter & " ) order by financial_period"
             End If
             con.Open()
             da = New OleDbDataAdapter(strSql, con)
-            For Each period As Object In _periods
+            For Each period As Object In periods
                 ' OLE DB binds ? placeholders by position, not by name. Parameters must therefore
                 ' be added in the same order as the placeholders were appended, which is why
-                ' _periods and _filtering are built in the same loop.
+                ' periods and periodFilter are built in the same loop.
                 da.SelectCommand.Parameters.AddWithValue("?", Convert.ToString(period))
             Next
             DS.Clear()
             da.Fill(DS, "gheymattamamshodebeforosh")
             con.Close()
-            Dim Data As New DataTable
-            Data = TransposeTBL(DS.Tables(0))
-            gheymattamamshodebeforosh_grid.DataSource = Data
+            Dim transposedTable As DataTable = TransposeTBL(DS.Tables(0))
+            gheymattamamshodebeforosh_grid.DataSource = transposedTable
             ' The first column is at least 220 wide, and all others at least 150.
             For i = 0 To gheymattamamshodebeforosh_grid.Columns.Count - 1
                 gheymattamamshodebeforosh_grid.Columns(i).MinWidth = 150
@@ -196,10 +195,10 @@ Partial Public Class Dashboard
     Private Sub gheymattamamshodebeforosh_btn_excel_exp_Click(sender As Object, e As EventArgs) Handles gheymattamamshodebeforosh_btn_excel_exp.Click
         Try
             Dim s As Integer
-            Dim ExcelSaveFileDialog As New SaveFileDialog
-            ExcelSaveFileDialog.Filter = "Excel (*.xls)|*.xls"
-            Dim thread As Threading.Thread
-            If ExcelSaveFileDialog.ShowDialog(Me) = DialogResult.OK Then
+            Dim saveDialog As New SaveFileDialog
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            Dim exportThread As Threading.Thread
+            If saveDialog.ShowDialog(Me) = DialogResult.OK Then
                 export_progress.Text = "Exporting to Excel..."
                 export_progress.Value1 = 0
                 export_progress.Visible = True
@@ -207,14 +206,14 @@ Partial Public Class Dashboard
                 For s = 0 To gheymattamamshodebeforosh_grid.Columns.Count - 1
                     gheymattamamshodebeforosh_grid.MasterTemplate.Columns(s).TextAlignment = ContentAlignment.MiddleRight
                 Next
-                thread = New Threading.Thread(AddressOf RunExportToExcelML)
+                exportThread = New Threading.Thread(AddressOf RunExportToExcelML)
                 ' All fields are filled before thread.Start, since the worker reads them from
                 ' ExportParamObj.
-                ExportParamObj.path = ExcelSaveFileDialog.FileName
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "قیمت تمام شده به فروش " & gheymattamamshodebeforosh_comp.Text
                 ExportParamObj.grid = gheymattamamshodebeforosh_grid
                 ExportParamObj.progress = export_progress
-                thread.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
         Catch
             ' Failures are only logged, and no message is shown.
@@ -240,34 +239,33 @@ Partial Public Class Dashboard
         Dim da As New OleDbDataAdapter
         Try
             Dim i As Integer
-            Dim _filtering As String = Nothing
-            Dim _periods As New List(Of Object)
+            Dim periodFilter As String = Nothing
+            Dim periods As New List(Of Object)
             For i = 0 To nesbathagrid.Columns.Count - 1
                 If (nesbathagrid.Rows(0).Cells(i).Tag = True) Then
-                    If Not _filtering = Nothing Then
-                        _filtering = _filtering & " OR financial_period=?"
+                    If Not periodFilter = Nothing Then
+                        periodFilter = periodFilter & " OR financial_period=?"
                     Else
-                        _filtering = _filtering & " financial_period=?"
+                        periodFilter = periodFilter & " financial_period=?"
                     End If
-                    _periods.Add(nesbathagrid.Rows(0).Cells(i).Value)
+                    periods.Add(nesbathagrid.Rows(0).Cells(i).Value)
                 End If
             Next
-            If _filtering = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,motefareghe_sarmayedargardesh FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " order by financial_period"
             Else
-                strSql = "SELECT financial_period,motefareghe_sarmayedargardesh FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " AND (" & _filtering & " ) order by financial_period"
+                strSql = "SELECT financial_period,motefareghe_sarmayedargardesh FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " AND (" & periodFilter & " ) order by financial_period"
             End If
             con.Open()
             da = New OleDbDataAdapter(strSql, con)
-            For Each period As Object In _periods
+            For Each period As Object In periods
                 da.SelectCommand.Parameters.AddWithValue("?", Convert.ToString(period))
             Next
             DS.Clear()
             da.Fill(DS, "sarmayedargardeshmo")
             con.Close()
-            Dim Data As New DataTable
-            Data = TransposeTBL(DS.Tables(0))
-            sarmayedargardeshmo_grid.DataSource = Data
+            Dim transposedTable As DataTable = TransposeTBL(DS.Tables(0))
+            sarmayedargardeshmo_grid.DataSource = transposedTable
             For i = 0 To sarmayedargardeshmo_grid.Columns.Count - 1
                 sarmayedargardeshmo_grid.Columns(i).MinWidth = 150
 
@@ -342,10 +340,10 @@ Partial Public Class Dashboard
     Private Sub sarmayedargardeshmo_btn_excel_exp_Click(sender As Object, e As EventArgs) Handles sarmayedargardeshmo_btn_excel_exp.Click
         Try
             Dim s As Integer
-            Dim ExcelSaveFileDialog As New SaveFileDialog
-            ExcelSaveFileDialog.Filter = "Excel (*.xls)|*.xls"
-            Dim thread As Threading.Thread
-            If ExcelSaveFileDialog.ShowDialog(Me) = DialogResult.OK Then
+            Dim saveDialog As New SaveFileDialog
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            Dim exportThread As Threading.Thread
+            If saveDialog.ShowDialog(Me) = DialogResult.OK Then
                 export_progress.Text = "Exporting to Excel..."
                 export_progress.Value1 = 0
                 export_progress.Visible = True
@@ -353,14 +351,14 @@ Partial Public Class Dashboard
                 For s = 0 To sarmayedargardeshmo_grid.Columns.Count - 1
                     sarmayedargardeshmo_grid.MasterTemplate.Columns(s).TextAlignment = ContentAlignment.MiddleRight
                 Next
-                thread = New Threading.Thread(AddressOf RunExportToExcelML)
+                exportThread = New Threading.Thread(AddressOf RunExportToExcelML)
                 ' All fields are filled before thread.Start, since the worker reads them from
                 ' ExportParamObj.
-                ExportParamObj.path = ExcelSaveFileDialog.FileName
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "سرمایه در گردش نسبت های متفرقه" & " " & sarmayedargardeshmo_comp.Text
                 ExportParamObj.grid = sarmayedargardeshmo_grid
                 ExportParamObj.progress = export_progress
-                thread.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
         Catch
             ' Failures are only logged, and no message is shown.
@@ -386,34 +384,33 @@ Partial Public Class Dashboard
         Dim da As New OleDbDataAdapter
         Try
             Dim i As Integer
-            Dim _filtering As String = Nothing
-            Dim _periods As New List(Of Object)
+            Dim periodFilter As String = Nothing
+            Dim periods As New List(Of Object)
             For i = 0 To nesbathagrid.Columns.Count - 1
                 If (nesbathagrid.Rows(0).Cells(i).Tag = True) Then
-                    If Not _filtering = Nothing Then
-                        _filtering = _filtering & " OR financial_period=?"
+                    If Not periodFilter = Nothing Then
+                        periodFilter = periodFilter & " OR financial_period=?"
                     Else
-                        _filtering = _filtering & " financial_period=?"
+                        periodFilter = periodFilter & " financial_period=?"
                     End If
-                    _periods.Add(nesbathagrid.Rows(0).Cells(i).Value)
+                    periods.Add(nesbathagrid.Rows(0).Cells(i).Value)
                 End If
             Next
-            If _filtering = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,motefareghe_bazdehsarmayegozari FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " order by financial_period"
             Else
-                strSql = "SELECT financial_period,motefareghe_bazdehsarmayegozari FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " AND (" & _filtering & " ) order by financial_period"
+                strSql = "SELECT financial_period,motefareghe_bazdehsarmayegozari FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " AND (" & periodFilter & " ) order by financial_period"
             End If
             con.Open()
             da = New OleDbDataAdapter(strSql, con)
-            For Each period As Object In _periods
+            For Each period As Object In periods
                 da.SelectCommand.Parameters.AddWithValue("?", Convert.ToString(period))
             Next
             DS.Clear()
             da.Fill(DS, "bazdehsarmayegozarimo")
             con.Close()
-            Dim Data As New DataTable
-            Data = TransposeTBL(DS.Tables(0))
-            bazdehsarmayegozarimo_grid.DataSource = Data
+            Dim transposedTable As DataTable = TransposeTBL(DS.Tables(0))
+            bazdehsarmayegozarimo_grid.DataSource = transposedTable
             For i = 0 To bazdehsarmayegozarimo_grid.Columns.Count - 1
                 bazdehsarmayegozarimo_grid.Columns(i).MinWidth = 150
 

@@ -21,55 +21,55 @@ Partial Public Class Dashboard
     ''' ticked.
     ''' </summary>
     Private Sub fetch_nesbat_daraiesabetbearzeshvije()
-        Dim sheet1 As DataTable
-        Dim ds2 As New DataSet
-        Dim adp2 As New OleDbDataAdapter
+        Dim transposedTable As DataTable
+        Dim ds As New DataSet
+        Dim da As New OleDbDataAdapter
 
         Try
 
-            Dim str As String = Nothing
+            Dim periodFilter As String = Nothing
             Dim periods As New List(Of String)
             ' Row 0 of nesbathagrid holds the periods; a cell whose Tag is True is selected. Each
-            ' selected cell adds one placeholder to str and one value to periods in the same pass,
+            ' selected cell adds one placeholder to periodFilter and one value to periods in the same pass,
             ' which keeps the two in step.
             For I As Integer = 0 To nesbathagrid.Columns.Count - 1
                 If (nesbathagrid.Rows(0).Cells(I).Tag = True) Then
                     ' In VB a Nothing string equals "", so only the first match skips the OR. With
-                    ' two periods ticked, str is " financial_period=? OR financial_period=?".
-                    If str <> Nothing Then
-                        str = str + " OR financial_period=?"
+                    ' two periods ticked, periodFilter is " financial_period=? OR financial_period=?".
+                    If periodFilter <> Nothing Then
+                        periodFilter = periodFilter + " OR financial_period=?"
                     Else
-                        str = str + " financial_period=?"
+                        periodFilter = periodFilter + " financial_period=?"
                     End If
                     ' OLE DB binds "?" by position, so this list must stay in the same order as
-                    ' the placeholders in str.
+                    ' the placeholders in periodFilter.
                     periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(I).Value))
 
                 End If
             Next
 
             ' With no period ticked, every period of the company is loaded.
-            If str = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,ahromi_daraei_sabet_arzeshvizhe FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " order by financial_period"
             Else
-                strSql = "SELECT financial_period,ahromi_daraei_sabet_arzeshvizhe FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + str + " ) order by financial_period"
+                strSql = "SELECT financial_period,ahromi_daraei_sabet_arzeshvizhe FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + periodFilter + " ) order by financial_period"
             End If
 
             con.Open()
-            adp2 = New OleDbDataAdapter(strSql, con)
+            da = New OleDbDataAdapter(strSql, con)
             For Each period As String In periods
                 ' The name "?" is not used for binding; only the order of Add calls matters.
-                adp2.SelectCommand.Parameters.AddWithValue("?", period)
+                da.SelectCommand.Parameters.AddWithValue("?", period)
             Next
-            ds2.Clear()
-            adp2.Fill(ds2, "daraiesabetbearzeshvije")
+            ds.Clear()
+            da.Fill(ds, "daraiesabetbearzeshvije")
             con.Close()
 
-            sheet1 = New DataTable
+            transposedTable = New DataTable
 
-            sheet1 = TransposeTBL(ds2.Tables(0))
+            transposedTable = TransposeTBL(ds.Tables(0))
 
-            daraiesabetbearzeshvije_grid.DataSource = sheet1
+            daraiesabetbearzeshvije_grid.DataSource = transposedTable
             ' Header text comes from the first grid row, so the transposed table needs at least
             ' one row. If it has none, Rows(0) throws and the Catch below reports it.
             For I As Integer = 0 To daraiesabetbearzeshvije_grid.Columns.Count - 1
@@ -85,7 +85,7 @@ Partial Public Class Dashboard
             ' from this query only.
             daraiesabetbearzeshvije_chart.DataSource = Nothing
             daraiesabetbearzeshvije_chart.Series.ClearDataBoundState()
-            Dim view As New DataView(ds2.Tables(0))
+            Dim view As New DataView(ds.Tables(0))
             ' The chart lists periods newest first, while the grid keeps the ascending order from
             ' the SQL.
             view.Sort = "financial_period DESC"
@@ -161,9 +161,9 @@ Partial Public Class Dashboard
     ''' </summary>
     Private Sub daraiesabetbearzeshvije_btn_excel_exp_Click(sender As Object, e As EventArgs) Handles daraiesabetbearzeshvije_btn_excel_exp.Click
         Try
-            Dim d As New SaveFileDialog
-            d.Filter = "Excel (*.xls)|*.xls"
-            If d.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            Dim saveDialog As New SaveFileDialog
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            If saveDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                 export_progress.Text = "Exporting to Excel..."
                 export_progress.Value1 = 0
                 export_progress.Visible = True
@@ -176,14 +176,14 @@ Partial Public Class Dashboard
                 Next
                 ' The export runs on its own thread, so the form stays responsive while
                 ' export_progress is updated.
-                Dim x As New Thread(New ParameterizedThreadStart(AddressOf RunExportToExcelML))
+                Dim exportThread As New Thread(New ParameterizedThreadStart(AddressOf RunExportToExcelML))
                 ' ExportParamObj is one form field shared by every export button; its fields are
                 ' filled right before Start.
-                ExportParamObj.path = d.FileName
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "نسبت دارایی ثابت به ارزش ویژه " + daraiesabetbearzeshvije_comp.Text
                 ExportParamObj.grid = daraiesabetbearzeshvije_grid
                 ExportParamObj.progress = export_progress
-                x.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
         Catch
             Logwrite("err: Please See daraiesabetbearzeshvije_btn_excel_exp_Click Sub")
@@ -209,49 +209,49 @@ Partial Public Class Dashboard
     ''' ahromi_nesbate_malekane.
     ''' </summary>
     Private Sub fetch_nesbat_nesbatmalekane()
-        Dim sheet1 As DataTable
-        Dim ds2 As New DataSet
-        Dim adp2 As New OleDbDataAdapter
+        Dim transposedTable As DataTable
+        Dim ds As New DataSet
+        Dim da As New OleDbDataAdapter
 
         Try
 
-            Dim str As String = Nothing
+            Dim periodFilter As String = Nothing
             Dim periods As New List(Of String)
             For I As Integer = 0 To nesbathagrid.Columns.Count - 1
                 ' Cells with Tag True in row 0 are the selected periods; placeholders and values
                 ' are added in the same order.
                 If (nesbathagrid.Rows(0).Cells(I).Tag = True) Then
-                    If str <> Nothing Then
-                        str = str + " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter = periodFilter + " OR financial_period=?"
                     Else
-                        str = str + " financial_period=?"
+                        periodFilter = periodFilter + " financial_period=?"
                     End If
                     periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(I).Value))
 
                 End If
             Next
 
-            If str = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,ahromi_nesbate_malekane FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " order by financial_period"
             Else
-                strSql = "SELECT financial_period,ahromi_nesbate_malekane FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + str + " ) order by financial_period"
+                strSql = "SELECT financial_period,ahromi_nesbate_malekane FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + periodFilter + " ) order by financial_period"
             End If
 
             con.Open()
-            adp2 = New OleDbDataAdapter(strSql, con)
+            da = New OleDbDataAdapter(strSql, con)
             For Each period As String In periods
-                ' Positional binding: values must follow the order of "?" in str.
-                adp2.SelectCommand.Parameters.AddWithValue("?", period)
+                ' Positional binding: values must follow the order of "?" in periodFilter.
+                da.SelectCommand.Parameters.AddWithValue("?", period)
             Next
-            ds2.Clear()
-            adp2.Fill(ds2, "nesbatmalekane")
+            ds.Clear()
+            da.Fill(ds, "nesbatmalekane")
             con.Close()
 
-            sheet1 = New DataTable
+            transposedTable = New DataTable
 
-            sheet1 = TransposeTBL(ds2.Tables(0))
+            transposedTable = TransposeTBL(ds.Tables(0))
 
-            nesbatmalekane_grid.DataSource = sheet1
+            nesbatmalekane_grid.DataSource = transposedTable
             For I As Integer = 0 To nesbatmalekane_grid.Columns.Count - 1
                 nesbatmalekane_grid.Columns(I).MinWidth = 150
                 If I = 0 Then
@@ -263,7 +263,7 @@ Partial Public Class Dashboard
 
             nesbatmalekane_chart.DataSource = Nothing
             nesbatmalekane_chart.Series.ClearDataBoundState()
-            Dim view As New DataView(ds2.Tables(0))
+            Dim view As New DataView(ds.Tables(0))
             view.Sort = "financial_period DESC"
 
             nesbatmalekane_chart.ChartTitle.TextBlock.Text = "نسبت مالکانه " + nesbatmalekane_comp.Text
@@ -332,9 +332,9 @@ Partial Public Class Dashboard
     ''' </summary>
     Private Sub nesbatmalekane_btn_excel_exp_Click(sender As Object, e As EventArgs) Handles nesbatmalekane_btn_excel_exp.Click
         Try
-            Dim d As New SaveFileDialog
-            d.Filter = "Excel (*.xls)|*.xls"
-            If d.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            Dim saveDialog As New SaveFileDialog
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            If saveDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                 export_progress.Text = "Exporting to Excel..."
                 export_progress.Value1 = 0
                 export_progress.Visible = True
@@ -343,12 +343,12 @@ Partial Public Class Dashboard
                 For I As Integer = 0 To nesbatmalekane_grid.Columns.Count - 1
                     nesbatmalekane_grid.MasterTemplate.Columns(I).TextAlignment = System.Drawing.ContentAlignment.MiddleRight
                 Next
-                Dim x As New Thread(New ParameterizedThreadStart(AddressOf RunExportToExcelML))
-                ExportParamObj.path = d.FileName
+                Dim exportThread As New Thread(New ParameterizedThreadStart(AddressOf RunExportToExcelML))
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "نسبت مالکانه " + nesbatmalekane_comp.Text
                 ExportParamObj.grid = nesbatmalekane_grid
                 ExportParamObj.progress = export_progress
-                x.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
         Catch
             Logwrite("err: Please See nesbatmalekane_btn_excel_exp_Click Sub")
@@ -371,49 +371,49 @@ Partial Public Class Dashboard
     ''' Same steps as the other fetch methods, for the total debt ratio column ahromi_kol_bedehi.
     ''' </summary>
     Private Sub fetch_nesbat_nesbatkolbedehi()
-        Dim sheet1 As DataTable
-        Dim ds2 As New DataSet
-        Dim adp2 As New OleDbDataAdapter
+        Dim transposedTable As DataTable
+        Dim ds As New DataSet
+        Dim da As New OleDbDataAdapter
 
         Try
 
-            Dim str As String = Nothing
+            Dim periodFilter As String = Nothing
             Dim periods As New List(Of String)
             For I As Integer = 0 To nesbathagrid.Columns.Count - 1
                 ' Cells with Tag True in row 0 are the selected periods; placeholders and values
                 ' are added in the same order.
                 If (nesbathagrid.Rows(0).Cells(I).Tag = True) Then
-                    If str <> Nothing Then
-                        str = str + " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter = periodFilter + " OR financial_period=?"
                     Else
-                        str = str + " financial_period=?"
+                        periodFilter = periodFilter + " financial_period=?"
                     End If
                     periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(I).Value))
 
                 End If
             Next
 
-            If str = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,ahromi_kol_bedehi FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " order by financial_period"
             Else
-                strSql = "SELECT financial_period,ahromi_kol_bedehi FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + str + " ) order by financial_period"
+                strSql = "SELECT financial_period,ahromi_kol_bedehi FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + periodFilter + " ) order by financial_period"
             End If
 
             con.Open()
-            adp2 = New OleDbDataAdapter(strSql, con)
+            da = New OleDbDataAdapter(strSql, con)
             For Each period As String In periods
-                ' Positional binding: values must follow the order of "?" in str.
-                adp2.SelectCommand.Parameters.AddWithValue("?", period)
+                ' Positional binding: values must follow the order of "?" in periodFilter.
+                da.SelectCommand.Parameters.AddWithValue("?", period)
             Next
-            ds2.Clear()
-            adp2.Fill(ds2, "nesbatkolbedehi")
+            ds.Clear()
+            da.Fill(ds, "nesbatkolbedehi")
             con.Close()
 
-            sheet1 = New DataTable
+            transposedTable = New DataTable
 
-            sheet1 = TransposeTBL(ds2.Tables(0))
+            transposedTable = TransposeTBL(ds.Tables(0))
 
-            nesbatkolbedehi_grid.DataSource = sheet1
+            nesbatkolbedehi_grid.DataSource = transposedTable
             For I As Integer = 0 To nesbatkolbedehi_grid.Columns.Count - 1
                 nesbatkolbedehi_grid.Columns(I).MinWidth = 150
                 If I = 0 Then
@@ -425,7 +425,7 @@ Partial Public Class Dashboard
 
             nesbatkolbedehi_chart.DataSource = Nothing
             nesbatkolbedehi_chart.Series.ClearDataBoundState()
-            Dim view As New DataView(ds2.Tables(0))
+            Dim view As New DataView(ds.Tables(0))
             view.Sort = "financial_period DESC"
 
             nesbatkolbedehi_chart.ChartTitle.TextBlock.Text = "نسبت کل بدهی " + nesbatkolbedehi_comp.Text

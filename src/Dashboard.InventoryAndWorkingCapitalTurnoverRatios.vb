@@ -28,7 +28,7 @@ Partial Public Class Dashboard
                 Next
                 ' Start(obj) passes ExportParamObj to RunExportToExcelML as an Object parameter. The
                 ' export runs off the UI thread.
-                Dim ExportThreadd As System.Threading.Thread = New System.Threading.Thread(AddressOf RunExportToExcelML)
+                Dim exportThread As System.Threading.Thread = New System.Threading.Thread(AddressOf RunExportToExcelML)
                 ' ExportParamObj is one form field shared by all three Excel export buttons. Each
                 ' button fills it in just before starting its thread.
                 ExportParamObj.path = saveDialog.FileName
@@ -37,7 +37,7 @@ Partial Public Class Dashboard
                 ' The export method receives the progress bar, which was reset to 0 and made
                 ' visible above.
                 ExportParamObj.progress = export_progress
-                ExportThreadd.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
         Catch
             ' Errors here are only logged, with no message to the user. The fetch methods also
@@ -69,8 +69,8 @@ Partial Public Class Dashboard
         Dim dataset1 As New DataSet
         Dim dataAdapter1 As New OleDbDataAdapter
         Try
-            Dim strwhereclause As String = Nothing
-            Dim periodValues As New List(Of String)
+            Dim periodFilter As String = Nothing
+            Dim periods As New List(Of String)
             For k = 0 To nesbathagrid.Columns.Count - 1
                 ' A header cell in the first row of nesbathagrid whose Tag is True marks a period
                 ' the user selected. Each one adds one "?" placeholder and one value, always in
@@ -79,40 +79,40 @@ Partial Public Class Dashboard
                     ' VB treats a Nothing string as equal to "", so the first selected period
                     ' takes the Else branch. Two selected periods give " financial_period=? OR
                     ' financial_period=?".
-                    If strwhereclause <> Nothing Then
-                        strwhereclause = strwhereclause & " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter = periodFilter & " OR financial_period=?"
                     Else
-                        strwhereclause = strwhereclause & " financial_period=?"
+                        periodFilter = periodFilter & " financial_period=?"
                     End If
-                    periodValues.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(k).Value))
+                    periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(k).Value))
                 End If
             Next
             ' With no period selected, the query returns every period for the company.
-            If strwhereclause = Nothing Then
+            If periodFilter = Nothing Then
                 ' Company_ID is an Integer, so only digits are put into the SQL text. The period
                 ' values go in as parameters.
                 strSql = "SELECT financial_period,faaliat_nesbat_kala_sarmaye_dar_gardesh FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " order by financial_period"
             Else
-                strSql = "SELECT financial_period,faaliat_nesbat_kala_sarmaye_dar_gardesh FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " AND (" & strwhereclause & " ) order by financial_period"
+                strSql = "SELECT financial_period,faaliat_nesbat_kala_sarmaye_dar_gardesh FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " AND (" & periodFilter & " ) order by financial_period"
             End If
 
             con.Open()
             dataAdapter1 = New OleDbDataAdapter(strSql, con)
-            For Each periodValue As String In periodValues
+            For Each periodValue As String In periods
                 ' OleDb binds "?" placeholders by position and ignores the name given here. The
-                ' order of periodValues must match the order of the placeholders built above.
+                ' order of periods must match the order of the placeholders built above.
                 dataAdapter1.SelectCommand.Parameters.AddWithValue("?", periodValue)
             Next
             dataset1.Clear()
             dataAdapter1.Fill(dataset1, "nesbatkalabesarmayedargardesh")
             con.Close()
 
-            Dim newdatatbl As New DataTable
+            Dim transposedTable As New DataTable
             ' The grid shows the transposed table. The chart below is bound to the untransposed
             ' rows.
-            newdatatbl = TransposeTBL(dataset1.Tables(0))
+            transposedTable = TransposeTBL(dataset1.Tables(0))
 
-            nesbatkalabesarmayedargardesh_grid.DataSource = newdatatbl
+            nesbatkalabesarmayedargardesh_grid.DataSource = transposedTable
 
             For i = 0 To nesbatkalabesarmayedargardesh_grid.Columns.Count - 1
                 nesbatkalabesarmayedargardesh_grid.Columns(i).MinWidth = 150
@@ -129,12 +129,12 @@ Partial Public Class Dashboard
             ' the old chart data.
             nesbatkalabesarmayedargardesh_chart.DataSource = Nothing
             nesbatkalabesarmayedargardesh_chart.Series.ClearDataBoundState()
-            Dim datavv As New DataView(dataset1.Tables(0))
+            Dim dv As New DataView(dataset1.Tables(0))
             ' The query sorts periods ascending for the grid. The chart view shows them
             ' descending.
-            datavv.Sort = "financial_period DESC"
+            dv.Sort = "financial_period DESC"
             nesbatkalabesarmayedargardesh_chart.ChartTitle.TextBlock.Text = "نسبت کالا به سرمایه در گردش " & nesbatkalabesarmayedargardesh_comp.Text
-            nesbatkalabesarmayedargardesh_chart.DataManager.DataSource = datavv
+            nesbatkalabesarmayedargardesh_chart.DataManager.DataSource = dv
             nesbatkalabesarmayedargardesh_chart.DataManager.LabelsColumn = "financial_period"
             ' This assumes the chart already has at least one series. Series(0) is used here and
             ' after DataBind.
@@ -206,12 +206,12 @@ Partial Public Class Dashboard
                 For k = 0 To nesbatkalabesarmayedargardesh_grid.Columns.Count - 1
                     nesbatkalabesarmayedargardesh_grid.MasterTemplate.Columns(k).TextAlignment = ContentAlignment.MiddleRight
                 Next
-                Dim ExportThreadd As System.Threading.Thread = New System.Threading.Thread(AddressOf RunExportToExcelML)
+                Dim exportThread As System.Threading.Thread = New System.Threading.Thread(AddressOf RunExportToExcelML)
                 ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "نسبت کالا به سرمایه در گردش " & nesbatkalabesarmayedargardesh_comp.Text
                 ExportParamObj.grid = nesbatkalabesarmayedargardesh_grid
                 ExportParamObj.progress = export_progress
-                ExportThreadd.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
         Catch
             Logwrite("err: Please See nesbatkalabesarmayedargardesh_btn_excel_exp_Click Sub")
@@ -234,40 +234,39 @@ Partial Public Class Dashboard
         Dim dataset1 As New DataSet
         Dim dataAdapter1 As New OleDbDataAdapter
         Try
-            Dim strwhereclause As String = Nothing
-            Dim periodValues As New List(Of String)
+            Dim periodFilter As String = Nothing
+            Dim periods As New List(Of String)
             For k = 0 To nesbathagrid.Columns.Count - 1
                 ' As in the other tab, the selected periods come from Tags in nesbathagrid's first
                 ' row, and the parameter order follows the placeholder order.
                 If nesbathagrid.Rows(0).Cells(k).Tag = True Then
-                    If strwhereclause <> Nothing Then
-                        strwhereclause = strwhereclause & " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter = periodFilter & " OR financial_period=?"
                     Else
-                        strwhereclause = strwhereclause & " financial_period=?"
+                        periodFilter = periodFilter & " financial_period=?"
                     End If
-                    periodValues.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(k).Value))
+                    periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(k).Value))
                 End If
             Next
-            If strwhereclause = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,faaliat_gardesh_sarmaye_jari FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " order by financial_period"
             Else
-                strSql = "SELECT financial_period,faaliat_gardesh_sarmaye_jari FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " AND (" & strwhereclause & " ) order by financial_period"
+                strSql = "SELECT financial_period,faaliat_gardesh_sarmaye_jari FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " AND (" & periodFilter & " ) order by financial_period"
             End If
 
             con.Open()
             dataAdapter1 = New OleDbDataAdapter(strSql, con)
-            For Each periodValue As String In periodValues
-                ' Positional binding means periodValues must stay in placeholder order.
+            For Each periodValue As String In periods
+                ' Positional binding means periods must stay in placeholder order.
                 dataAdapter1.SelectCommand.Parameters.AddWithValue("?", periodValue)
             Next
             dataset1.Clear()
             dataAdapter1.Fill(dataset1, "gardeshsarmayejari")
             con.Close()
 
-            Dim newdatatbl As New DataTable
-            newdatatbl = TransposeTBL(dataset1.Tables(0))
+            Dim transposedTable As DataTable = TransposeTBL(dataset1.Tables(0))
 
-            gardeshsarmayejari_grid.DataSource = newdatatbl
+            gardeshsarmayejari_grid.DataSource = transposedTable
 
             For i = 0 To gardeshsarmayejari_grid.Columns.Count - 1
                 gardeshsarmayejari_grid.Columns(i).MinWidth = 150
@@ -279,11 +278,11 @@ Partial Public Class Dashboard
 
             gardeshsarmayejari_chart.DataSource = Nothing
             gardeshsarmayejari_chart.Series.ClearDataBoundState()
-            Dim datavv As New DataView(dataset1.Tables(0))
+            Dim dv As New DataView(dataset1.Tables(0))
             ' The chart shows periods descending, and the grid keeps the query's ascending order.
-            datavv.Sort = "financial_period DESC"
+            dv.Sort = "financial_period DESC"
             gardeshsarmayejari_chart.ChartTitle.TextBlock.Text = "گردش سرمایه جاری " & gardeshsarmayejari_comp.Text
-            gardeshsarmayejari_chart.DataManager.DataSource = datavv
+            gardeshsarmayejari_chart.DataManager.DataSource = dv
             gardeshsarmayejari_chart.DataManager.LabelsColumn = "financial_period"
             gardeshsarmayejari_chart.Series(0).Name = "faaliat_gardesh_sarmaye_jari"
             gardeshsarmayejari_chart.PlotArea.XAxis.DataLabelsColumn = "financial_period"
@@ -346,12 +345,12 @@ Partial Public Class Dashboard
                 For k = 0 To gardeshsarmayejari_grid.Columns.Count - 1
                     gardeshsarmayejari_grid.MasterTemplate.Columns(k).TextAlignment = ContentAlignment.MiddleRight
                 Next
-                Dim ExportThreadd As System.Threading.Thread = New System.Threading.Thread(AddressOf RunExportToExcelML)
+                Dim exportThread As System.Threading.Thread = New System.Threading.Thread(AddressOf RunExportToExcelML)
                 ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "گردش سرمایه جاری " & gardeshsarmayejari_comp.Text
                 ExportParamObj.grid = gardeshsarmayejari_grid
                 ExportParamObj.progress = export_progress
-                ExportThreadd.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
         Catch
             Logwrite("err: Please See gardeshsarmayejari_btn_excel_exp_Click Sub")

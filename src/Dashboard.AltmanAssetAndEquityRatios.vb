@@ -7,9 +7,9 @@ Partial Public Class Dashboard
 
     Private Sub tavanpardakhtsoodenaghdi_btn_excel_exp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tavanpardakhtsoodenaghdi_btn_excel_exp.Click
         Try
-            Dim saveFileDialog1 As New SaveFileDialog()
-            saveFileDialog1.Filter = "Excel (*.xls)|*.xls"
-            If saveFileDialog1.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            Dim saveDialog As New SaveFileDialog()
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            If saveDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
 
                 export_progress.Text = "Exporting to Excel..."
 
@@ -27,16 +27,16 @@ Partial Public Class Dashboard
 
                 ' A new Thread is a foreground thread by default, so the process keeps running
                 ' until the export finishes, even if the form is closed.
-                Dim ThreadHandler As New System.Threading.Thread(AddressOf RunExportToExcelML)
+                Dim exportThread As New System.Threading.Thread(AddressOf RunExportToExcelML)
 
                 ' ExportParamObj is one field shared by all Excel exports. Each export overwrites
                 ' its members just before starting its thread.
-                ExportParamObj.path = saveFileDialog1.FileName 'path
+                ExportParamObj.path = saveDialog.FileName 'path
                 ExportParamObj.title = "توان پرداخت سود نقدی (OI) " + tavanpardakhtsoodenaghdi_comp.Text 'title
                 ExportParamObj.grid = tavanpardakhtsoodenaghdi_grid 'grid
                 ExportParamObj.progress = export_progress 'export progress
 
-                ThreadHandler.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
 
         Catch ex As Exception
@@ -63,8 +63,8 @@ Partial Public Class Dashboard
         Dim ds As New DataSet
         Dim adp As New OleDbDataAdapter
         Try
-            Dim filtersql As String = Nothing
-            Dim filterValues As New List(Of Object)
+            Dim periodFilter As String = Nothing
+            Dim periods As New List(Of Object)
             ' Row 0 of nesbathagrid holds the period values. A cell counts as selected only when
             ' its Tag is True, and an unset Tag compares as False. With two selected periods and
             ' Company_ID 7, the WHERE becomes "company_id=7 AND ( financial_period=? OR
@@ -72,44 +72,43 @@ Partial Public Class Dashboard
             For i As Integer = 0 To nesbathagrid.Columns.Count - 1
                 If nesbathagrid.Rows(0).Cells(i).Tag = True Then
                     ' OLE DB binds "?" placeholders by position, not by name. Each value must
-                    ' therefore be added to filterValues in the same pass that appends its
+                    ' therefore be added to periods in the same pass that appends its
                     ' placeholder. Reordering either one pairs the wrong period with the wrong
                     ' "?".
-                    If filtersql <> Nothing Then
-                        filtersql = filtersql & " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter = periodFilter & " OR financial_period=?"
                     Else
-                        filtersql = filtersql & " financial_period=?"
+                        periodFilter = periodFilter & " financial_period=?"
                     End If
                     ' Values are sent as strings, so financial_period is compared against the cell
                     ' text.
-                    filterValues.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(i).Value))
+                    periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(i).Value))
                 End If
             Next
 
             ' With no period selected, every period stored for the company is loaded.
-            If filtersql = Nothing Then
+            If periodFilter = Nothing Then
                 ' Company_ID is an Integer, so ToString puts only digits and a possible minus sign
                 ' into the SQL text.
                 strSql = "SELECT financial_period,altmen_bazdeh_daraei FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " order by financial_period"
             Else
-                strSql = "SELECT financial_period,altmen_bazdeh_daraei FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " AND (" & filtersql & " ) order by financial_period"
+                strSql = "SELECT financial_period,altmen_bazdeh_daraei FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " AND (" & periodFilter & " ) order by financial_period"
             End If
 
             ' This connection is shared by every fetch. It has to be closed before the next Open,
             ' because Open throws on a connection that is already open.
             con.Open()
             adp = New OleDbDataAdapter(strSql, con)
-            For Each filterValue As Object In filterValues
+            For Each filterValue As Object In periods
                 adp.SelectCommand.Parameters.AddWithValue("?", filterValue)
             Next
             ds.Clear()
             adp.Fill(ds, "bazdehdaraiealtmen")
             con.Close()
 
-            Dim last_data_table As New DataTable
-            last_data_table = TransposeTBL(ds.Tables(0))
+            Dim transposedTable As DataTable = TransposeTBL(ds.Tables(0))
 
-            bazdehdaraiealtmen_grid.DataSource = last_data_table
+            bazdehdaraiealtmen_grid.DataSource = transposedTable
 
             For i As Integer = 0 To bazdehdaraiealtmen_grid.Columns.Count - 1
                 bazdehdaraiealtmen_grid.Columns(i).MinWidth = 150
@@ -204,9 +203,9 @@ Partial Public Class Dashboard
 
     Private Sub bazdehdaraiealtmen_btn_excel_exp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bazdehdaraiealtmen_btn_excel_exp.Click
         Try
-            Dim saveFileDialog1 As New SaveFileDialog()
-            saveFileDialog1.Filter = "Excel (*.xls)|*.xls"
-            If saveFileDialog1.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            Dim saveDialog As New SaveFileDialog()
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            If saveDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
 
                 export_progress.Text = "Exporting to Excel..."
 
@@ -222,14 +221,14 @@ Partial Public Class Dashboard
 
                 ' Both Altman grids use this worker; only the path, title, grid and progress set
                 ' below differ.
-                Dim ThreadHandler As New System.Threading.Thread(AddressOf RunExportToExcelML)
+                Dim exportThread As New System.Threading.Thread(AddressOf RunExportToExcelML)
 
-                ExportParamObj.path = saveFileDialog1.FileName 'path
+                ExportParamObj.path = saveDialog.FileName 'path
                 ExportParamObj.title = "بازده دارایی (شاخص ورشکستگی آلتمن) " + bazdehdaraiealtmen_comp.Text 'title
                 ExportParamObj.grid = bazdehdaraiealtmen_grid 'grid
                 ExportParamObj.progress = export_progress 'export progress
 
-                ThreadHandler.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
 
         Catch ex As Exception
@@ -253,38 +252,37 @@ Partial Public Class Dashboard
         Dim ds As New DataSet
         Dim adp As New OleDbDataAdapter
         Try
-            Dim filtersql As String = Nothing
-            Dim filterValues As New List(Of Object)
+            Dim periodFilter As String = Nothing
+            Dim periods As New List(Of Object)
             For i As Integer = 0 To nesbathagrid.Columns.Count - 1
                 If nesbathagrid.Rows(0).Cells(i).Tag = True Then
-                    If filtersql <> Nothing Then
-                        filtersql = filtersql & " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter = periodFilter & " OR financial_period=?"
                     Else
-                        filtersql = filtersql & " financial_period=?"
+                        periodFilter = periodFilter & " financial_period=?"
                     End If
-                    filterValues.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(i).Value))
+                    periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(i).Value))
                 End If
             Next
 
-            If filtersql = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,altmen_sarmaye_be_bedehi FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " order by financial_period"
             Else
-                strSql = "SELECT financial_period,altmen_sarmaye_be_bedehi FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " AND (" & filtersql & " ) order by financial_period"
+                strSql = "SELECT financial_period,altmen_sarmaye_be_bedehi FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " AND (" & periodFilter & " ) order by financial_period"
             End If
 
             con.Open()
             adp = New OleDbDataAdapter(strSql, con)
-            For Each filterValue As Object In filterValues
+            For Each filterValue As Object In periods
                 adp.SelectCommand.Parameters.AddWithValue("?", filterValue)
             Next
             ds.Clear()
             adp.Fill(ds, "nesbatsarmayebebedehialtmen")
             con.Close()
 
-            Dim last_data_table As New DataTable
-            last_data_table = TransposeTBL(ds.Tables(0))
+            Dim transposedTable As DataTable = TransposeTBL(ds.Tables(0))
 
-            nesbatsarmayebebedehialtmen_grid.DataSource = last_data_table
+            nesbatsarmayebebedehialtmen_grid.DataSource = transposedTable
 
             For i As Integer = 0 To nesbatsarmayebebedehialtmen_grid.Columns.Count - 1
                 nesbatsarmayebebedehialtmen_grid.Columns(i).MinWidth = 150
@@ -369,9 +367,9 @@ Partial Public Class Dashboard
 
     Private Sub nesbatsarmayebebedehialtmen_btn_excel_exp_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles nesbatsarmayebebedehialtmen_btn_excel_exp.Click
         Try
-            Dim saveFileDialog1 As New SaveFileDialog()
-            saveFileDialog1.Filter = "Excel (*.xls)|*.xls"
-            If saveFileDialog1.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            Dim saveDialog As New SaveFileDialog()
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            If saveDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
 
                 export_progress.Text = "Exporting to Excel..."
 
@@ -386,14 +384,14 @@ Partial Public Class Dashboard
 
 
                 ' Same worker as the asset-return export; only the parameters below differ.
-                Dim ThreadHandler As New System.Threading.Thread(AddressOf RunExportToExcelML)
+                Dim exportThread As New System.Threading.Thread(AddressOf RunExportToExcelML)
 
-                ExportParamObj.path = saveFileDialog1.FileName 'path
+                ExportParamObj.path = saveDialog.FileName 'path
                 ExportParamObj.title = "نسبت سرمایه به بدهی (شاخص ورشکستگی آلتمن) " + nesbatsarmayebebedehialtmen_comp.Text 'title
                 ExportParamObj.grid = nesbatsarmayebebedehialtmen_grid 'grid
                 ExportParamObj.progress = export_progress 'export progress
 
-                ThreadHandler.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
 
         Catch ex As Exception

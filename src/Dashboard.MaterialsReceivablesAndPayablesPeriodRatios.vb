@@ -19,7 +19,7 @@ Partial Public Class Dashboard
         Dim myDataAdapter As New OleDbDataAdapter()
 
         Try
-            Dim type As String = Nothing
+            Dim periodFilter As String = Nothing
             Dim periods As New List(Of String)
             Dim i As Integer
             For i = 0 To nesbathagrid.Columns.Count - 1
@@ -29,19 +29,19 @@ Partial Public Class Dashboard
                     ' In VB a String equal to Nothing compares equal to an empty string, so the
                     ' first selected period gets no leading OR. With two selected periods the
                     ' clause becomes " financial_period=? OR financial_period=?".
-                    If type <> Nothing Then
-                        type = type + " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter = periodFilter + " OR financial_period=?"
                     Else
-                        type = type + " financial_period=?"
+                        periodFilter = periodFilter + " financial_period=?"
                     End If
                     periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(i).Value))
                 End If
             Next
             ' With no period selected, every period of the company is loaded.
-            If type = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,faaliat_dovre_gardesh_mavad_kalaye_nimesakhte FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " order by financial_period"
             Else
-                strSql = "SELECT financial_period,faaliat_dovre_gardesh_mavad_kalaye_nimesakhte FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " AND (" & type & " ) order by financial_period"
+                strSql = "SELECT financial_period,faaliat_dovre_gardesh_mavad_kalaye_nimesakhte FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " AND (" & periodFilter & " ) order by financial_period"
             End If
             ' The shared connection is opened here for every fetch and closed right after Fill.
             ' OleDbConnection.Open throws on a connection that is already open, so it must be
@@ -58,9 +58,8 @@ Partial Public Class Dashboard
             myDataAdapter.Fill(myDataSet, "doregardeshmavadvkalanimsakhte")
             con.Close()
 
-            Dim myDataTable As New DataTable
-            myDataTable = TransposeTBL(myDataSet.Tables(0))
-            doregardeshmavadvkalanimsakhte_grid.DataSource = myDataTable
+            Dim transposedTable As DataTable = TransposeTBL(myDataSet.Tables(0))
+            doregardeshmavadvkalanimsakhte_grid.DataSource = transposedTable
             For i = 0 To doregardeshmavadvkalanimsakhte_grid.Columns.Count - 1
                 ' Every column gets at least 150 pixels, and column 0 gets 220.
                 doregardeshmavadvkalanimsakhte_grid.Columns(i).MinWidth = 150
@@ -170,8 +169,8 @@ Partial Public Class Dashboard
                 For i = 0 To doregardeshmavadvkalanimsakhte_grid.Columns.Count - 1
                     doregardeshmavadvkalanimsakhte_grid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleRight
                 Next
-                Dim thread As System.Threading.Thread
-                thread = New System.Threading.Thread(AddressOf RunExportToExcelML)
+                Dim exportThread As System.Threading.Thread
+                exportThread = New System.Threading.Thread(AddressOf RunExportToExcelML)
                 ' The thread receives this object, so every field is filled before Start. It
                 ' carries the save path, the sheet title, the grid to read and the progress bar to
                 ' update.
@@ -179,7 +178,7 @@ Partial Public Class Dashboard
                 ExportParamObj.title = "دوره گردش مواد و کالای نیم ساخته " & doregardeshmavadvkalanimsakhte_comp.Text
                 ExportParamObj.grid = doregardeshmavadvkalanimsakhte_grid
                 ExportParamObj.progress = export_progress
-                thread.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
         Catch ex As Exception
             Logwrite("err: Please See doregardeshmavadvkalanimsakhte_btn_excel_exp_Click Sub")
@@ -206,23 +205,23 @@ Partial Public Class Dashboard
         Dim myDataAdapter As New OleDbDataAdapter()
 
         Try
-            Dim type As String = Nothing
+            Dim periodFilter As String = Nothing
             Dim periods As New List(Of String)
             Dim i As Integer
             For i = 0 To nesbathagrid.Columns.Count - 1
                 If nesbathagrid.Rows(0).Cells(i).Tag = True Then
-                    If type <> Nothing Then
-                        type = type + " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter = periodFilter + " OR financial_period=?"
                     Else
-                        type = type + " financial_period=?"
+                        periodFilter = periodFilter + " financial_period=?"
                     End If
                     periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(i).Value))
                 End If
             Next
-            If type = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,faaliat_dovre_vasoole_motalebat_tejari FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " order by financial_period"
             Else
-                strSql = "SELECT financial_period,faaliat_dovre_vasoole_motalebat_tejari FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " AND (" & type & " ) order by financial_period"
+                strSql = "SELECT financial_period,faaliat_dovre_vasoole_motalebat_tejari FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " AND (" & periodFilter & " ) order by financial_period"
             End If
             con.Open()
             myDataAdapter = New OleDbDataAdapter(strSql, con)
@@ -233,9 +232,8 @@ Partial Public Class Dashboard
             myDataAdapter.Fill(myDataSet, "dovrevosoolmotalebat")
             con.Close()
 
-            Dim myDataTable As New DataTable
-            myDataTable = TransposeTBL(myDataSet.Tables(0))
-            dovrevosoolmotalebat_grid.DataSource = myDataTable
+            Dim transposedTable As DataTable = TransposeTBL(myDataSet.Tables(0))
+            dovrevosoolmotalebat_grid.DataSource = transposedTable
             For i = 0 To dovrevosoolmotalebat_grid.Columns.Count - 1
                 dovrevosoolmotalebat_grid.Columns(i).MinWidth = 150
                 If i = 0 Then
@@ -323,13 +321,13 @@ Partial Public Class Dashboard
                 For i = 0 To dovrevosoolmotalebat_grid.Columns.Count - 1
                     dovrevosoolmotalebat_grid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleRight
                 Next
-                Dim thread As System.Threading.Thread
-                thread = New System.Threading.Thread(AddressOf RunExportToExcelML)
+                Dim exportThread As System.Threading.Thread
+                exportThread = New System.Threading.Thread(AddressOf RunExportToExcelML)
                 ExportParamObj.path = SaveFileDialog1.FileName
                 ExportParamObj.title = "دوره وصول مطالبات تجاری " & dovrevosoolmotalebat_comp.Text
                 ExportParamObj.grid = dovrevosoolmotalebat_grid
                 ExportParamObj.progress = export_progress
-                thread.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
         Catch ex As Exception
             Logwrite("err: Please See dovrevosoolmotalebat_btn_excel_exp_Click Sub")
@@ -355,23 +353,23 @@ Partial Public Class Dashboard
         Dim myDataAdapter As New OleDbDataAdapter()
 
         Try
-            Dim type As String = Nothing
+            Dim periodFilter As String = Nothing
             Dim periods As New List(Of String)
             Dim i As Integer
             For i = 0 To nesbathagrid.Columns.Count - 1
                 If nesbathagrid.Rows(0).Cells(i).Tag = True Then
-                    If type <> Nothing Then
-                        type = type + " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter = periodFilter + " OR financial_period=?"
                     Else
-                        type = type + " financial_period=?"
+                        periodFilter = periodFilter + " financial_period=?"
                     End If
                     periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(i).Value))
                 End If
             Next
-            If type = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,faaliat_dovre_variz_bestankaran FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " order by financial_period"
             Else
-                strSql = "SELECT financial_period,faaliat_dovre_variz_bestankaran FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " AND (" & type & " ) order by financial_period"
+                strSql = "SELECT financial_period,faaliat_dovre_variz_bestankaran FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " AND (" & periodFilter & " ) order by financial_period"
             End If
             con.Open()
             myDataAdapter = New OleDbDataAdapter(strSql, con)
@@ -382,9 +380,8 @@ Partial Public Class Dashboard
             myDataAdapter.Fill(myDataSet, "dovrevarizbestankaran")
             con.Close()
 
-            Dim myDataTable As New DataTable
-            myDataTable = TransposeTBL(myDataSet.Tables(0))
-            dovrevarizbestankaran_grid.DataSource = myDataTable
+            Dim transposedTable As DataTable = TransposeTBL(myDataSet.Tables(0))
+            dovrevarizbestankaran_grid.DataSource = transposedTable
             For i = 0 To dovrevarizbestankaran_grid.Columns.Count - 1
                 dovrevarizbestankaran_grid.Columns(i).MinWidth = 150
                 If i = 0 Then

@@ -17,30 +17,30 @@ Partial Public Class Dashboard
         Dim dataadapter As New OleDbDataAdapter
         Try
             Dim colindex As Integer
-            Dim qrt As String = Nothing
+            Dim periodFilter As String = Nothing
             Dim periods As New List(Of String)
             For colindex = 0 To nesbathagrid.Columns.Count - 1
                 ' Row 0 of nesbathagrid is the period picker. A cell whose Tag is True marks its
                 ' period as chosen, and its Value holds the period text. A Tag of Nothing compares
                 ' as False, so unmarked cells are skipped.
                 If nesbathagrid.Rows(0).Cells(colindex).Tag = True Then
-                    ' qrt starts as Nothing, which VB compares equal to an empty string, so the
+                    ' periodFilter starts as Nothing, which VB compares equal to an empty string, so the
                     ' first chosen period gets no leading OR. Two chosen periods give "
                     ' financial_period=? OR financial_period=?".
-                    If qrt <> Nothing Then
-                        qrt = qrt & " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter = periodFilter & " OR financial_period=?"
                     Else
-                        qrt = qrt & " financial_period=?"
+                        periodFilter = periodFilter & " financial_period=?"
                     End If
                     periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(colindex).Value))
                 End If
             Next
             ' With no period chosen, the period filter is dropped and every period of the company
             ' is returned.
-            If qrt = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,motefareghe_dovre_variz_bestankaran FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " order by financial_period"
             Else
-                strSql = "SELECT financial_period,motefareghe_dovre_variz_bestankaran FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " AND (" & qrt & " ) order by financial_period"
+                strSql = "SELECT financial_period,motefareghe_dovre_variz_bestankaran FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " AND (" & periodFilter & " ) order by financial_period"
             End If
             ' The shared connection must be closed when a fetch starts, since opening an
             ' OleDbConnection that is already open throws.
@@ -56,8 +56,7 @@ Partial Public Class Dashboard
             dataadapter.Fill(dataset, "dovrevarizbestankaranmo")
             con.Close()
             'normal grid binder
-            Dim transposedTable As New DataTable
-            transposedTable = TransposeTBL(dataset.Tables(0))
+            Dim transposedTable As DataTable = TransposeTBL(dataset.Tables(0))
             dovrevarizbestankaranmo_grid.DataSource = transposedTable
             For colindex = 0 To dovrevarizbestankaranmo_grid.Columns.Count - 1
                 dovrevarizbestankaranmo_grid.Columns(colindex).MinWidth = 150
@@ -152,11 +151,11 @@ Partial Public Class Dashboard
     Private Sub dovrevarizbestankaranmo_btn_excel_exp_Click(sender As Object, e As EventArgs) Handles dovrevarizbestankaranmo_btn_excel_exp.Click
         Try
             ' Create new SaveFileDialog
-            Dim file As New SaveFileDialog
+            Dim saveDialog As New SaveFileDialog
             ' Set the filter to only accept xls files
-            file.Filter = "Excel (*.xls)|*.xls"
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
             ' If the dialog result is OK
-            If file.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            If saveDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                 'Change Text and Value of Progress
                 export_progress.Text = "Exporting to Excel..."
                 ' The same progress bar is used by every grid's export, so it is reset to 0 each
@@ -173,7 +172,7 @@ Partial Public Class Dashboard
                 'make threads for export
                 Dim ExportThread As New System.Threading.Thread(AddressOf RunExportToExcelML)
                 'Assign Parameters 
-                ExportParamObj.path = file.FileName
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "دوره واریز بستانکاران نسبت های متفرقه " + dovrevarizbestankaranmo_comp.Text
                 ExportParamObj.grid = dovrevarizbestankaranmo_grid
                 ExportParamObj.progress = export_progress
@@ -206,22 +205,22 @@ Partial Public Class Dashboard
         Dim dataadapter As New OleDbDataAdapter
         Try
             Dim colindex As Integer
-            Dim qrt As String = Nothing
+            Dim periodFilter As String = Nothing
             Dim periods As New List(Of String)
             For colindex = 0 To nesbathagrid.Columns.Count - 1
                 If nesbathagrid.Rows(0).Cells(colindex).Tag = True Then
-                    If qrt <> Nothing Then
-                        qrt = qrt & " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter = periodFilter & " OR financial_period=?"
                     Else
-                        qrt = qrt & " financial_period=?"
+                        periodFilter = periodFilter & " financial_period=?"
                     End If
                     periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(colindex).Value))
                 End If
             Next
-            If qrt = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,faaliat_dovre_gardesh_amaliat FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " order by financial_period"
             Else
-                strSql = "SELECT financial_period,faaliat_dovre_gardesh_amaliat FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " AND (" & qrt & " ) order by financial_period"
+                strSql = "SELECT financial_period,faaliat_dovre_gardesh_amaliat FROM nesbat_mali WHERE company_id=" & Company_ID.ToString & " AND (" & periodFilter & " ) order by financial_period"
             End If
             con.Open()
             dataadapter = New OleDbDataAdapter(strSql, con)
@@ -232,8 +231,7 @@ Partial Public Class Dashboard
             dataadapter.Fill(dataset, "dovregardeshamaliat")
             con.Close()
             'normal grid binder
-            Dim transposedTable As New DataTable
-            transposedTable = TransposeTBL(dataset.Tables(0))
+            Dim transposedTable As DataTable = TransposeTBL(dataset.Tables(0))
             dovregardeshamaliat_grid.DataSource = transposedTable
             For colindex = 0 To dovregardeshamaliat_grid.Columns.Count - 1
                 dovregardeshamaliat_grid.Columns(colindex).MinWidth = 150
@@ -310,11 +308,11 @@ Partial Public Class Dashboard
     Private Sub dovregardeshamaliat_btn_excel_exp_Click(sender As Object, e As EventArgs) Handles dovregardeshamaliat_btn_excel_exp.Click
         Try
             ' Create new SaveFileDialog
-            Dim file As New SaveFileDialog
+            Dim saveDialog As New SaveFileDialog
             ' Set the filter to only accept xls files
-            file.Filter = "Excel (*.xls)|*.xls"
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
             ' If the dialog result is OK
-            If file.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            If saveDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                 'Change Text and Value of Progress
                 export_progress.Text = "Exporting to Excel..."
                 export_progress.Value1 = 0
@@ -329,7 +327,7 @@ Partial Public Class Dashboard
                 'make threads for export
                 Dim ExportThread As New System.Threading.Thread(AddressOf RunExportToExcelML)
                 'Assign Parameters 
-                ExportParamObj.path = file.FileName
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "دوره گردش عملیات " + dovregardeshamaliat_comp.Text
                 ExportParamObj.grid = dovregardeshamaliat_grid
                 ExportParamObj.progress = export_progress

@@ -5,7 +5,6 @@ Imports System.Threading
 Imports System.Data.OleDb
 Imports System.Data
 Imports System.IO
-Imports TelerikData
 
 Partial Public Class Dashboard
     Inherits Telerik.WinControls.UI.RadForm
@@ -22,21 +21,21 @@ Partial Public Class Dashboard
         Dim da As New OleDbDataAdapter()  'make an object of Data Adapter
 
         Try
-            Dim arr As String = Nothing
+            Dim periodFilter As String = Nothing
             Dim periods As New List(Of String)
             For i = 0 To nesbathagrid.Columns.Count - 1
 
                 ' A period column counts as selected when row 0's cell Tag is True. Each selected
-                ' column adds one placeholder to arr and one value to periods, so both always stay
+                ' column adds one placeholder to periodFilter and one value to periods, so both always stay
                 ' the same length.
                 If nesbathagrid.Rows(0).Cells(i).Tag = True Then
-                    ' arr starts as Nothing, and VB compares Nothing equal to an empty string, so
-                    ' the first selected period gets no leading OR. With two periods arr becomes "
+                    ' periodFilter starts as Nothing, and VB compares Nothing equal to an empty string, so
+                    ' the first selected period gets no leading OR. With two periods periodFilter becomes "
                     ' financial_period=? OR financial_period=?".
-                    If arr <> Nothing Then
-                        arr += " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter += " OR financial_period=?"
                     Else
-                        arr += " financial_period=?"
+                        periodFilter += " financial_period=?"
                     End If
                     ' Appending "" turns a Nothing cell value into an empty string before it is
                     ' added as a parameter.
@@ -45,10 +44,10 @@ Partial Public Class Dashboard
             Next
             ' With no period selected the filter is dropped and every period stored for Company_ID
             ' is loaded.
-            If arr = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,arzyabi_jaryan_naghdi_har_sahm FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " order by financial_period"
             Else
-                strSql = "SELECT financial_period,arzyabi_jaryan_naghdi_har_sahm FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + arr + " ) order by financial_period"
+                strSql = "SELECT financial_period,arzyabi_jaryan_naghdi_har_sahm FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + periodFilter + " ) order by financial_period"
             End If
             con.Open()
             ' This replaces the empty adapter created at the top. The period parameters below are
@@ -56,7 +55,7 @@ Partial Public Class Dashboard
             da = New OleDbDataAdapter(strSql, con)
             For Each period In periods
                 ' OleDb binds "?" placeholders by position, not by name, so the values must be
-                ' added in the same order the placeholders were appended to arr; looping over
+                ' added in the same order the placeholders were appended to periodFilter; looping over
                 ' periods keeps that order.
                 da.SelectCommand.Parameters.AddWithValue("?", period)
             Next
@@ -68,12 +67,12 @@ Partial Public Class Dashboard
             con.Close()
 
             'make a table to hold the transposed data
-            Dim dt As New DataTable()
+            Dim transposedTable As New DataTable()
 
             'aligner method for transposing contents
-            dt = TransposeTBL(ds.Tables(0))
+            transposedTable = TransposeTBL(ds.Tables(0))
 
-            jaryannaghdiharsahm_grid.DataSource = dt
+            jaryannaghdiharsahm_grid.DataSource = transposedTable
 
             For i = 0 To jaryannaghdiharsahm_grid.Columns.Count - 1
                 ' The first column gets at least 220 and the rest 150, so the first column is
@@ -94,15 +93,15 @@ Partial Public Class Dashboard
             jaryannaghdiharsahm_chart.DataSource = Nothing
             jaryannaghdiharsahm_chart.Series.ClearDataBoundState()
 
-            Dim myView1 As DataView
-            myView1 = New DataView(ds.Tables(0))
+            Dim dv As DataView
+            dv = New DataView(ds.Tables(0))
 
             ' Sorting the view leaves ds.Tables(0) untouched. The grid keeps the query's ascending
             ' order, while the chart shows financial_period in descending order.
-            myView1.Sort = "financial_period DESC"
+            dv.Sort = "financial_period DESC"
             jaryannaghdiharsahm_chart.ChartTitle.TextBlock.Text = "جریان نقدی هر سهم " + jaryannaghdiharsahm_comp.Text
 
-            jaryannaghdiharsahm_chart.DataManager.DataSource = myView1
+            jaryannaghdiharsahm_chart.DataManager.DataSource = dv
             jaryannaghdiharsahm_chart.DataManager.LabelsColumn = "financial_period"
 
             jaryannaghdiharsahm_chart.Series(0).Name = "arzyabi_jaryan_naghdi_har_sahm"
@@ -169,10 +168,10 @@ Partial Public Class Dashboard
     Private Sub jaryannaghdiharsahm_btn_excel_exp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles jaryannaghdiharsahm_btn_excel_exp.Click
         Try
 
-            Dim saveFileDialog As New SaveFileDialog()
-            saveFileDialog.Filter = "Excel (*.xls)|*.xls"
+            Dim saveDialog As New SaveFileDialog()
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
 
-            If saveFileDialog.ShowDialog(Me) = DialogResult.OK Then
+            If saveDialog.ShowDialog(Me) = DialogResult.OK Then
 
                 export_progress.Text = "Exporting to Excel..."
                 export_progress.Value1 = 0
@@ -187,16 +186,16 @@ Partial Public Class Dashboard
 
                 ' RunExportToExcelML runs on its own thread, so this handler returns as soon as the
                 ' thread starts.
-                Dim thread As New Thread(AddressOf RunExportToExcelML)
+                Dim exportThread As New Thread(AddressOf RunExportToExcelML)
 
                 ' ExportParamObj is one form-level field that every Excel export button fills.
                 ' Each handler sets all four members before starting its thread.
-                ExportParamObj.path = saveFileDialog.FileName
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "جریان نقدی هر سهم " + jaryannaghdiharsahm_comp.Text
                 ExportParamObj.grid = jaryannaghdiharsahm_grid
                 ExportParamObj.progress = export_progress
 
-                thread.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
 
             End If
 
@@ -230,23 +229,23 @@ Partial Public Class Dashboard
         Dim da As New OleDbDataAdapter()  'make an object of Data Adapter
 
         Try
-            Dim arr As String = Nothing
+            Dim periodFilter As String = Nothing
             Dim periods As New List(Of String)
             For i = 0 To nesbathagrid.Columns.Count - 1
 
                 If nesbathagrid.Rows(0).Cells(i).Tag = True Then
-                    If arr <> Nothing Then
-                        arr += " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter += " OR financial_period=?"
                     Else
-                        arr += " financial_period=?"
+                        periodFilter += " financial_period=?"
                     End If
                     periods.Add(CStr(nesbathagrid.Rows(0).Cells(i).Value & ""))
                 End If
             Next
-            If arr = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,arzyabi_bazdeh_naghdi_daraei FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " order by financial_period"
             Else
-                strSql = "SELECT financial_period,arzyabi_bazdeh_naghdi_daraei FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + arr + " ) order by financial_period"
+                strSql = "SELECT financial_period,arzyabi_bazdeh_naghdi_daraei FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + periodFilter + " ) order by financial_period"
             End If
             con.Open()
             da = New OleDbDataAdapter(strSql, con)
@@ -260,13 +259,13 @@ Partial Public Class Dashboard
             con.Close()
 
             'make a table to hold the transposed data
-            Dim dt As New DataTable()
+            Dim transposedTable As New DataTable()
 
             'aligner method for transposing contents
-            dt = TransposeTBL(ds.Tables(0))
+            transposedTable = TransposeTBL(ds.Tables(0))
 
 
-            bazdehnaghdidaraie_grid.DataSource = dt
+            bazdehnaghdidaraie_grid.DataSource = transposedTable
 
             For i = 0 To bazdehnaghdidaraie_grid.Columns.Count - 1
                 bazdehnaghdidaraie_grid.Columns(i).MinWidth = 150
@@ -280,13 +279,13 @@ Partial Public Class Dashboard
             bazdehnaghdidaraie_chart.DataSource = Nothing
             bazdehnaghdidaraie_chart.Series.ClearDataBoundState()
 
-            Dim myView1 As DataView
-            myView1 = New DataView(ds.Tables(0))
+            Dim dv As DataView
+            dv = New DataView(ds.Tables(0))
 
-            myView1.Sort = "financial_period DESC"
+            dv.Sort = "financial_period DESC"
             bazdehnaghdidaraie_chart.ChartTitle.TextBlock.Text = "بازده نقدی دارایی " + bazdehnaghdidaraie_comp.Text
 
-            bazdehnaghdidaraie_chart.DataManager.DataSource = myView1
+            bazdehnaghdidaraie_chart.DataManager.DataSource = dv
             bazdehnaghdidaraie_chart.DataManager.LabelsColumn = "financial_period"
 
             bazdehnaghdidaraie_chart.Series(0).Name = "arzyabi_bazdeh_naghdi_daraei"
@@ -343,10 +342,10 @@ Partial Public Class Dashboard
     Private Sub bazdehnaghdidaraie_btn_excel_exp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bazdehnaghdidaraie_btn_excel_exp.Click
         Try
 
-            Dim saveFileDialog As New SaveFileDialog()
-            saveFileDialog.Filter = "Excel (*.xls)|*.xls"
+            Dim saveDialog As New SaveFileDialog()
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
 
-            If saveFileDialog.ShowDialog(Me) = DialogResult.OK Then
+            If saveDialog.ShowDialog(Me) = DialogResult.OK Then
 
                 export_progress.Text = "Exporting to Excel..."
                 export_progress.Value1 = 0
@@ -359,14 +358,14 @@ Partial Public Class Dashboard
                     bazdehnaghdidaraie_grid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleRight
                 Next
 
-                Dim thread As New Thread(AddressOf RunExportToExcelML)
+                Dim exportThread As New Thread(AddressOf RunExportToExcelML)
 
-                ExportParamObj.path = saveFileDialog.FileName
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "بازده نقدی دارایی " + bazdehnaghdidaraie_comp.Text
                 ExportParamObj.grid = bazdehnaghdidaraie_grid
                 ExportParamObj.progress = export_progress
 
-                thread.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
 
             End If
 
@@ -398,23 +397,23 @@ Partial Public Class Dashboard
         Dim da As New OleDbDataAdapter()  'make an object of Data Adapter
 
         Try
-            Dim arr As String = Nothing
+            Dim periodFilter As String = Nothing
             Dim periods As New List(Of String)
             For i = 0 To nesbathagrid.Columns.Count - 1
 
                 If nesbathagrid.Rows(0).Cells(i).Tag = True Then
-                    If arr <> Nothing Then
-                        arr += " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter += " OR financial_period=?"
                     Else
-                        arr += " financial_period=?"
+                        periodFilter += " financial_period=?"
                     End If
                     periods.Add(CStr(nesbathagrid.Rows(0).Cells(i).Value & ""))
                 End If
             Next
-            If arr = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,arzyabi_tavan_pardakht_soode_naghdi_oi FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " order by financial_period"
             Else
-                strSql = "SELECT financial_period,arzyabi_tavan_pardakht_soode_naghdi_oi FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + arr + " ) order by financial_period"
+                strSql = "SELECT financial_period,arzyabi_tavan_pardakht_soode_naghdi_oi FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + periodFilter + " ) order by financial_period"
             End If
             con.Open()
             da = New OleDbDataAdapter(strSql, con)
@@ -428,12 +427,12 @@ Partial Public Class Dashboard
             con.Close()
 
             'make a table to hold the transposed data
-            Dim dt As New DataTable()
+            Dim transposedTable As New DataTable()
 
             'aligner method for transposing contents
-            dt = TransposeTBL(ds.Tables(0))
+            transposedTable = TransposeTBL(ds.Tables(0))
 
-            tavanpardakhtsoodenaghdi_grid.DataSource = dt
+            tavanpardakhtsoodenaghdi_grid.DataSource = transposedTable
 
             For i = 0 To tavanpardakhtsoodenaghdi_grid.Columns.Count - 1
                 tavanpardakhtsoodenaghdi_grid.Columns(i).MinWidth = 150
@@ -447,13 +446,13 @@ Partial Public Class Dashboard
             tavanpardakhtsoodenaghdi_chart.DataSource = Nothing
             tavanpardakhtsoodenaghdi_chart.Series.ClearDataBoundState()
 
-            Dim myView1 As DataView
-            myView1 = New DataView(ds.Tables(0))
+            Dim dv As DataView
+            dv = New DataView(ds.Tables(0))
 
-            myView1.Sort = "financial_period DESC"
+            dv.Sort = "financial_period DESC"
             tavanpardakhtsoodenaghdi_chart.ChartTitle.TextBlock.Text = "توان پرداخت سود نقدی (OI) " + tavanpardakhtsoodenaghdi_comp.Text
 
-            tavanpardakhtsoodenaghdi_chart.DataManager.DataSource = myView1
+            tavanpardakhtsoodenaghdi_chart.DataManager.DataSource = dv
             tavanpardakhtsoodenaghdi_chart.DataManager.LabelsColumn = "financial_period"
 
             tavanpardakhtsoodenaghdi_chart.Series(0).Name = "arzyabi_tavan_pardakht_soode_naghdi_oi"

@@ -13,7 +13,7 @@ Partial Public Class Dashboard
     Private Sub chart_color(ByVal chart As RadChart)
         Try
             ' A value of 1 converts to True.
-            color_picker.ColorDialogForm.ShowBasicColors = 1
+            color_picker.ColorDialogForm.ShowBasicColors = True
             ' A cancelled dialog leaves the chart's colours as they are.
             If color_picker.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
             chart.Series(0).Appearance.FillStyle.MainColor = color_picker.SelectedColor
@@ -32,10 +32,10 @@ Partial Public Class Dashboard
         Try
             ' A value of 1 converts to True. A pie is refused if any value is below zero; zero
             ' itself is allowed.
-            Dim is_positive As Boolean = 1
+            Dim is_positive As Boolean = True
             For Each item As ChartSeriesItem In chart.Series(0).Items
                 If item.YValue < 0 Then
-                    is_positive = 0
+                    is_positive = False
                     Exit For
                 End If
             Next
@@ -104,11 +104,11 @@ Partial Public Class Dashboard
     ''' </summary>
     Private Sub fetch_nesbat_jari()
         Dim ds As DataSet = New DataSet
-        Dim oleda As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter
+        Dim da As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter
         Try
-            Dim col, row As Integer
-            Dim strSql1 As String = Nothing
-            Dim Dtt As DataTable
+            Dim col As Integer
+            Dim periodFilter As String = Nothing
+            Dim transposedTable As DataTable
             Dim periods As New List(Of String)
 
             'make a filter for SQL statment 
@@ -117,10 +117,10 @@ Partial Public Class Dashboard
                 ' nesbathagrid is True. The cell's Value is the period text bound to the matching
                 ' placeholder.
                 If nesbathagrid.Rows(0).Cells(col).Tag = True Then
-                    If Not strSql1 = Nothing Then
-                        strSql1 &= " OR financial_period=?"
+                    If Not periodFilter = Nothing Then
+                        periodFilter &= " OR financial_period=?"
                     Else
-                        strSql1 &= " financial_period=?"
+                        periodFilter &= " financial_period=?"
                     End If
                     periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(col).Value))
                 End If
@@ -128,7 +128,7 @@ Partial Public Class Dashboard
 
             ' When no period is ticked, there is no period filter and every period of the company
             ' is loaded.
-            If strSql1 = Nothing Then
+            If periodFilter = Nothing Then
                 ' Company_ID is an Integer, so its text holds only digits and a possible minus
                 ' sign.
                 strSql = "SELECT financial_period,naghdinegi_nesbat_jari FROM nesbat_mali" & _
@@ -137,26 +137,26 @@ Partial Public Class Dashboard
             Else
                 strSql = "SELECT financial_period,naghdinegi_nesbat_jari FROM nesbat_mali" & _
                 " WHERE company_id=" & Company_ID.ToString & _
-                " AND (" & strSql1 & " ) order by financial_period"
+                " AND (" & periodFilter & " ) order by financial_period"
             End If
             'Open DataBase
             con.Open()
             ' This adapter replaces the empty one created at the start of the sub.
-            oleda = New OleDb.OleDbDataAdapter(strSql, con)
+            da = New OleDb.OleDbDataAdapter(strSql, con)
             For Each period As String In periods
                 ' OLE DB matches the ? placeholders by position, not by name. Parameters must be
                 ' added in the same order the OR clauses were built. For example, ticking the
                 ' periods in columns 1 and 3 builds " financial_period=? OR financial_period=?"
                 ' and adds those two values in column order.
-                oleda.SelectCommand.Parameters.AddWithValue("?", period)
+                da.SelectCommand.Parameters.AddWithValue("?", period)
             Next
             ds.Clear()
-            oleda.Fill(ds, "nesbatjari")
+            da.Fill(ds, "nesbatjari")
             con.Close()
             'fill grid
-            Dtt = New DataTable
-            Dtt = TransposeTBL(ds.Tables(0))
-            nesbatjari_grid.DataSource = Dtt
+            transposedTable = New DataTable
+            transposedTable = TransposeTBL(ds.Tables(0))
+            nesbatjari_grid.DataSource = transposedTable
             'set grid columns width and header caption
             For col = 0 To nesbatjari_grid.Columns.Count - 1
                 ' Column 0 gets a wider minimum of 220. Every other column gets 150.
@@ -238,10 +238,10 @@ Partial Public Class Dashboard
     End Sub
     Private Sub nesbatjari_btn_excel_exp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nesbatjari_btn_excel_exp.Click
         Try
-            Dim str As New SaveFileDialog
+            Dim saveDialog As New SaveFileDialog
             ' Only the .xls type is offered, so the chosen path ends in .xls.
-            str.Filter = "Excel (*.xls)|*.xls"
-            If str.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            If saveDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                 export_progress.Text = "Exporting to Excel..."
                 export_progress.Value1 = 0
                 export_progress.Visible = True
@@ -253,14 +253,14 @@ Partial Public Class Dashboard
                 Next
                 ' The export runs on its own thread, so the form keeps responding while
                 ' export_progress reports progress.
-                Dim t As New Thread(AddressOf RunExportToExcelML)
+                Dim exportThread As New Thread(AddressOf RunExportToExcelML)
                 ' ExportParamObj carries the file path, title, grid and progress bar to
                 ' RunExportToExcelML.
-                ExportParamObj.path = str.FileName
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "نسبت جاری " & nesbatjari_comp.Text
                 ExportParamObj.grid = nesbatjari_grid
                 ExportParamObj.progress = export_progress
-                t.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
         Catch
             Logwrite("err: Please See nesbatjari_btn_excel_exp_Click Sub")
@@ -278,47 +278,47 @@ Partial Public Class Dashboard
     ''' </summary>
     Private Sub fetch_nesbat_ani()
         Dim ds As DataSet = New DataSet
-        Dim oleda As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter
+        Dim da As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter
         Try
-            Dim col, row As Integer
-            Dim strSql1 As String = Nothing
-            Dim Dtt As DataTable
+            Dim col As Integer
+            Dim periodFilter As String = Nothing
+            Dim transposedTable As DataTable
             Dim periods As New List(Of String)
             'make a filter for SQL statment 
             For col = 0 To nesbathagrid.Columns.Count - 1
                 If nesbathagrid.Rows(0).Cells(col).Tag = True Then
-                    If Not strSql1 = Nothing Then
-                        strSql1 &= " OR financial_period=?"
+                    If Not periodFilter = Nothing Then
+                        periodFilter &= " OR financial_period=?"
                     Else
-                        strSql1 &= " financial_period=?"
+                        periodFilter &= " financial_period=?"
                     End If
                     periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(col).Value))
                 End If
             Next
-            If strSql1 = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,naghdinegi_nesbat_sarie_ani FROM nesbat_mali" & _
                 " WHERE company_id=" & Company_ID.ToString & _
                 " order by financial_period"
             Else
                 strSql = "SELECT financial_period,naghdinegi_nesbat_sarie_ani FROM nesbat_mali" & _
                 " WHERE company_id=" & Company_ID.ToString & _
-                " AND (" & strSql1 & " ) order by financial_period"
+                " AND (" & periodFilter & " ) order by financial_period"
             End If
             'Open DataBase
             con.Open()
-            oleda = New OleDb.OleDbDataAdapter(strSql, con)
+            da = New OleDb.OleDbDataAdapter(strSql, con)
             For Each period As String In periods
                 ' Placeholders are positional, so these values must follow the order of the OR
                 ' clauses built in the loop above.
-                oleda.SelectCommand.Parameters.AddWithValue("?", period)
+                da.SelectCommand.Parameters.AddWithValue("?", period)
             Next
             ds.Clear()
-            oleda.Fill(ds, "nesbatani")
+            da.Fill(ds, "nesbatani")
             con.Close()
             'fill grid
-            Dtt = New DataTable
-            Dtt = TransposeTBL(ds.Tables(0))
-            nesbatani_grid.DataSource = Dtt
+            transposedTable = New DataTable
+            transposedTable = TransposeTBL(ds.Tables(0))
+            nesbatani_grid.DataSource = transposedTable
             'set grid columns width and header caption
             For col = 0 To nesbatani_grid.Columns.Count - 1
                 nesbatani_grid.Columns(col).MinWidth = 150
@@ -383,9 +383,9 @@ Partial Public Class Dashboard
     End Sub
     Private Sub nesbatani_btn_excel_exp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nesbatani_btn_excel_exp.Click
         Try
-            Dim str As New SaveFileDialog
-            str.Filter = "Excel (*.xls)|*.xls"
-            If str.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            Dim saveDialog As New SaveFileDialog
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            If saveDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                 export_progress.Text = "Exporting to Excel..."
                 export_progress.Value1 = 0
                 export_progress.Visible = True
@@ -393,12 +393,12 @@ Partial Public Class Dashboard
                 For col As Integer = 0 To nesbatani_grid.Columns.Count - 1
                     nesbatani_grid.MasterTemplate.Columns(col).TextAlignment = ContentAlignment.MiddleRight
                 Next
-                Dim t As New Thread(AddressOf RunExportToExcelML)
-                ExportParamObj.path = str.FileName
+                Dim exportThread As New Thread(AddressOf RunExportToExcelML)
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "نسبت آنی " & nesbatani_comp.Text
                 ExportParamObj.grid = nesbatani_grid
                 ExportParamObj.progress = export_progress
-                t.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
         Catch
             Logwrite("err: Please See nesbatani_btn_excel_exp_Click Sub")

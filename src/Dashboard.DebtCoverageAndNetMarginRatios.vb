@@ -9,11 +9,11 @@ Partial Public Class Dashboard
 #Region "nesbat_kolbedehi_ha_bedehi"
     Private Sub nesbatkolbedehi_btn_excel_exp_Click(sender As Object, e As EventArgs) Handles nesbatkolbedehi_btn_excel_exp.Click
         Try
-            Dim objsave As SaveFileDialog = New SaveFileDialog()
-            objsave.Filter = "Excel (*.xls)|*.xls"
-            Dim ob2 As DialogResult = objsave.ShowDialog(Me)
+            Dim saveDialog As SaveFileDialog = New SaveFileDialog()
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            Dim dialogAnswer As DialogResult = saveDialog.ShowDialog(Me)
             ' Cancelling the dialog exports nothing and leaves the grid unchanged.
-            If (ob2 = Windows.Forms.DialogResult.OK) Then
+            If (dialogAnswer = Windows.Forms.DialogResult.OK) Then
                 export_progress.Text = "Exporting to Excel..."
                 export_progress.Value1 = 0
                 export_progress.Visible = True
@@ -26,14 +26,14 @@ Partial Public Class Dashboard
                 Next
                 ' The thread gets ExportParamObj only at Start, so all of its fields are filled
                 ' before the thread runs.
-                Dim trdmalegozari As New Thread(AddressOf RunExportToExcelML)
-                ExportParamObj.path = objsave.FileName
+                Dim exportThread As New Thread(AddressOf RunExportToExcelML)
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "نسبت کل بدهی " + nesbatkolbedehi_comp.Text
                 ExportParamObj.grid = nesbatkolbedehi_grid
                 ExportParamObj.progress = export_progress
                 ' Start returns at once. The Catch below covers only the dialog and setup, not
                 ' errors raised during the export itself.
-                trdmalegozari.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
 
             End If
 
@@ -86,10 +86,10 @@ Partial Public Class Dashboard
 
     Private Sub nesbatposheshbedehi_btn_excel_exp_Click(sender As Object, e As EventArgs) Handles nesbatposheshbedehi_btn_excel_exp.Click
         Try
-            Dim objsave As SaveFileDialog = New SaveFileDialog()
-            objsave.Filter = "Excel (*.xls)|*.xls"
-            Dim ob2 As DialogResult = objsave.ShowDialog(Me)
-            If (ob2 = Windows.Forms.DialogResult.OK) Then
+            Dim saveDialog As SaveFileDialog = New SaveFileDialog()
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            Dim dialogAnswer As DialogResult = saveDialog.ShowDialog(Me)
+            If (dialogAnswer = Windows.Forms.DialogResult.OK) Then
                 export_progress.Text = "Exporting to Excel..."
                 export_progress.Value1 = 0
                 export_progress.Visible = True
@@ -100,13 +100,13 @@ Partial Public Class Dashboard
                 For ij As Integer = 0 To nesbatposheshbedehi_grid.Columns.Count - 1
                     nesbatposheshbedehi_grid.MasterTemplate.Columns(ij).TextAlignment = ContentAlignment.MiddleRight
                 Next
-                Dim trdmalegozari As New Thread(AddressOf RunExportToExcelML)
-                ExportParamObj.path = objsave.FileName
+                Dim exportThread As New Thread(AddressOf RunExportToExcelML)
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "نسبت پوشش بدهی " + nesbatposheshbedehi_comp.Text
                 ExportParamObj.grid = nesbatposheshbedehi_grid
                 ExportParamObj.progress = export_progress
                 ' Only setup is inside this Try. Errors on the export thread are not caught here.
-                trdmalegozari.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
 
             End If
 
@@ -134,7 +134,7 @@ Partial Public Class Dashboard
         Dim da As New OleDbDataAdapter
         Try
 
-            Dim wherestr As String = Nothing
+            Dim periodFilter As String = Nothing
             Dim periods As New List(Of String)
 
             For jj As Integer = 0 To nesbathagrid.Columns.Count - 1
@@ -143,31 +143,31 @@ Partial Public Class Dashboard
                 If nesbathagrid.Rows(0).Cells(jj).Tag = True Then
                     ' In VB a Nothing string compares equal to "", so this is False only until the
                     ' first placeholder is written. Only later periods get the OR prefix.
-                    If wherestr <> Nothing Then
-                        wherestr = wherestr & " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter = periodFilter & " OR financial_period=?"
                     Else
-                        wherestr = wherestr & " financial_period=?"
+                        periodFilter = periodFilter & " financial_period=?"
                     End If
                     periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(jj).Value))
                 End If
             Next
             ' When no period is tagged there is no period filter, so every period of the company
             ' is loaded.
-            If wherestr = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,ahromi_posheshe_bedehi FROM nesbat_mali WHERE company_id=" + Company_ID.ToString() + " order by financial_period"
             Else
                 ' The OR group is in parentheses so the company_id filter applies to every period;
                 ' without them AND would bind only to the first period. Example: two tagged
                 ' periods give "AND ( financial_period=? OR financial_period=? )" with two
                 ' parameters.
-                strSql = "SELECT financial_period,ahromi_posheshe_bedehi FROM nesbat_mali WHERE company_id=" + Company_ID.ToString() + " AND (" + wherestr + " ) order by financial_period"
+                strSql = "SELECT financial_period,ahromi_posheshe_bedehi FROM nesbat_mali WHERE company_id=" + Company_ID.ToString() + " AND (" + periodFilter + " ) order by financial_period"
             End If
             con.Open()
             da = New OleDbDataAdapter(strSql, con)
             For Each period As String In periods
                 ' OLE DB binds "?" placeholders by position, not by name. Parameters must
                 ' therefore be added in the order the placeholders were written. The periods list
-                ' is filled in the same loop as wherestr, which keeps the two in step.
+                ' is filled in the same loop as periodFilter, which keeps the two in step.
                 da.SelectCommand.Parameters.AddWithValue("?", period)
             Next
             ds.Clear()
@@ -175,12 +175,10 @@ Partial Public Class Dashboard
             ' Fill leaves a connection that was already open still open, so it has to be closed
             ' here.
             con.Close()
-            Dim tbl As New DataTable()
-
-            tbl = TransposeTBL(ds.Tables(0))
+            Dim transposedTable As DataTable = TransposeTBL(ds.Tables(0))
 
 
-            nesbatposheshbedehi_grid.DataSource = tbl
+            nesbatposheshbedehi_grid.DataSource = transposedTable
 
             For g As Integer = 0 To nesbatposheshbedehi_grid.Columns.Count - 1
                 nesbatposheshbedehi_grid.Columns(g).MinWidth = 150
@@ -274,10 +272,10 @@ Partial Public Class Dashboard
 
     Private Sub vojoohnaghdbebedehi_btn_excel_exp_Click(sender As Object, e As EventArgs) Handles vojoohnaghdbebedehi_btn_excel_exp.Click
         Try
-            Dim objsave As SaveFileDialog = New SaveFileDialog()
-            objsave.Filter = "Excel (*.xls)|*.xls"
-            Dim ob2 As DialogResult = objsave.ShowDialog(Me)
-            If (ob2 = Windows.Forms.DialogResult.OK) Then
+            Dim saveDialog As SaveFileDialog = New SaveFileDialog()
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            Dim dialogAnswer As DialogResult = saveDialog.ShowDialog(Me)
+            If (dialogAnswer = Windows.Forms.DialogResult.OK) Then
                 export_progress.Text = "Exporting to Excel..."
                 export_progress.Value1 = 0
                 export_progress.Visible = True
@@ -287,13 +285,13 @@ Partial Public Class Dashboard
                 For ij As Integer = 0 To vojoohnaghdbebedehi_grid.Columns.Count - 1
                     vojoohnaghdbebedehi_grid.MasterTemplate.Columns(ij).TextAlignment = ContentAlignment.MiddleRight
                 Next
-                Dim trdmalegozari As New Thread(AddressOf RunExportToExcelML)
-                ExportParamObj.path = objsave.FileName
+                Dim exportThread As New Thread(AddressOf RunExportToExcelML)
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "وجوه نقد عملیاتی به بدهی " + vojoohnaghdbebedehi_comp.Text
                 ExportParamObj.grid = vojoohnaghdbebedehi_grid
                 ExportParamObj.progress = export_progress
                 ' Only setup is inside this Try. Errors on the export thread are not caught here.
-                trdmalegozari.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
 
             End If
 
@@ -320,42 +318,40 @@ Partial Public Class Dashboard
         Dim da As New OleDbDataAdapter
         Try
 
-            Dim wherestr As String = Nothing
+            Dim periodFilter As String = Nothing
             Dim periods As New List(Of String)
 
             For jj As Integer = 0 To nesbathagrid.Columns.Count - 1
                 If nesbathagrid.Rows(0).Cells(jj).Tag = True Then
-                    If wherestr <> Nothing Then
-                        wherestr = wherestr & " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter = periodFilter & " OR financial_period=?"
                     Else
-                        wherestr = wherestr & " financial_period=?"
+                        periodFilter = periodFilter & " financial_period=?"
                     End If
                     periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(jj).Value))
                 End If
             Next
-            If wherestr = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,ahromi_vojoohnaghd_amaliati_bedehi FROM nesbat_mali WHERE company_id=" + Company_ID.ToString() + " order by financial_period"
             Else
                 ' The parentheses keep the company_id filter applied to every ORed period.
-                strSql = "SELECT financial_period,ahromi_vojoohnaghd_amaliati_bedehi FROM nesbat_mali WHERE company_id=" + Company_ID.ToString() + " AND (" + wherestr + " ) order by financial_period"
+                strSql = "SELECT financial_period,ahromi_vojoohnaghd_amaliati_bedehi FROM nesbat_mali WHERE company_id=" + Company_ID.ToString() + " AND (" + periodFilter + " ) order by financial_period"
             End If
             con.Open()
             da = New OleDbDataAdapter(strSql, con)
             For Each period As String In periods
                 ' Positional binding: parameters must be added in the same order their
-                ' placeholders appear in wherestr.
+                ' placeholders appear in periodFilter.
                 da.SelectCommand.Parameters.AddWithValue("?", period)
             Next
             ds.Clear()
             da.Fill(ds, "vojoohnaghdbebedehi")
             ' The connection was opened explicitly, so Fill leaves it open until this Close.
             con.Close()
-            Dim tbl As New DataTable()
-
-            tbl = TransposeTBL(ds.Tables(0))
+            Dim transposedTable As DataTable = TransposeTBL(ds.Tables(0))
 
 
-            vojoohnaghdbebedehi_grid.DataSource = tbl
+            vojoohnaghdbebedehi_grid.DataSource = transposedTable
 
             For g As Integer = 0 To vojoohnaghdbebedehi_grid.Columns.Count - 1
                 vojoohnaghdbebedehi_grid.Columns(g).MinWidth = 150
@@ -430,24 +426,24 @@ Partial Public Class Dashboard
         Dim da As New OleDbDataAdapter
         Try
 
-            Dim wherestr As String = Nothing
+            Dim periodFilter As String = Nothing
             Dim periods As New List(Of String)
 
             For jj As Integer = 0 To nesbathagrid.Columns.Count - 1
                 If nesbathagrid.Rows(0).Cells(jj).Tag = True Then
-                    If wherestr <> Nothing Then
-                        wherestr = wherestr & " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter = periodFilter & " OR financial_period=?"
                     Else
-                        wherestr = wherestr & " financial_period=?"
+                        periodFilter = periodFilter & " financial_period=?"
                     End If
                     periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(jj).Value))
                 End If
             Next
-            If wherestr = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,soodavari_hashiye_forush FROM nesbat_mali WHERE company_id=" + Company_ID.ToString() + " order by financial_period"
             Else
                 ' The parentheses keep the company_id filter applied to every ORed period.
-                strSql = "SELECT financial_period,soodavari_hashiye_forush FROM nesbat_mali WHERE company_id=" + Company_ID.ToString() + " AND (" + wherestr + " ) order by financial_period"
+                strSql = "SELECT financial_period,soodavari_hashiye_forush FROM nesbat_mali WHERE company_id=" + Company_ID.ToString() + " AND (" + periodFilter + " ) order by financial_period"
             End If
             con.Open()
             da = New OleDbDataAdapter(strSql, con)
@@ -459,12 +455,10 @@ Partial Public Class Dashboard
             da.Fill(ds, "nesbatsoodekhales")
             ' Fill does not close a connection that was already open, so it is closed here.
             con.Close()
-            Dim tbl As New DataTable()
-
-            tbl = TransposeTBL(ds.Tables(0))
+            Dim transposedTable As DataTable = TransposeTBL(ds.Tables(0))
 
 
-            nesbatsoodekhales_grid.DataSource = tbl
+            nesbatsoodekhales_grid.DataSource = transposedTable
 
             For g As Integer = 0 To nesbatsoodekhales_grid.Columns.Count - 1
                 nesbatsoodekhales_grid.Columns(g).MinWidth = 150

@@ -22,7 +22,7 @@ Partial Public Class Dashboard
         Dim ds As New DataSet
         Dim da = New OleDbDataAdapter
         Try
-            Dim query As String = Nothing
+            Dim periodFilter As String = Nothing
             Dim periods As New List(Of String)
             ' A period counts as ticked when the Tag of its cell in row 0 is True; that cell's
             ' Value is the period text.
@@ -31,22 +31,22 @@ Partial Public Class Dashboard
                     ' The first ticked period gets no leading OR. For example, two ticked periods
                     ' give " financial_period=? OR financial_period=?" and add two entries to
                     ' periods.
-                    If query <> Nothing Then
-                        query = query & " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter = periodFilter & " OR financial_period=?"
                     Else
-                        query = query & " financial_period=?"
+                        periodFilter = periodFilter & " financial_period=?"
                     End If
                     periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(i).Value))
                 End If
             Next
             ' With nothing ticked there is no period filter, so every period of the company is
             ' loaded.
-            If query = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,naghdinegi_nesbat_kefayat_naghd FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " order by financial_period"
             Else
                 ' The periods reach the database only through ? placeholders; only the integer
                 ' company id is written into the text.
-                strSql = "SELECT financial_period,naghdinegi_nesbat_kefayat_naghd FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" & query & " ) order by financial_period"
+                strSql = "SELECT financial_period,naghdinegi_nesbat_kefayat_naghd FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" & periodFilter & " ) order by financial_period"
             End If
 
             con.Open()
@@ -60,10 +60,10 @@ Partial Public Class Dashboard
             ds.Clear()
             da.Fill(ds, "nesbatkefayatnaghd")
             con.Close()
-            Dim x As DataTable
-            x = New DataTable
-            x = TransposeTBL(ds.Tables(0))
-            nesbatkefayatnaghd_grid.DataSource = x
+            Dim transposedTable As DataTable
+            transposedTable = New DataTable
+            transposedTable = TransposeTBL(ds.Tables(0))
+            nesbatkefayatnaghd_grid.DataSource = transposedTable
             For i As Integer = 0 To nesbatkefayatnaghd_grid.Columns.Count - 1
                 nesbatkefayatnaghd_grid.Columns(i).MinWidth = 150
                 If i = 0 Then
@@ -170,9 +170,9 @@ Partial Public Class Dashboard
         Try
             ' If the dialog is cancelled, nothing is exported and the progress bar stays as it
             ' was.
-            Dim saveFileDialog1 As New SaveFileDialog
-            saveFileDialog1.Filter = "Excel (*.xls)|*.xls"
-            If saveFileDialog1.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
+            Dim saveDialog As New SaveFileDialog
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            If saveDialog.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
                 export_progress.Text = "Exporting to Excel..."
                 ' The progress bar is reset and shown before the thread starts, so the worker
                 ' begins from 0.
@@ -188,14 +188,14 @@ Partial Public Class Dashboard
                 Next
                 ' The thread is created first, but it only receives ExportParamObj at Start. Every
                 ' field must therefore be filled before the Start call.
-                Dim td1 As New System.Threading.Thread(AddressOf RunExportToExcelML)
-                ExportParamObj.path = saveFileDialog1.FileName
+                Dim exportThread As New System.Threading.Thread(AddressOf RunExportToExcelML)
+                ExportParamObj.path = saveDialog.FileName
                 ' Uses the same title text as the chart title, followed by the current dropdown
                 ' text.
                 ExportParamObj.title = "نسبت کفایت نقد " + nesbatkefayatnaghd_comp.Text
                 ExportParamObj.grid = nesbatkefayatnaghd_grid
                 ExportParamObj.progress = export_progress
-                td1.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
         Catch ex As Exception
             ' Unlike the fetch subs, a failure here is only logged and no message box is shown.
@@ -222,22 +222,22 @@ Partial Public Class Dashboard
         Dim ds As New DataSet
         Dim da = New OleDbDataAdapter
         Try
-            Dim query As String = Nothing
+            Dim periodFilter As String = Nothing
             Dim periods As New List(Of String)
             For i As Integer = 0 To nesbathagrid.Columns.Count - 1
                 If nesbathagrid.Rows(0).Cells(i).Tag = True Then
-                    If query <> Nothing Then
-                        query = query & " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter = periodFilter & " OR financial_period=?"
                     Else
-                        query = query & " financial_period=?"
+                        periodFilter = periodFilter & " financial_period=?"
                     End If
                     periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(i).Value))
                 End If
             Next
-            If query = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,naghdinegi_nesbat_gardesh_naghdi FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " order by financial_period"
             Else
-                strSql = "SELECT financial_period,naghdinegi_nesbat_gardesh_naghdi FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" & query & " ) order by financial_period"
+                strSql = "SELECT financial_period,naghdinegi_nesbat_gardesh_naghdi FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" & periodFilter & " ) order by financial_period"
             End If
 
             con.Open()
@@ -250,10 +250,10 @@ Partial Public Class Dashboard
             ds.Clear()
             da.Fill(ds, "gardeshnaghdi")
             con.Close()
-            Dim x As DataTable
-            x = New DataTable
-            x = TransposeTBL(ds.Tables(0))
-            gardeshnaghdi_grid.DataSource = x
+            Dim transposedTable As DataTable
+            transposedTable = New DataTable
+            transposedTable = TransposeTBL(ds.Tables(0))
+            gardeshnaghdi_grid.DataSource = transposedTable
             For i As Integer = 0 To gardeshnaghdi_grid.Columns.Count - 1
                 gardeshnaghdi_grid.Columns(i).MinWidth = 150
                 If i = 0 Then
@@ -343,9 +343,9 @@ Partial Public Class Dashboard
 
     Private Sub gardeshnaghdi_btn_excel_exp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles gardeshnaghdi_btn_excel_exp.Click
         Try
-            Dim saveFileDialog1 As New SaveFileDialog
-            saveFileDialog1.Filter = "Excel (*.xls)|*.xls"
-            If saveFileDialog1.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
+            Dim saveDialog As New SaveFileDialog
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            If saveDialog.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
                 export_progress.Text = "Exporting to Excel..."
                 export_progress.Value1 = 0
                 export_progress.Visible = True
@@ -357,12 +357,12 @@ Partial Public Class Dashboard
                 Next
                 ' ExportParamObj is shared with the other two export buttons; all its fields are
                 ' set before Start.
-                Dim td1 As New System.Threading.Thread(AddressOf RunExportToExcelML)
-                ExportParamObj.path = saveFileDialog1.FileName
+                Dim exportThread As New System.Threading.Thread(AddressOf RunExportToExcelML)
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "نسبت گردش نقدی " + gardeshnaghdi_comp.Text
                 ExportParamObj.grid = gardeshnaghdi_grid
                 ExportParamObj.progress = export_progress
-                td1.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
         Catch ex As Exception
             Logwrite("err: Please See gardeshnaghdi_btn_excel_exp_Click Sub")
@@ -388,22 +388,22 @@ Partial Public Class Dashboard
         Dim ds As New DataSet
         Dim da = New OleDbDataAdapter
         Try
-            Dim query As String = Nothing
+            Dim periodFilter As String = Nothing
             Dim periods As New List(Of String)
             For i As Integer = 0 To nesbathagrid.Columns.Count - 1
                 If nesbathagrid.Rows(0).Cells(i).Tag = True Then
-                    If query <> Nothing Then
-                        query = query & " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter = periodFilter & " OR financial_period=?"
                     Else
-                        query = query & " financial_period=?"
+                        periodFilter = periodFilter & " financial_period=?"
                     End If
                     periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(i).Value))
                 End If
             Next
-            If query = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT financial_period,faaliat_dovre_gardesh_kala FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " order by financial_period"
             Else
-                strSql = "SELECT financial_period,faaliat_dovre_gardesh_kala FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" & query & " ) order by financial_period"
+                strSql = "SELECT financial_period,faaliat_dovre_gardesh_kala FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" & periodFilter & " ) order by financial_period"
             End If
 
             con.Open()
@@ -416,10 +416,10 @@ Partial Public Class Dashboard
             ds.Clear()
             da.Fill(ds, "doregardeshkala")
             con.Close()
-            Dim x As DataTable
-            x = New DataTable
-            x = TransposeTBL(ds.Tables(0))
-            doregardeshkala_grid.DataSource = x
+            Dim transposedTable As DataTable
+            transposedTable = New DataTable
+            transposedTable = TransposeTBL(ds.Tables(0))
+            doregardeshkala_grid.DataSource = transposedTable
             For i As Integer = 0 To doregardeshkala_grid.Columns.Count - 1
                 doregardeshkala_grid.Columns(i).MinWidth = 150
                 If i = 0 Then
@@ -506,9 +506,9 @@ Partial Public Class Dashboard
 
     Private Sub doregardeshkala_btn_excel_exp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles doregardeshkala_btn_excel_exp.Click
         Try
-            Dim saveFileDialog1 As New SaveFileDialog
-            saveFileDialog1.Filter = "Excel (*.xls)|*.xls"
-            If saveFileDialog1.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
+            Dim saveDialog As New SaveFileDialog
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            If saveDialog.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
                 export_progress.Text = "Exporting to Excel..."
                 export_progress.Value1 = 0
                 export_progress.Visible = True
@@ -520,12 +520,12 @@ Partial Public Class Dashboard
                 Next
                 ' ExportParamObj is shared with the other two export buttons; all its fields are
                 ' set before Start.
-                Dim td1 As New System.Threading.Thread(AddressOf RunExportToExcelML)
-                ExportParamObj.path = saveFileDialog1.FileName
+                Dim exportThread As New System.Threading.Thread(AddressOf RunExportToExcelML)
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "دوره گردش کالا " + doregardeshkala_comp.Text
                 ExportParamObj.grid = doregardeshkala_grid
                 ExportParamObj.progress = export_progress
-                td1.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
         Catch ex As Exception
             Logwrite("err: Please See doregardeshkala_btn_excel_exp_Click Sub")

@@ -25,7 +25,7 @@ Partial Public Class Dashboard
         Dim ds As New DataSet
         Dim da As New OleDbDataAdapter
         Try
-            Dim strwhere As String = Nothing
+            Dim periodFilter As String = Nothing
             Dim periods As New List(Of String)
             Dim i As Integer
             For i = 0 To nesbathagrid.Columns.Count - 1
@@ -35,10 +35,10 @@ Partial Public Class Dashboard
                 If nesbathagrid.Rows(0).Cells(i).Tag = True Then
                     ' Comparing a String to Nothing with <> treats Nothing as an empty string.
                     ' So the first ticked period gets no leading OR, and every later one does.
-                    If strwhere <> Nothing Then
-                        strwhere = strwhere & " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter = periodFilter & " OR financial_period=?"
                     Else
-                        strwhere = strwhere & " financial_period=?"
+                        periodFilter = periodFilter & " financial_period=?"
                     End If
                     ' Appending "" turns a Nothing cell value into an empty string, so no
                     ' parameter is ever Nothing.
@@ -47,8 +47,8 @@ Partial Public Class Dashboard
             Next
             ' When no period is ticked, the filter is dropped and every period of the company
             ' is returned.
-            If strwhere <> Nothing Then
-                strSql = "SELECT financial_period,altmen_sarmayedargardesh_be_daraei FROM nesbat_mali WHERE company_id=" + Company_ID.ToString() + " AND (" + strwhere + " ) order by financial_period"
+            If periodFilter <> Nothing Then
+                strSql = "SELECT financial_period,altmen_sarmayedargardesh_be_daraei FROM nesbat_mali WHERE company_id=" + Company_ID.ToString() + " AND (" + periodFilter + " ) order by financial_period"
             Else
                 strSql = "SELECT financial_period,altmen_sarmayedargardesh_be_daraei FROM nesbat_mali WHERE company_id=" + Company_ID.ToString() + " order by financial_period"
             End If
@@ -57,7 +57,7 @@ Partial Public Class Dashboard
             da = New OleDbDataAdapter(strSql, con)
             For Each period As String In periods
                 ' OleDb ignores the "?" names and binds parameters by position. Values must be
-                ' added in the same order the placeholders were appended to strwhere, and the
+                ' added in the same order the placeholders were appended to periodFilter, and the
                 ' single loop above keeps the two aligned. For example, two ticked periods
                 ' give " financial_period=? OR financial_period=?" and two parameters in that
                 ' same order.
@@ -68,9 +68,8 @@ Partial Public Class Dashboard
             ' result.
             da.Fill(ds, "sarmayedargardeshbedaraiealtmen")
             con.Close()
-            Dim dtgrid As New DataTable
-            dtgrid = TransposeTBL(CType(ds.Tables(0), DataTable))
-            sarmayedargardeshbedaraiealtmen_grid.DataSource = dtgrid
+            Dim transposedTable As DataTable = TransposeTBL(ds.Tables(0))
+            sarmayedargardeshbedaraiealtmen_grid.DataSource = transposedTable
             For i = 0 To sarmayedargardeshbedaraiealtmen_grid.Columns.Count - 1
                 sarmayedargardeshbedaraiealtmen_grid.Columns(i).MinWidth = 150
                 ' Column 0 gets the wider 220 minimum, and every other column keeps 150.
@@ -166,9 +165,9 @@ Partial Public Class Dashboard
     ''' </summary>
     Private Sub sarmayedargardeshbedaraiealtmen_btn_excel_exp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sarmayedargardeshbedaraiealtmen_btn_excel_exp.Click
         Try
-            Dim sdialoge As New SaveFileDialog()
-            sdialoge.Filter = "Excel (*.xls)|*.xls"
-            If sdialoge.ShowDialog(Me) = DialogResult.OK Then
+            Dim saveDialog As New SaveFileDialog()
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            If saveDialog.ShowDialog(Me) = DialogResult.OK Then
                 ' The progress bar is reset to 0 and made visible before the thread starts.
                 export_progress.Text = "Exporting to Excel..."
                 export_progress.Value1 = 0
@@ -183,7 +182,7 @@ Partial Public Class Dashboard
                 Dim exportThread As New Thread(AddressOf RunExportToExcelML)
                 ' The export thread reads path, title, grid and progress from ExportParamObj.
                 ' All four are set before Start is called.
-                ExportParamObj.path = sdialoge.FileName
+                ExportParamObj.path = saveDialog.FileName
                 ' The title is the chart caption text followed by the current text of the
                 ' dropdown.
                 ExportParamObj.title = "نسبت سرمایه در گردش به دارایی ( شاخص ورشکستگی آلتمن) " & sarmayedargardeshbedaraiealtmen_comp.Text
@@ -221,22 +220,22 @@ Partial Public Class Dashboard
         Dim ds As New DataSet
         Dim da As New OleDbDataAdapter
         Try
-            Dim strwhere As String = Nothing
+            Dim periodFilter As String = Nothing
             Dim periods As New List(Of String)
             Dim i As Integer
             For i = 0 To nesbathagrid.Columns.Count - 1
                 If nesbathagrid.Rows(0).Cells(i).Tag = True Then
-                    If strwhere <> Nothing Then
-                        strwhere = strwhere & " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter = periodFilter & " OR financial_period=?"
                     Else
-                        strwhere = strwhere & " financial_period=?"
+                        periodFilter = periodFilter & " financial_period=?"
                     End If
                     periods.Add(nesbathagrid.Rows(0).Cells(i).Value & "")
                 End If
             Next
             ' When no period is ticked, every period of the company is returned.
-            If strwhere <> Nothing Then
-                strSql = "SELECT financial_period,altmen_soodeanbashte_be_daraei FROM nesbat_mali WHERE company_id=" + Company_ID.ToString() + " AND (" + strwhere + " ) order by financial_period"
+            If periodFilter <> Nothing Then
+                strSql = "SELECT financial_period,altmen_soodeanbashte_be_daraei FROM nesbat_mali WHERE company_id=" + Company_ID.ToString() + " AND (" + periodFilter + " ) order by financial_period"
             Else
                 strSql = "SELECT financial_period,altmen_soodeanbashte_be_daraei FROM nesbat_mali WHERE company_id=" + Company_ID.ToString() + " order by financial_period"
             End If
@@ -251,9 +250,8 @@ Partial Public Class Dashboard
             ds.Clear()
             da.Fill(ds, "soodeanbashtebedaraiealtmen")
             con.Close()
-            Dim dtgrid As New DataTable
-            dtgrid = TransposeTBL(CType(ds.Tables(0), DataTable))
-            soodeanbashtebedaraiealtmen_grid.DataSource = dtgrid
+            Dim transposedTable As DataTable = TransposeTBL(ds.Tables(0))
+            soodeanbashtebedaraiealtmen_grid.DataSource = transposedTable
             For i = 0 To soodeanbashtebedaraiealtmen_grid.Columns.Count - 1
                 soodeanbashtebedaraiealtmen_grid.Columns(i).MinWidth = 150
                 If i = 0 Then
@@ -334,9 +332,9 @@ Partial Public Class Dashboard
 #Region "soodeanbashtebedaraiealtmen_btn_excel_exp_Click"
     Private Sub soodeanbashtebedaraiealtmen_btn_excel_exp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles soodeanbashtebedaraiealtmen_btn_excel_exp.Click
         Try
-            Dim sdialoge As New SaveFileDialog()
-            sdialoge.Filter = "Excel (*.xls)|*.xls"
-            If sdialoge.ShowDialog(Me) = DialogResult.OK Then
+            Dim saveDialog As New SaveFileDialog()
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            If saveDialog.ShowDialog(Me) = DialogResult.OK Then
                 export_progress.Text = "Exporting to Excel..."
                 export_progress.Value1 = 0
                 export_progress.Visible = True
@@ -350,7 +348,7 @@ Partial Public Class Dashboard
                 Dim exportThread As New Thread(AddressOf RunExportToExcelML)
                 ' All four fields are set before Start, since the export thread reads them
                 ' from this object.
-                ExportParamObj.path = sdialoge.FileName
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "نسبت سود انباشته به دارایی (شاخص ورشکستگی آلتمن) " & soodeanbashtebedaraiealtmen_comp.Text
                 ExportParamObj.grid = soodeanbashtebedaraiealtmen_grid
                 ExportParamObj.progress = export_progress
@@ -386,22 +384,22 @@ Partial Public Class Dashboard
         Dim ds As New DataSet
         Dim da As New OleDbDataAdapter
         Try
-            Dim strwhere As String = Nothing
+            Dim periodFilter As String = Nothing
             Dim periods As New List(Of String)
             Dim i As Integer
             For i = 0 To nesbathagrid.Columns.Count - 1
                 If nesbathagrid.Rows(0).Cells(i).Tag = True Then
-                    If strwhere <> Nothing Then
-                        strwhere = strwhere & " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter = periodFilter & " OR financial_period=?"
                     Else
-                        strwhere = strwhere & " financial_period=?"
+                        periodFilter = periodFilter & " financial_period=?"
                     End If
                     periods.Add(nesbathagrid.Rows(0).Cells(i).Value & "")
                 End If
             Next
             ' When no period is ticked, every period of the company is returned.
-            If strwhere <> Nothing Then
-                strSql = "SELECT financial_period,altmen_jam FROM nesbat_mali WHERE company_id=" + Company_ID.ToString() + " AND (" + strwhere + " ) order by financial_period"
+            If periodFilter <> Nothing Then
+                strSql = "SELECT financial_period,altmen_jam FROM nesbat_mali WHERE company_id=" + Company_ID.ToString() + " AND (" + periodFilter + " ) order by financial_period"
             Else
                 strSql = "SELECT financial_period,altmen_jam FROM nesbat_mali WHERE company_id=" + Company_ID.ToString() + " order by financial_period"
             End If
@@ -416,9 +414,8 @@ Partial Public Class Dashboard
             ds.Clear()
             da.Fill(ds, "sumaltmen")
             con.Close()
-            Dim dtgrid As New DataTable
-            dtgrid = TransposeTBL(CType(ds.Tables(0), DataTable))
-            sumaltmen_grid.DataSource = dtgrid
+            Dim transposedTable As DataTable = TransposeTBL(ds.Tables(0))
+            sumaltmen_grid.DataSource = transposedTable
             For i = 0 To sumaltmen_grid.Columns.Count - 1
                 sumaltmen_grid.Columns(i).MinWidth = 150
                 If i = 0 Then

@@ -42,9 +42,9 @@ Partial Public Class Dashboard
     Private Sub bazdehdaraiesabet_btn_excel_exp_Click(sender As System.Object, e As System.EventArgs) Handles bazdehdaraiesabet_btn_excel_exp.Click
 
         Try
-            Dim SaveFileDlg As New SaveFileDialog()
-            SaveFileDlg.Filter = "Excel (*.xls)|*.xls"
-            If SaveFileDlg.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            Dim saveDialog As New SaveFileDialog()
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            If saveDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                 ' The progress bar is reset to 0 and shown before the export begins. The same bar
                 ' is passed to the thread in ExportParamObj.
                 export_progress.Text = "Exporting to Excel..."
@@ -59,12 +59,12 @@ Partial Public Class Dashboard
 
                 ' The export runs on its own thread, which receives ExportParamObj. Its fields are
                 ' all assigned before Start, so the thread sees the values for this grid.
-                Dim oThread As New Thread(AddressOf RunExportToExcelML)
-                ExportParamObj.path = SaveFileDlg.FileName
+                Dim exportThread As New Thread(AddressOf RunExportToExcelML)
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "بازده سرمایه ثابت " & bazdehdaraiesabet_comp.Text
                 ExportParamObj.grid = bazdehdaraiesabet_grid
                 ExportParamObj.progress = export_progress
-                oThread.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
         Catch
             ' A failure here is only logged and no message is shown. Cancelling the dialog does
@@ -90,8 +90,8 @@ Partial Public Class Dashboard
         ' same rows.
         Dim bdasm_ds As New DataSet
         Dim bdasm_da As New OleDb.OleDbDataAdapter
-        Dim hasfilter As String = Nothing
-        Dim filterValues As New List(Of String)
+        Dim periodFilter As String = Nothing
+        Dim periods As New List(Of String)
         Try
             For t As Integer = 0 To nesbathagrid.Columns.Count - 1
                 ' A period counts as selected only when the cell in the first row of nesbathagrid
@@ -102,17 +102,17 @@ Partial Public Class Dashboard
                     ' In Visual Basic a string compared with Nothing is treated as empty, so this
                     ' is True only after the first placeholder has been written. That keeps " OR"
                     ' off the front of the condition.
-                    If hasfilter <> Nothing Then
-                        hasfilter &= " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter &= " OR financial_period=?"
                     Else
-                        hasfilter &= " financial_period=?"
+                        periodFilter &= " financial_period=?"
                     End If
-                    filterValues.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(t).Value))
+                    periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(t).Value))
                 End If
             Next
             ' With no period selected there is no period condition, and every period of the
             ' company is returned.
-            If hasfilter = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT " &
                                   "financial_period," &
                                   "soodavari_bazdeh_sarmayegozari_boland_modat " &
@@ -121,26 +121,26 @@ Partial Public Class Dashboard
                 strSql = "SELECT " &
                              "financial_period," &
                               "soodavari_bazdeh_sarmayegozari_boland_modat " &
-                              "FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + hasfilter + " ) order by financial_period"
+                              "FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + periodFilter + " ) order by financial_period"
             End If
             ' The shared connection is opened for the fill only and closed before the grid and
             ' chart are built.
             con.Open()
 
             bdasm_da = New OleDb.OleDbDataAdapter(strSql, con)
-            For Each filterValue As String In filterValues
+            For Each filterValue As String In periods
                 ' OLE DB matches "?" placeholders by position, not by name, so values must be
-                ' added in the same order the placeholders were appended to hasfilter.
+                ' added in the same order the placeholders were appended to periodFilter.
                 bdasm_da.SelectCommand.Parameters.AddWithValue("?", filterValue)
             Next
             bdasm_ds.Clear()
             bdasm_da.Fill(bdasm_ds, "bazdehsarmayegozaribolandmodat")
             con.Close()
             ' ********************************  Fill Grid
-            Dim newdatatbl As New DataTable
+            Dim transposedTable As New DataTable
             ' Only one table is filled, so Tables(0) is the result of this query.
-            newdatatbl = TransposeTBL(bdasm_ds.Tables(0))
-            bazdehsarmayegozaribolandmodat_grid.DataSource = newdatatbl
+            transposedTable = TransposeTBL(bdasm_ds.Tables(0))
+            bazdehsarmayegozaribolandmodat_grid.DataSource = transposedTable
             For t As Integer = 0 To bazdehsarmayegozaribolandmodat_grid.Columns.Count - 1
                 ' Every column gets at least 150 pixels. The first column, the row label column,
                 ' gets 220.
@@ -230,9 +230,9 @@ Partial Public Class Dashboard
 
     Private Sub bazdehsarmayegozaribolandmodat_btn_excel_exp_Click(sender As System.Object, e As System.EventArgs) Handles bazdehsarmayegozaribolandmodat_btn_excel_exp.Click
         Try
-            Dim SaveFileDlg As New SaveFileDialog()
-            SaveFileDlg.Filter = "Excel (*.xls)|*.xls"
-            If SaveFileDlg.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            Dim saveDialog As New SaveFileDialog()
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            If saveDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                 export_progress.Text = "Exporting to Excel..."
                 export_progress.Value1 = 0
                 export_progress.Visible = True
@@ -241,12 +241,12 @@ Partial Public Class Dashboard
                     bazdehsarmayegozaribolandmodat_grid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleRight
                 Next
 
-                Dim oThread As New Thread(AddressOf RunExportToExcelML)
-                ExportParamObj.path = SaveFileDlg.FileName
+                Dim exportThread As New Thread(AddressOf RunExportToExcelML)
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "بازده سرمایه گذاری بلند مدت " & bazdehsarmayegozaribolandmodat_comp.Text
                 ExportParamObj.grid = bazdehsarmayegozaribolandmodat_grid
                 ExportParamObj.progress = export_progress
-                oThread.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
         Catch
             Logwrite("err: Please See bazdehsarmayegozaribolandmodat_btn_excel_exp_Click Sub")
@@ -267,23 +267,23 @@ Partial Public Class Dashboard
         ' logged.
         Dim bdasm_ds As New DataSet
         Dim bdasm_da As New OleDb.OleDbDataAdapter
-        Dim hasfilter As String = Nothing
-        Dim filterValues As New List(Of String)
+        Dim periodFilter As String = Nothing
+        Dim periods As New List(Of String)
         Try
             ' ***************************************** make filter
             For t As Integer = 0 To nesbathagrid.Columns.Count - 1
                 ' Same selection rule as the long-term investment page: a Tag of True on the
                 ' first-row cell marks a period, and each mark adds one placeholder and one value.
                 If nesbathagrid.Rows(0).Cells(t).Tag = True Then
-                    If hasfilter <> Nothing Then
-                        hasfilter &= " OR financial_period=?"
+                    If periodFilter <> Nothing Then
+                        periodFilter &= " OR financial_period=?"
                     Else
-                        hasfilter &= " financial_period=?"
+                        periodFilter &= " financial_period=?"
                     End If
-                    filterValues.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(t).Value))
+                    periods.Add(Convert.ToString(nesbathagrid.Rows(0).Cells(t).Value))
                 End If
             Next
-            If hasfilter = Nothing Then
+            If periodFilter = Nothing Then
                 strSql = "SELECT " &
                                  "financial_period," &
                                  "arzyabi_soode_har_sahm_eps " &
@@ -292,12 +292,12 @@ Partial Public Class Dashboard
                 strSql = "SELECT " &
                              "financial_period," &
                               "arzyabi_soode_har_sahm_eps " &
-                              "FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + hasfilter + " ) order by financial_period"
+                              "FROM nesbat_mali WHERE company_id=" + Company_ID.ToString + " AND (" + periodFilter + " ) order by financial_period"
             End If
             con.Open()
 
             bdasm_da = New OleDb.OleDbDataAdapter(strSql, con)
-            For Each filterValue As String In filterValues
+            For Each filterValue As String In periods
                 ' Positional binding again: the value order must follow the placeholder order
                 ' built above.
                 bdasm_da.SelectCommand.Parameters.AddWithValue("?", filterValue)
@@ -306,9 +306,8 @@ Partial Public Class Dashboard
             bdasm_da.Fill(bdasm_ds, "soodeharsahm")
             con.Close()
             ' ********************************  Fill Grid
-            Dim newdatatbl As New DataTable
-            newdatatbl = TransposeTBL(bdasm_ds.Tables(0))
-            soodeharsahm_grid.DataSource = newdatatbl
+            Dim transposedTable As DataTable = TransposeTBL(bdasm_ds.Tables(0))
+            soodeharsahm_grid.DataSource = transposedTable
             For t As Integer = 0 To soodeharsahm_grid.Columns.Count - 1
                 soodeharsahm_grid.Columns(t).MinWidth = 150
                 If t = 0 Then
@@ -385,9 +384,9 @@ Partial Public Class Dashboard
 
     Private Sub soodeharsahm_btn_excel_exp_Click(sender As System.Object, e As System.EventArgs) Handles soodeharsahm_btn_excel_exp.Click
         Try
-            Dim SaveFileDlg As New SaveFileDialog()
-            SaveFileDlg.Filter = "Excel (*.xls)|*.xls"
-            If SaveFileDlg.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            Dim saveDialog As New SaveFileDialog()
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            If saveDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                 export_progress.Text = "Exporting to Excel..."
                 export_progress.Value1 = 0
                 export_progress.Visible = True
@@ -398,12 +397,12 @@ Partial Public Class Dashboard
 
                 ' The parameter object is filled before
                 ' Start, the same as on the other pages.
-                Dim oThread As New Thread(AddressOf RunExportToExcelML)
-                ExportParamObj.path = SaveFileDlg.FileName
+                Dim exportThread As New Thread(AddressOf RunExportToExcelML)
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "سود هر سهم (EPS) " & soodeharsahm_comp.Text
                 ExportParamObj.grid = soodeharsahm_grid
                 ExportParamObj.progress = export_progress
-                oThread.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
         Catch
             Logwrite("err: Please See soodeharsahm_btn_excel_exp_Click Sub")

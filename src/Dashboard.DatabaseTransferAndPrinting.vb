@@ -14,39 +14,39 @@ Partial Public Class Dashboard
     ''' file. Version "3" only gets the blocking message, so nothing is read or deleted for it.
     ''' </summary>
     Private Sub importbtn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles importbtn3.Click
-        Dim cmbimp As OleDb.OleDbConnection = Nothing
+        Dim importCon As OleDb.OleDbConnection = Nothing
         Try
             If SoftwareVersion <> "3" Then
-                Dim dl As System.Windows.Forms.DialogResult = RadMessageBox.Show(Me, "آیا از انجام این کار اطمینان دارید؟", "پیام", Windows.Forms.MessageBoxButtons.YesNo, Telerik.WinControls.RadMessageIcon.Question)
-                If dl = Windows.Forms.DialogResult.Yes Then
-                    Dim Import As New OpenFileDialog
-                    Import.Filter = "Access Database|*.mdb"
-                    If Import.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                Dim dialogAnswer As System.Windows.Forms.DialogResult = RadMessageBox.Show(Me, "آیا از انجام این کار اطمینان دارید؟", "پیام", Windows.Forms.MessageBoxButtons.YesNo, Telerik.WinControls.RadMessageIcon.Question)
+                If dialogAnswer = Windows.Forms.DialogResult.Yes Then
+                    Dim openDialog As New OpenFileDialog
+                    openDialog.Filter = "Access Database|*.mdb"
+                    If openDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                         ' ImportPath keeps the chosen file after this handler returns.
-                        ImportPath = Import.FileName
+                        ImportPath = openDialog.FileName
                         Dim dt_com As New DataTable
                         Dim dt_bs As New DataTable
                         Dim imp_bs As New DataTable
                         ' The source file is opened with its own connection. Con is the working
                         ' database, and the two are never mixed in one command.
-                        cmbimp = New OleDb.OleDbConnection("Provider = Microsoft.jet.OLEDB.4.0;Data Source = " + ImportPath + ";Jet OLEDB:Database Password=YOUR_DB_PASSWORD;")
+                        importCon = New OleDb.OleDbConnection("Provider = Microsoft.jet.OLEDB.4.0;Data Source = " + ImportPath + ";Jet OLEDB:Database Password=YOUR_DB_PASSWORD;")
                         ' This column order is also the order of the ? placeholders in the
                         ' balance_sheet INSERT below. OleDb binds parameters by position, not by
                         ' name, so both lists must change together.
-                        Dim da_bs As New OleDbDataAdapter("select company_id,financial_period,ca_cash_inventory,ca_short_term_investments,ca_accounts_commercial_d,ca_crave_fmcompanies,ca_crave_fvcompanies,cao_accounts_receivables,ca_iom_goods,ca_orders_prepayments,nca_evident_fixed,nca_long_term_investments,nca_other_assets,cl_business_accounts_payable,cl_debt_tmember_companies,cl_debt_tother_companies,clo_accounts_documents_paid,cl_prereceptions,cl_tax_saving,cl_proposed_payable_dividends,cl_received_financial_facilities,ncl_long_term_payables_accounts,ncl_long_term_financial_facility,ncl_save_employee_benefits,rsh_fund,rsh_legal_reserve,rsh_other_savings,rsh_accumulated_profit,ap_first_financial_period,ap_end_financial_period,ar_first_financial_period,ar_end_financial_period,pli_income,pli_cost_of,pli_sales_administrative_general,pli_net_ooperating_income_expenses,pli_financial_costs,pli_net_nonoperating_income_expenses,pli_tax_profit_normal_activities,mi_purchase_assets,mi_cash_operations,mi_long_term_debt_repayment,mi_cash_payable,mi_interest_paid_facilities,mi_inventory_goods,mi_inventory_semi_manufactured_goods,mi_inventory_materials,mi_inventory_first_time_made_goods,mi_inventory_end_time_made_goods,mi_number_shares,mi_income_from_investment,mi_cost_selling_goods,mi_inventory_goods_first_time,mi_inventory_goods_end_time,mi_inventory_materials_first_time,mi_inventory_materials_end_time,mi_inv_semi_manufactured_goods_first_time,mi_inv_semi_manufactured_goods_end_time from balance_sheet", cmbimp)
+                        Dim da_bs As New OleDbDataAdapter("select company_id,financial_period,ca_cash_inventory,ca_short_term_investments,ca_accounts_commercial_d,ca_crave_fmcompanies,ca_crave_fvcompanies,cao_accounts_receivables,ca_iom_goods,ca_orders_prepayments,nca_evident_fixed,nca_long_term_investments,nca_other_assets,cl_business_accounts_payable,cl_debt_tmember_companies,cl_debt_tother_companies,clo_accounts_documents_paid,cl_prereceptions,cl_tax_saving,cl_proposed_payable_dividends,cl_received_financial_facilities,ncl_long_term_payables_accounts,ncl_long_term_financial_facility,ncl_save_employee_benefits,rsh_fund,rsh_legal_reserve,rsh_other_savings,rsh_accumulated_profit,ap_first_financial_period,ap_end_financial_period,ar_first_financial_period,ar_end_financial_period,pli_income,pli_cost_of,pli_sales_administrative_general,pli_net_ooperating_income_expenses,pli_financial_costs,pli_net_nonoperating_income_expenses,pli_tax_profit_normal_activities,mi_purchase_assets,mi_cash_operations,mi_long_term_debt_repayment,mi_cash_payable,mi_interest_paid_facilities,mi_inventory_goods,mi_inventory_semi_manufactured_goods,mi_inventory_materials,mi_inventory_first_time_made_goods,mi_inventory_end_time_made_goods,mi_number_shares,mi_income_from_investment,mi_cost_selling_goods,mi_inventory_goods_first_time,mi_inventory_goods_end_time,mi_inventory_materials_first_time,mi_inventory_materials_end_time,mi_inv_semi_manufactured_goods_first_time,mi_inv_semi_manufactured_goods_end_time from balance_sheet", importCon)
                         ' Both source tables are read fully into memory before anything in the
                         ' working database is deleted. A file that cannot be opened or lacks these
                         ' tables fails here, while the working data is still intact.
-                        cmbimp.Open()
+                        importCon.Open()
                         da_bs.Fill(imp_bs)
-                        cmbimp.Close()
+                        importCon.Close()
                         ' The order ID, name, comments matches the company INSERT below. Keeping
                         ' ID lets the imported balance_sheet.company_id values still point at the
                         ' right companies.
-                        Dim da_com As New OleDbDataAdapter("select ID,name,comments FROM company", cmbimp)
-                        cmbimp.Open()
+                        Dim da_com As New OleDbDataAdapter("select ID,name,comments FROM company", importCon)
+                        importCon.Open()
                         da_com.Fill(dt_com)
-                        cmbimp.Close()
+                        importCon.Close()
                         ' From here on, the deletes and inserts run one by one with no
                         ' transaction. A failure partway through leaves the working tables emptied
                         ' or only partly filled.
@@ -69,24 +69,24 @@ Partial Public Class Dashboard
                         Using cmd As New OleDbCommand(cmd_del, con)
                             cmd.ExecuteNonQuery()
                         End Using
-                        Dim sbb As StringBuilder
+                        Dim insertSql As StringBuilder
                         ' An empty source table leaves the working table empty after the delete
                         ' above. That counts as a successful import.
                         If dt_com.Rows.Count <> 0 Then
                             For i = 0 To dt_com.Rows.Count - 1
-                                sbb = New StringBuilder
-                                sbb.Append("INSERT INTO company (ID,name,comments) values(")
+                                insertSql = New StringBuilder
+                                insertSql.Append("INSERT INTO company (ID,name,comments) values(")
                                 ' One placeholder per source column. With the three selected
                                 ' columns this builds "values(?,?,?); ".
                                 For j = 0 To dt_com.Columns.Count - 1
                                     If j = dt_com.Columns.Count - 1 Then
-                                        sbb.Append("?")
+                                        insertSql.Append("?")
                                     Else
-                                        sbb.Append("?,")
+                                        insertSql.Append("?,")
                                     End If
                                 Next
-                                sbb.Append("); ")
-                                Using cmd As New OleDbCommand(sbb.ToString, con)
+                                insertSql.Append("); ")
+                                Using cmd As New OleDbCommand(insertSql.ToString, con)
                                     For j = 0 To dt_com.Columns.Count - 1
                                         ' The names "@p0", "@p1"... are labels only. Values bind
                                         ' in column order, and a DBNull in the source is passed
@@ -99,22 +99,22 @@ Partial Public Class Dashboard
                         End If
                         If imp_bs.Rows.Count <> 0 Then
                             For i = 0 To imp_bs.Rows.Count - 1
-                                sbb = New StringBuilder
+                                insertSql = New StringBuilder
                                 ' Fifty-eight columns, listed in the same order as the SELECT
                                 ' above.
-                                sbb.Append("INSERT INTO balance_sheet (company_id,financial_period,ca_cash_inventory,ca_short_term_investments,ca_accounts_commercial_d,ca_crave_fmcompanies,ca_crave_fvcompanies,cao_accounts_receivables,ca_iom_goods,ca_orders_prepayments,nca_evident_fixed,nca_long_term_investments,nca_other_assets,cl_business_accounts_payable,cl_debt_tmember_companies,cl_debt_tother_companies,clo_accounts_documents_paid,cl_prereceptions,cl_tax_saving,cl_proposed_payable_dividends,cl_received_financial_facilities,ncl_long_term_payables_accounts,ncl_long_term_financial_facility,ncl_save_employee_benefits,rsh_fund,rsh_legal_reserve,rsh_other_savings,rsh_accumulated_profit,ap_first_financial_period,ap_end_financial_period,ar_first_financial_period,ar_end_financial_period,pli_income,pli_cost_of,pli_sales_administrative_general,pli_net_ooperating_income_expenses,pli_financial_costs,pli_net_nonoperating_income_expenses,pli_tax_profit_normal_activities,mi_purchase_assets,mi_cash_operations,mi_long_term_debt_repayment,mi_cash_payable,mi_interest_paid_facilities,mi_inventory_goods,mi_inventory_semi_manufactured_goods,mi_inventory_materials,mi_inventory_first_time_made_goods,mi_inventory_end_time_made_goods,mi_number_shares,mi_income_from_investment,mi_cost_selling_goods,mi_inventory_goods_first_time,mi_inventory_goods_end_time,mi_inventory_materials_first_time,mi_inventory_materials_end_time,mi_inv_semi_manufactured_goods_first_time,mi_inv_semi_manufactured_goods_end_time) values(")
+                                insertSql.Append("INSERT INTO balance_sheet (company_id,financial_period,ca_cash_inventory,ca_short_term_investments,ca_accounts_commercial_d,ca_crave_fmcompanies,ca_crave_fvcompanies,cao_accounts_receivables,ca_iom_goods,ca_orders_prepayments,nca_evident_fixed,nca_long_term_investments,nca_other_assets,cl_business_accounts_payable,cl_debt_tmember_companies,cl_debt_tother_companies,clo_accounts_documents_paid,cl_prereceptions,cl_tax_saving,cl_proposed_payable_dividends,cl_received_financial_facilities,ncl_long_term_payables_accounts,ncl_long_term_financial_facility,ncl_save_employee_benefits,rsh_fund,rsh_legal_reserve,rsh_other_savings,rsh_accumulated_profit,ap_first_financial_period,ap_end_financial_period,ar_first_financial_period,ar_end_financial_period,pli_income,pli_cost_of,pli_sales_administrative_general,pli_net_ooperating_income_expenses,pli_financial_costs,pli_net_nonoperating_income_expenses,pli_tax_profit_normal_activities,mi_purchase_assets,mi_cash_operations,mi_long_term_debt_repayment,mi_cash_payable,mi_interest_paid_facilities,mi_inventory_goods,mi_inventory_semi_manufactured_goods,mi_inventory_materials,mi_inventory_first_time_made_goods,mi_inventory_end_time_made_goods,mi_number_shares,mi_income_from_investment,mi_cost_selling_goods,mi_inventory_goods_first_time,mi_inventory_goods_end_time,mi_inventory_materials_first_time,mi_inventory_materials_end_time,mi_inv_semi_manufactured_goods_first_time,mi_inv_semi_manufactured_goods_end_time) values(")
                                 ' The placeholder count comes from the filled table. If a column
                                 ' is added to only one of the two lists, the counts no longer
                                 ' match and the insert fails.
                                 For j = 0 To imp_bs.Columns.Count - 1
                                     If j = imp_bs.Columns.Count - 1 Then
-                                        sbb.Append("?")
+                                        insertSql.Append("?")
                                     Else
-                                        sbb.Append("?,")
+                                        insertSql.Append("?,")
                                     End If
                                 Next
-                                sbb.Append("); ")
-                                Using cmd As New OleDbCommand(sbb.ToString, con)
+                                insertSql.Append("); ")
+                                Using cmd As New OleDbCommand(insertSql.ToString, con)
                                     For j = 0 To imp_bs.Columns.Count - 1
                                         cmd.Parameters.AddWithValue("@p" & j, imp_bs.Rows(i)(j))
                                     Next
@@ -132,7 +132,7 @@ Partial Public Class Dashboard
                 RadMessageBox.Show(Me, "شما در حال استفاده از نسخه ی دمو هستید. این ویژگی در نسخه ی کنونی پشتیبانی نمی گردد", "پیام", Windows.Forms.MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Info)
             End If
         Catch
-            If cmbimp IsNot Nothing Then cmbimp.Close()
+            If importCon IsNot Nothing Then importCon.Close()
             con.Close()
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا فایل اطلاعات را بررسی کرده و پس از اطمینان مجددا تلاش نمایید", "پیام", Windows.Forms.MessageBoxButtons.OK, Telerik.WinControls.RadMessageIcon.Error)
             Logwrite("err: Please See " & "importbtn3_Click" & " Sub")

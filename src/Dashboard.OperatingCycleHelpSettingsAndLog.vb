@@ -448,13 +448,10 @@ Partial Public Class Dashboard
     Public Sub UI_cellformating_check()
         Try
             Dim settings_ As New settings
-            Dim active_status As String
-            active_status = settings_.is_active_cellFormating()
+            Dim active_status As String = settings_.is_active_cellFormating()
 
-            ' Split replaces this array, so its length is the field count of the settings string,
-            ' not 15.
-            Dim str_arr(14) As String
-            str_arr = active_status.Split(";"c)
+            ' Its length is the field count of the settings string.
+            Dim str_arr() As String = active_status.Split(";"c)
             ' The settings string must hold at least 15 fields separated by ';', and only the
             ' exact text "1" turns a grid's formatting on. With fewer fields the loop throws part
             ' way through, so earlier slots take the new values and later slots keep their old

@@ -17,7 +17,7 @@ Imports System.Data.SqlClient
 Partial Public Class Dashboard
     Inherits Telerik.WinControls.UI.RadForm
 
-#Region "LicenceSystem"
+#Region "PeriodChoice"
 
 
     Private Sub tabdovrezamani_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tabdovrezamani_btn.Click

@@ -63,9 +63,8 @@ Public Class RadForm1
         ds.Clear()
         da.Fill(ds, "nesbat_mali")
         con.Close()
-        Dim test21 As New DataTable
-        test21 = TransposeTBL(ds.Tables(0))
-        dgrid.DataSource = test21
+        Dim transposedTable As DataTable = TransposeTBL(ds.Tables(0))
+        dgrid.DataSource = transposedTable
         dgrid.BestFitColumns()
         ' The chart binds the untransposed table, one point per period row. The grid shows the
         ' transposed copy.

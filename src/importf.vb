@@ -9,10 +9,10 @@ Public Class importf
     End Sub
 
     Private Sub openbtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles openbtn.Click
-        Dim BrowseDbfDialog As New OpenFileDialog
-        BrowseDbfDialog.Filter = "Excel Worksheets|*.xls"
-        If BrowseDbfDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            ImportPath = BrowseDbfDialog.FileName
+        Dim openDialog As New OpenFileDialog
+        openDialog.Filter = "Excel Worksheets|*.xls"
+        If openDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            ImportPath = openDialog.FileName
             Dim ExcelDataTable As New DataTable
             Dim ExcelConnection As New OleDbConnection("provider=Microsoft.Jet.OLEDB.4.0;data source=" & ImportPath & ";Extended Properties=Excel 8.0;")
             ' Only a worksheet named "sheet" is read; Jet addresses worksheets by name plus "$".
@@ -43,7 +43,7 @@ Public Class importf
     ''' <summary>
     ''' Repeats the Resize layout; change both together.
     ''' </summary>
-    Private Sub RadForm3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub importf_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         dgrid.Width = Me.Width - 35
         dgrid.Height = Me.Height - dgrid.Top - 45
         ' Set lhelp first: openbtn is placed from it and importbtn from openbtn. At width 660 and
@@ -53,7 +53,7 @@ Public Class importf
         importbtn.Location = New Point(openbtn.Location.X - openbtn.Width - 5, openbtn.Location.Y)
     End Sub
 
-    Private Sub RadForm3_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
+    Private Sub importf_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
         dgrid.Width = Me.Width - 35
         dgrid.Height = Me.Height - dgrid.Top - 45
         lhelp.Location = New Point(Me.Width - lhelp.Width - 25, 10)

@@ -7,7 +7,7 @@ Public Class loading
         FaceBitmap = My.Resources.first
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub loading_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         MainTimer.Interval = 100
         MainTimer.Enabled = True
         Me.Size = New Size(700, 624)

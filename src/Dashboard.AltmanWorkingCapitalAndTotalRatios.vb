@@ -98,8 +98,8 @@ Partial Public Class Dashboard
             sarmayedargardeshbedaraiealtmen_chart.PlotArea.XAxis.Appearance.LabelAppearance.RotationAngle = 300
             sarmayedargardeshbedaraiealtmen_chart.PlotArea.YAxis.Visible = Telerik.Charting.Styles.ChartAxisVisibility.[True]
             sarmayedargardeshbedaraiealtmen_chart.PlotArea.YAxis2.Visible = Telerik.Charting.Styles.ChartAxisVisibility.[False]
-            TryCast(sarmayedargardeshbedaraiealtmen_chart.PlotArea.Appearance.Dimensions.Margins, Telerik.Charting.Styles.LayoutDecoratorBase).Bottom = Telerik.Charting.Styles.Unit.Percentage(20)
-            TryCast(sarmayedargardeshbedaraiealtmen_chart.PlotArea.Appearance.Dimensions.Margins, Telerik.Charting.Styles.LayoutDecoratorBase).Left = Telerik.Charting.Styles.Unit.Percentage(20)
+            sarmayedargardeshbedaraiealtmen_chart.PlotArea.Appearance.Dimensions.Margins.Bottom = Telerik.Charting.Styles.Unit.Percentage(20)
+            sarmayedargardeshbedaraiealtmen_chart.PlotArea.Appearance.Dimensions.Margins.Left = Telerik.Charting.Styles.Unit.Percentage(20)
             sarmayedargardeshbedaraiealtmen_chart.DataBind()
             sarmayedargardeshbedaraiealtmen_chart.Series(0).Appearance.ShowLabels = True
             sarmayedargardeshbedaraiealtmen_chart.Series(0).Appearance.LabelAppearance.Visible = True
@@ -273,8 +273,8 @@ Partial Public Class Dashboard
             soodeanbashtebedaraiealtmen_chart.PlotArea.XAxis.Appearance.LabelAppearance.RotationAngle = 300
             soodeanbashtebedaraiealtmen_chart.PlotArea.YAxis.Visible = Telerik.Charting.Styles.ChartAxisVisibility.[True]
             soodeanbashtebedaraiealtmen_chart.PlotArea.YAxis2.Visible = Telerik.Charting.Styles.ChartAxisVisibility.[False]
-            TryCast(soodeanbashtebedaraiealtmen_chart.PlotArea.Appearance.Dimensions.Margins, Telerik.Charting.Styles.LayoutDecoratorBase).Bottom = Telerik.Charting.Styles.Unit.Percentage(20)
-            TryCast(soodeanbashtebedaraiealtmen_chart.PlotArea.Appearance.Dimensions.Margins, Telerik.Charting.Styles.LayoutDecoratorBase).Left = Telerik.Charting.Styles.Unit.Percentage(20)
+            soodeanbashtebedaraiealtmen_chart.PlotArea.Appearance.Dimensions.Margins.Bottom = Telerik.Charting.Styles.Unit.Percentage(20)
+            soodeanbashtebedaraiealtmen_chart.PlotArea.Appearance.Dimensions.Margins.Left = Telerik.Charting.Styles.Unit.Percentage(20)
             soodeanbashtebedaraiealtmen_chart.DataBind()
             soodeanbashtebedaraiealtmen_chart.Series(0).Appearance.ShowLabels = True
             soodeanbashtebedaraiealtmen_chart.Series(0).Appearance.LabelAppearance.Visible = True
@@ -437,8 +437,8 @@ Partial Public Class Dashboard
             sumaltmen_chart.PlotArea.XAxis.Appearance.LabelAppearance.RotationAngle = 300
             sumaltmen_chart.PlotArea.YAxis.Visible = Telerik.Charting.Styles.ChartAxisVisibility.[True]
             sumaltmen_chart.PlotArea.YAxis2.Visible = Telerik.Charting.Styles.ChartAxisVisibility.[False]
-            TryCast(sumaltmen_chart.PlotArea.Appearance.Dimensions.Margins, Telerik.Charting.Styles.LayoutDecoratorBase).Bottom = Telerik.Charting.Styles.Unit.Percentage(20)
-            TryCast(sumaltmen_chart.PlotArea.Appearance.Dimensions.Margins, Telerik.Charting.Styles.LayoutDecoratorBase).Left = Telerik.Charting.Styles.Unit.Percentage(20)
+            sumaltmen_chart.PlotArea.Appearance.Dimensions.Margins.Bottom = Telerik.Charting.Styles.Unit.Percentage(20)
+            sumaltmen_chart.PlotArea.Appearance.Dimensions.Margins.Left = Telerik.Charting.Styles.Unit.Percentage(20)
             sumaltmen_chart.DataBind()
             sumaltmen_chart.Series(0).Appearance.ShowLabels = True
             sumaltmen_chart.Series(0).Appearance.LabelAppearance.Visible = True

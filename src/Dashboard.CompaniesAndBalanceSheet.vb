@@ -356,10 +356,10 @@ Partial Public Class Dashboard
 
     Private Sub editexportbtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles editexportbtn.Click
         Try
-            Dim ExportFolder As New SaveFileDialog
+            Dim saveDialog As New SaveFileDialog
 
-            ExportFolder.Filter = "Excel (*.xls)|*.xls"
-            If ExportFolder.ShowDialog(Me) = DialogResult.OK Then
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            If saveDialog.ShowDialog(Me) = DialogResult.OK Then
 
                 'Begin UI
                 export_progress.Text = "Exporting to Excel..."
@@ -374,16 +374,16 @@ Partial Public Class Dashboard
                 For i As Integer = 0 To editgrid.Columns.Count - 1
                     editgrid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleRight
                 Next
-                Dim ThrExport As New Thread(AddressOf RunExportToExcelML)
+                Dim exportThread As New Thread(AddressOf RunExportToExcelML)
 
                 ' The thread receives its path, title, grid and progress bar only through
                 ' ExportParamObj, so every field must be set before Start.
-                ExportParamObj.path = ExportFolder.FileName
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "اطلاعات یکساله ترازنامه " + editcomp.Text
                 ExportParamObj.grid = editgrid
                 ExportParamObj.progress = export_progress
 
-                ThrExport.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
 
             End If
         Catch

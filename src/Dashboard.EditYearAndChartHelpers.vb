@@ -293,12 +293,12 @@ Partial Public Class Dashboard
 
     Private Sub export_chart(ByVal chart As RadChart)
         Try
-            Dim savingdialog As New SaveFileDialog
+            Dim saveDialog As New SaveFileDialog
             ' DefaultExt is appended when the typed name has no extension.
-            savingdialog.DefaultExt = ".png"
-            savingdialog.Filter = "Picture Files|*.png"
-            If savingdialog.ShowDialog = Windows.Forms.DialogResult.OK Then
-                chart.Save(savingdialog.FileName)
+            saveDialog.DefaultExt = ".png"
+            saveDialog.Filter = "Picture Files|*.png"
+            If saveDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
+                chart.Save(saveDialog.FileName)
             End If
         Catch
             RadMessageBox.Show(Me, "خطایی رخ داده لطفا دوباره امتحان کنید", "خطا", MessageBoxButtons.OK, RadMessageIcon.Error)

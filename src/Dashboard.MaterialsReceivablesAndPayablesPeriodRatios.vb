@@ -153,10 +153,10 @@ Partial Public Class Dashboard
 
     Private Sub doregardeshmavadvkalanimsakhte_btn_excel_exp_Click(sender As Object, e As EventArgs) Handles doregardeshmavadvkalanimsakhte_btn_excel_exp.Click
         Try
-            Dim SaveFileDialog1 As New SaveFileDialog()
+            Dim saveDialog As New SaveFileDialog()
             ' Only the .xls extension is offered in the save dialog.
-            SaveFileDialog1.Filter = "Excel (*.xls)|*.xls"
-            If SaveFileDialog1.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            If saveDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                 export_progress.Text = "Exporting to Excel..."
                 ' The bar is reset and shown on the form's thread before the export thread starts.
                 export_progress.Value1 = 0
@@ -174,7 +174,7 @@ Partial Public Class Dashboard
                 ' The thread receives this object, so every field is filled before Start. It
                 ' carries the save path, the sheet title, the grid to read and the progress bar to
                 ' update.
-                ExportParamObj.path = SaveFileDialog1.FileName
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "دوره گردش مواد و کالای نیم ساخته " & doregardeshmavadvkalanimsakhte_comp.Text
                 ExportParamObj.grid = doregardeshmavadvkalanimsakhte_grid
                 ExportParamObj.progress = export_progress
@@ -310,9 +310,9 @@ Partial Public Class Dashboard
     ''' </summary>
     Private Sub dovrevosoolmotalebat_btn_excel_exp_Click(sender As Object, e As EventArgs) Handles dovrevosoolmotalebat_btn_excel_exp.Click
         Try
-            Dim SaveFileDialog1 As New SaveFileDialog()
-            SaveFileDialog1.Filter = "Excel (*.xls)|*.xls"
-            If SaveFileDialog1.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            Dim saveDialog As New SaveFileDialog()
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            If saveDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                 export_progress.Text = "Exporting to Excel..."
                 export_progress.Value1 = 0
                 export_progress.Visible = True
@@ -323,7 +323,7 @@ Partial Public Class Dashboard
                 Next
                 Dim exportThread As System.Threading.Thread
                 exportThread = New System.Threading.Thread(AddressOf RunExportToExcelML)
-                ExportParamObj.path = SaveFileDialog1.FileName
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "دوره وصول مطالبات تجاری " & dovrevosoolmotalebat_comp.Text
                 ExportParamObj.grid = dovrevosoolmotalebat_grid
                 ExportParamObj.progress = export_progress

@@ -137,12 +137,12 @@ Partial Public Class Dashboard
     Private Sub openbtn_Click(ByVal sender As Object, ByVal e As EventArgs) Handles openbtn.Click
         Dim con As System.Data.OleDb.OleDbConnection = Nothing
         Try
-            Dim myfile As New OpenFileDialog()
+            Dim openDialog As New OpenFileDialog()
             ' Jet 4.0 with "Excel 8.0" reads only the older .xls format, which matches this
             ' filter.
-            myfile.Filter = "Excel Worksheets|*.xls"
-            If (myfile.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
-                ImportPath = myfile.FileName
+            openDialog.Filter = "Excel Worksheets|*.xls"
+            If (openDialog.ShowDialog(Me) = Windows.Forms.DialogResult.OK) Then
+                ImportPath = openDialog.FileName
                 ' The workbook must contain a sheet named "sheet", or Fill throws and the error
                 ' message is shown.
                 Dim MySql As String = "select * from [sheet$]"

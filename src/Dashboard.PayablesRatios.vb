@@ -32,9 +32,9 @@ Partial Public Class Dashboard
     End Sub
     Private Sub bazdehsarmayegozarimo_btn_excel_exp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bazdehsarmayegozarimo_btn_excel_exp.Click
         Try
-            Dim SaveFileDialog1 As New SaveFileDialog()
-            SaveFileDialog1.Filter = "Excel (*.xls)|*.xls"
-            Dim DR As DialogResult = SaveFileDialog1.ShowDialog(Me)
+            Dim saveDialog As New SaveFileDialog()
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            Dim DR As DialogResult = saveDialog.ShowDialog(Me)
             If DR = System.Windows.Forms.DialogResult.OK Then
                 export_progress.Text = "Exporting to Excel..."
                 export_progress.Value1 = 0
@@ -49,7 +49,7 @@ Partial Public Class Dashboard
                 ' Every field of ExportParamObj is set before Start, because the thread gets the
                 ' object as its only argument.
                 Dim exportThread As New Thread(AddressOf RunExportToExcelML)
-                ExportParamObj.path = SaveFileDialog1.FileName
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "بازده سرمایه گذاری نسبت های متفرقه " + bazdehsarmayegozarimo_comp.Text
                 ExportParamObj.grid = bazdehsarmayegozarimo_grid
                 ExportParamObj.progress = export_progress
@@ -191,9 +191,9 @@ Partial Public Class Dashboard
     End Sub
     Private Sub dafaatvarizbestankaran_btn_excel_exp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dafaatvarizbestankaran_btn_excel_exp.Click
         Try
-            Dim SaveFileDialog1 As New SaveFileDialog()
-            SaveFileDialog1.Filter = "Excel (*.xls)|*.xls"
-            Dim DR As DialogResult = SaveFileDialog1.ShowDialog(Me)
+            Dim saveDialog As New SaveFileDialog()
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            Dim DR As DialogResult = saveDialog.ShowDialog(Me)
             If DR = System.Windows.Forms.DialogResult.OK Then
                 export_progress.Text = "Exporting to Excel..."
                 export_progress.Value1 = 0
@@ -206,7 +206,7 @@ Partial Public Class Dashboard
                 ' The fields are filled in before Start, because the thread gets this object as
                 ' its argument.
                 Dim exportThread As New Thread(AddressOf RunExportToExcelML)
-                ExportParamObj.path = SaveFileDialog1.FileName
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "دفعات واریز بستانکاران " + dafaatvarizbestankaran_comp.Text
                 ExportParamObj.grid = dafaatvarizbestankaran_grid
                 ExportParamObj.progress = export_progress
@@ -331,9 +331,9 @@ Partial Public Class Dashboard
     End Sub
     Private Sub motevasethesabbestankaran_btn_excel_exp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles motevasethesabbestankaran_btn_excel_exp.Click
         Try
-            Dim SaveFileDialog1 As New SaveFileDialog()
-            SaveFileDialog1.Filter = "Excel (*.xls)|*.xls"
-            Dim DR As DialogResult = SaveFileDialog1.ShowDialog(Me)
+            Dim saveDialog As New SaveFileDialog()
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
+            Dim DR As DialogResult = saveDialog.ShowDialog(Me)
             If DR = System.Windows.Forms.DialogResult.OK Then
                 export_progress.Text = "Exporting to Excel..."
                 export_progress.Value1 = 0
@@ -346,7 +346,7 @@ Partial Public Class Dashboard
                 ' The fields are filled in before Start, because the thread gets this object as
                 ' its argument.
                 Dim exportThread As New Thread(AddressOf RunExportToExcelML)
-                ExportParamObj.path = SaveFileDialog1.FileName
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "متوسط حساب بستانکاران " + motevasethesabbestankaran_comp.Text
                 ExportParamObj.grid = motevasethesabbestankaran_grid
                 ExportParamObj.progress = export_progress

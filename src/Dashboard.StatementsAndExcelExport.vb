@@ -292,11 +292,11 @@ Partial Public Class Dashboard
     Private Sub export_tarazname_btn_Click(sender As Object, e As EventArgs) Handles export_tarazname_btn.Click
         Try
 
-            Dim sfd As SaveFileDialog = New SaveFileDialog()
+            Dim saveDialog As SaveFileDialog = New SaveFileDialog()
             Dim i As Integer
-            sfd.Filter = "Excel (*.xls)|*.xls"
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
 
-            If sfd.ShowDialog(Me) = DialogResult.OK Then
+            If saveDialog.ShowDialog(Me) = DialogResult.OK Then
                 Me.export_progress.Text = "Exporting to Excel..."
                 ' Resets and shows the bar before the thread starts, so progress begins from 0.
                 Me.export_progress.Value1 = 0
@@ -307,14 +307,14 @@ Partial Public Class Dashboard
                 For i = 0 To taraznamegrid.Columns.Count - 1
                     taraznamegrid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleRight
                 Next i
-                Dim threadExcelML As New Thread(AddressOf RunExportToExcelML)
+                Dim exportThread As New Thread(AddressOf RunExportToExcelML)
                 ' All four members are set before Start, since the export thread and its event
                 ' handlers read them from this field.
-                ExportParamObj.path = sfd.FileName
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "اطلاعات چندساله ترازنامه" & " " & taraznamecomp.Text
                 ExportParamObj.grid = taraznamegrid
                 ExportParamObj.progress = export_progress
-                threadExcelML.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
         Catch
             Logwrite("err: Please See export_tarazname_btn_Click Sub")
@@ -328,11 +328,11 @@ Partial Public Class Dashboard
     Private Sub export_soodozian_btn_Click(sender As Object, e As EventArgs) Handles export_soodozian_btn.Click
         Try
 
-            Dim sfd As SaveFileDialog = New SaveFileDialog()
+            Dim saveDialog As SaveFileDialog = New SaveFileDialog()
             Dim i As Integer
-            sfd.Filter = "Excel (*.xls)|*.xls"
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
 
-            If sfd.ShowDialog(Me) = DialogResult.OK Then
+            If saveDialog.ShowDialog(Me) = DialogResult.OK Then
                 Me.export_progress.Text = "Exporting to Excel..."
                 Me.export_progress.Value1 = 0
                 Me.export_progress.Visible = True
@@ -340,12 +340,12 @@ Partial Public Class Dashboard
                 For i = 0 To soodoziangrid.Columns.Count - 1
                     soodoziangrid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleRight
                 Next i
-                Dim threadExcelML As New Thread(AddressOf RunExportToExcelML)
-                ExportParamObj.path = sfd.FileName
+                Dim exportThread As New Thread(AddressOf RunExportToExcelML)
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "اطلاعات چندساله سود و زیان " & soodoziancomp.Text
                 ExportParamObj.grid = soodoziangrid
                 ExportParamObj.progress = export_progress
-                threadExcelML.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
         Catch
             Logwrite("err: Please See export_soodozian_btn_Click Sub")
@@ -356,11 +356,11 @@ Partial Public Class Dashboard
     Private Sub export_motefareghe_btn_Click(sender As Object, e As EventArgs) Handles export_motefareghe_btn.Click
         Try
 
-            Dim sfd As SaveFileDialog = New SaveFileDialog()
+            Dim saveDialog As SaveFileDialog = New SaveFileDialog()
             Dim i As Integer
-            sfd.Filter = "Excel (*.xls)|*.xls"
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
 
-            If sfd.ShowDialog(Me) = DialogResult.OK Then
+            If saveDialog.ShowDialog(Me) = DialogResult.OK Then
                 Me.export_progress.Text = "Exporting to Excel..."
                 Me.export_progress.Value1 = 0
                 Me.export_progress.Visible = True
@@ -368,12 +368,12 @@ Partial Public Class Dashboard
                 For i = 0 To motefareghegrid.Columns.Count - 1
                     motefareghegrid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleRight
                 Next i
-                Dim threadExcelML As New Thread(AddressOf RunExportToExcelML)
-                ExportParamObj.path = sfd.FileName
+                Dim exportThread As New Thread(AddressOf RunExportToExcelML)
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "اطلاعات متفرقه" & " " & motefareghecomp.Text
                 ExportParamObj.grid = motefareghegrid
                 ExportParamObj.progress = export_progress
-                threadExcelML.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
         Catch
             Logwrite("err: Please See export_motefareghe_btn_Click Sub")
@@ -384,11 +384,11 @@ Partial Public Class Dashboard
     Private Sub export_taraznamehammeghyas_btn_Click(sender As Object, e As EventArgs) Handles export_taraznamehammeghyas_btn.Click
         Try
 
-            Dim sfd As SaveFileDialog = New SaveFileDialog()
+            Dim saveDialog As SaveFileDialog = New SaveFileDialog()
             Dim i As Integer
-            sfd.Filter = "Excel (*.xls)|*.xls"
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
 
-            If sfd.ShowDialog(Me) = DialogResult.OK Then
+            If saveDialog.ShowDialog(Me) = DialogResult.OK Then
                 Me.export_progress.Text = "Exporting to Excel..."
                 Me.export_progress.Value1 = 0
                 Me.export_progress.Visible = True
@@ -396,12 +396,12 @@ Partial Public Class Dashboard
                 For i = 0 To taraznamehammeghyasgrid.Columns.Count - 1
                     taraznamehammeghyasgrid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleRight
                 Next i
-                Dim threadExcelML As New Thread(AddressOf RunExportToExcelML)
-                ExportParamObj.path = sfd.FileName
+                Dim exportThread As New Thread(AddressOf RunExportToExcelML)
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "ترازنامه هم مقیاس به روش سری های زمانی"
                 ExportParamObj.grid = taraznamehammeghyasgrid
                 ExportParamObj.progress = export_progress
-                threadExcelML.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
         Catch
             Logwrite("err: Please See export_taraznamehammeghyas_btn_Click Sub")
@@ -412,11 +412,11 @@ Partial Public Class Dashboard
     Private Sub export_soodozianhammeghyas_btn_Click(sender As Object, e As EventArgs) Handles export_soodozianhammeghyas_btn.Click
         Try
 
-            Dim sfd As SaveFileDialog = New SaveFileDialog()
+            Dim saveDialog As SaveFileDialog = New SaveFileDialog()
             Dim i As Integer
-            sfd.Filter = "Excel (*.xls)|*.xls"
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
 
-            If sfd.ShowDialog(Me) = DialogResult.OK Then
+            If saveDialog.ShowDialog(Me) = DialogResult.OK Then
                 Me.export_progress.Text = "Exporting to Excel..."
                 Me.export_progress.Value1 = 0
                 Me.export_progress.Visible = True
@@ -424,12 +424,12 @@ Partial Public Class Dashboard
                 For i = 0 To soodozianhammeghyasgrid.Columns.Count - 1
                     soodozianhammeghyasgrid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleRight
                 Next i
-                Dim threadExcelML As New Thread(AddressOf RunExportToExcelML)
-                ExportParamObj.path = sfd.FileName
+                Dim exportThread As New Thread(AddressOf RunExportToExcelML)
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "اطلاعات سود و زیان هم مقیاس به روش سری های زمانی"
                 ExportParamObj.grid = soodozianhammeghyasgrid
                 ExportParamObj.progress = export_progress
-                threadExcelML.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
         Catch
             Logwrite("err: Please See export_soodozianhammeghyas_btn_Click Sub")
@@ -440,11 +440,11 @@ Partial Public Class Dashboard
     Private Sub export_nesbatha_btn_Click(sender As Object, e As EventArgs) Handles export_nesbatha_btn.Click
         Try
 
-            Dim sfd As SaveFileDialog = New SaveFileDialog()
+            Dim saveDialog As SaveFileDialog = New SaveFileDialog()
             Dim i As Integer
-            sfd.Filter = "Excel (*.xls)|*.xls"
+            saveDialog.Filter = "Excel (*.xls)|*.xls"
 
-            If sfd.ShowDialog(Me) = DialogResult.OK Then
+            If saveDialog.ShowDialog(Me) = DialogResult.OK Then
                 Me.export_progress.Text = "Exporting to Excel..."
                 Me.export_progress.Value1 = 0
                 Me.export_progress.Visible = True
@@ -452,12 +452,12 @@ Partial Public Class Dashboard
                 For i = 0 To nesbathagrid.Columns.Count - 1
                     nesbathagrid.MasterTemplate.Columns(i).TextAlignment = ContentAlignment.MiddleRight
                 Next i
-                Dim threadExcelML As New Thread(AddressOf RunExportToExcelML)
-                ExportParamObj.path = sfd.FileName
+                Dim exportThread As New Thread(AddressOf RunExportToExcelML)
+                ExportParamObj.path = saveDialog.FileName
                 ExportParamObj.title = "نسبت های مالی" & " " & nesbathacomp.Text
                 ExportParamObj.grid = nesbathagrid
                 ExportParamObj.progress = export_progress
-                threadExcelML.Start(ExportParamObj)
+                exportThread.Start(ExportParamObj)
             End If
         Catch
             Logwrite("err: Please See export_nesbatha_btn_Click Sub")
